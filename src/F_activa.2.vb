@@ -1,0 +1,325 @@
+Imports System.Data.OleDb
+Imports CrystalDecisions.Shared
+Imports CrystalDecisions.CrystalReports.Engine
+
+Partial Public Class F_activa
+    Inherits System.Windows.Forms.Form
+
+    Private Sub aantekening()
+        ' With no rows there is nothing to annotate.
+        If adgv.RowCount = 0 Then Exit Sub
+        opmerkingen.ShowDialog()
+    End Sub
+
+    Private Sub adgv_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles adgv.CellDoubleClick
+        Select Case e.ColumnIndex
+            Case 16
+                If Val(T_jaar.Text) = 2007 Then F_cum_afs_2007.ShowDialog()
+            Case 17
+                If Val(T_jaar.Text) = 2007 Then F_cum_afs_2007.ShowDialog()
+            Case 30
+                aantekening()
+            Case 31
+                factuurw()
+            Case Else
+                TB_wijzig_activum.PerformClick()
+        End Select
+    End Sub
+
+    Private Sub adgv_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles adgv.CellEnter
+        ' VB's Or does not short-circuit, so both naw queries run on every cell entry even when
+        ' the first test already holds. Delete is allowed when the column 5 year is the current
+        ' year or later, or when jaar equals boekjaar1.
+        If adgv.Item(5, e.RowIndex).Value.year >= Val(T_jaar.Text) _
+        Or ExecuteSQLReturn("Select jaar from naw") = ExecuteSQLReturn("Select boekjaar1 from naw") Then _
+        N_verw_activa.Enabled = True : VerwijderenActivumTsm.Visible = True _
+        Else N_verw_activa.Enabled = False : VerwijderenActivumTsm.Visible = False
+
+        ' Types 0 and 3, and an empty type, disable the WOZ, overview and link actions.
+        If adgv.Item(1, e.RowIndex).Value.ToString = "0" Or _
+        String.IsNullOrEmpty(adgv.Item(1, e.RowIndex).Value.ToString) Or _
+        adgv.Item(1, e.RowIndex).Value.ToString = "3" Then
+            TB_woz.Enabled = False
+            WOZWwaardeInvoerenTsm.Visible = False
+            TB_ovz_kop.Enabled = False
+            overzichtkoppelingenTsm.Visible = False
+            TB_koppeling.Enabled = False
+            KoppelActivumTsm.Visible = False
+        End If
+
+        If adgv.Item(1, e.RowIndex).Value.ToString = "1" Then
+            TB_woz.Enabled = True
+            WOZWwaardeInvoerenTsm.Visible = True
+            TB_ovz_kop.Enabled = True
+            overzichtkoppelingenTsm.Visible = True
+            TB_koppeling.Enabled = False
+            KoppelActivumTsm.Visible = False
+        End If
+
+        If adgv.Item(1, e.RowIndex).Value.ToString = "2" Then
+            TB_woz.Enabled = False
+            WOZWwaardeInvoerenTsm.Visible = False
+            TB_ovz_kop.Enabled = False
+            overzichtkoppelingenTsm.Visible = False
+            If (adgv.Item(5, e.RowIndex).Value.year < Val(T_jaar.Text)) Then
+                TB_koppeling.Enabled = False
+                KoppelActivumTsm.Visible = False
+            Else
+                TB_koppeling.Enabled = True
+                KoppelActivumTsm.Visible = True
+            End If
+            ' This runs after the year check above, so before 2008 linking is always allowed for
+            ' type 2, whatever the column 5 year.
+            If Val(T_jaar.Text) < 2008 Then
+                TB_koppeling.Enabled = True
+                KoppelActivumTsm.Visible = True
+            End If
+        End If
+
+        ' This compares text, not numbers: the last four characters of column 13 against the year
+        ' text, e.g. "2009" >= "2008". It only orders correctly for four-digit years.
+        If String.IsNullOrEmpty(adgv.Item(13, e.RowIndex).Value.ToString) _
+        Or Microsoft.VisualBasic.Right(adgv.Item(13, e.RowIndex).Value.ToString, 4) >= T_jaar.Text Then
+            TB_desinvesteren.Enabled = True
+            DesinvesterenActivumTsm.Visible = True
+        Else
+            TB_desinvesteren.Enabled = False
+            DesinvesterenActivumTsm.Visible = False
+        End If
+
+        ' And evaluates both sides, so column 5 is read even when column 13 is filled. Splitting
+        ' needs no column 13 value and a column 5 year before the current year.
+        If String.IsNullOrEmpty(adgv.Item(13, e.RowIndex).Value.ToString) _
+        And adgv.Item(5, e.RowIndex).Value.year < Val(T_jaar.Text) _
+        Then
+            TBsplits.Enabled = True
+            SplitsRegelTSM.Visible = True
+        Else
+            TBsplits.Enabled = False
+            SplitsRegelTSM.Visible = False
+        End If
+
+
+    End Sub
+
+    Private Sub adgv_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles adgv.CellFormatting
+
+
+        If e.ColumnIndex = adgv.Columns.Item(1).Index Then
+            Dim cell As System.Windows.Forms.DataGridViewCell = Me.adgv.Rows(e.RowIndex).Cells(e.ColumnIndex)
+            cell.ToolTipText = "   0. Overige, 1. Activum met WOZ waarde, 2. Hoort bij activum met WOZ waarde, 3. Goodwill"
+            If e.Value.ToString = "1" Then
+                e.CellStyle.BackColor = Color.Green
+                e.CellStyle.ForeColor = Color.GreenYellow
+            End If
+            If e.Value.ToString = "2" Then
+                ' A type 2 row turns red when column 0 equals column 4.
+                If adgv.Rows(e.RowIndex).Cells(0).Value.ToString = adgv.Rows(e.RowIndex).Cells(4).Value.ToString Then
+                    e.CellStyle.BackColor = Color.Red
+                Else
+                    e.CellStyle.BackColor = Color.GreenYellow
+                End If
+            End If
+
+        End If
+
+        ' For types 0 and 3, a nonzero column 4 value is shown blank. A zero leaves through Exit
+        ' Sub, which also skips the selection colours and the rest of the formatting below.
+        If e.ColumnIndex = adgv.Columns.Item(4).Index And _
+        (adgv.Rows(e.RowIndex).Cells(1).Value.ToString = "0" _
+        Or adgv.Rows(e.RowIndex).Cells(1).Value.ToString = "3") Then
+            Select Case CInt(e.Value)
+                Case 0
+                    Exit Sub
+                Case Else
+                    e.Value = Nothing
+            End Select
+        End If
+
+        e.CellStyle.SelectionForeColor = Color.White
+        e.CellStyle.SelectionBackColor = Color.RoyalBlue
+        ' InStr gives a position, and any nonzero result counts as true. The number turns silver
+        ' when the year text occurs anywhere in column 5 or column 13.
+        If e.ColumnIndex = adgv.Columns.Item(0).Index AndAlso (InStr(adgv.Rows(e.RowIndex).Cells(5).Value.ToString, T_jaar.Text) Or InStr(adgv.Rows(e.RowIndex).Cells(13).Value.ToString, T_jaar.Text)) Then
+            e.CellStyle.BackColor = Color.Silver
+        End If
+        If e.ColumnIndex = adgv.Columns.Item(3).Index AndAlso _
+        adgv.Rows(e.RowIndex).Cells(27).Value = 1 Then
+            e.CellStyle.BackColor = Color.Khaki
+        End If
+        ' Bold marks a row where this date differs from column 5.
+        If e.ColumnIndex = adgv.Columns.Item(6).Index AndAlso adgv.Rows(e.RowIndex).Cells(5).Value <> adgv.Rows(e.RowIndex).Cells(6).Value Then
+            e.CellStyle.Font = New Font(e.CellStyle.Font, FontStyle.Bold)
+        End If
+        If e.ColumnIndex = adgv.Columns.Item(29).Index AndAlso adgv.Rows(e.RowIndex).Cells(5).Value <> adgv.Rows(e.RowIndex).Cells(29).Value Then
+            e.CellStyle.Font = New Font(e.CellStyle.Font, FontStyle.Bold)
+        End If
+
+    End Sub
+
+    Private Sub adgv_CellMouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles adgv.CellMouseDown
+        If e.Button = Windows.Forms.MouseButtons.Right Then
+            ' A right click on the header row (index -1) opens the column dialog. On a cell it
+            ' first moves the current cell, so later actions use the clicked row.
+            If e.RowIndex = -1 Then
+                F_kolom.ShowDialog()
+            Else
+                adgv.CurrentCell = adgv(e.ColumnIndex, e.RowIndex)
+            End If
+        End If
+    End Sub
+
+    Private Sub adgv_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles adgv.DataError
+        MsgBox("Error happened " & "A1" & e.Context.ToString, MsgBoxStyle.Exclamation, "Fout")
+        If (e.Context = DataGridViewDataErrorContexts.Commit) Then
+            MessageBox.Show("Commit error" & " A2")
+        End If
+        If (e.Context = DataGridViewDataErrorContexts.CurrentCellChange) Then
+            MessageBox.Show("Cell change" & " A3")
+        End If
+        If (e.Context = DataGridViewDataErrorContexts.Parsing) Then
+            MessageBox.Show("parsing error" & " A4")
+        End If
+        If (e.Context = DataGridViewDataErrorContexts.LeaveControl) Then
+            MessageBox.Show("leave control error" & " A5")
+        End If
+
+        ' Only a ConstraintException is suppressed. Other errors still throw after the messages.
+        If (TypeOf (e.Exception) Is ConstraintException) Then
+            Dim view As DataGridView = CType(sender, DataGridView)
+            view.Rows(e.RowIndex).ErrorText = "an error A6"
+            view.Rows(e.RowIndex).Cells(e.ColumnIndex).ErrorText = "an error A7"
+            e.ThrowException = False
+        End If
+    End Sub
+
+    Private Sub adgv_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles adgv.KeyDown
+
+        Select Case e.KeyCode
+            Case Keys.Enter
+                ' This uses the same column mapping as the double-click handler; keep the two in
+                ' step.
+                If adgv.CurrentCell.ColumnIndex = 30 Then
+                    aantekening()
+                ElseIf adgv.CurrentCell.ColumnIndex = 31 Then
+                    factuurw()
+                ElseIf adgv.CurrentCell.ColumnIndex = 16 Or adgv.CurrentCell.ColumnIndex = 17 Then
+                    If Val(T_jaar.Text) = 2007 Then F_cum_afs_2007.ShowDialog()
+                Else
+                    TB_wijzig_activum.PerformClick()
+                End If
+            Case Keys.Escape : Me.Close()
+            Case Keys.F1
+                ' Each function key sets month end in day-month-year text for the grid year, then
+                ' recalculates. F1 is January and F12 is December.
+                T_afsdatum.Text = "31-1-" & Trim(T_jaar.Text)
+                bt_ber_afs.PerformClick()
+            Case Keys.F2
+                ' The last day of February is 1 March minus one day, which covers leap years: 2008
+                ' gives 29-2-2008.
+                T_afsdatum.Text = (Convert.ToDateTime("1-3-" & Trim(T_jaar.Text)).AddDays(-1))
+                bt_ber_afs.PerformClick()
+            Case Keys.F3
+                T_afsdatum.Text = "31-3-" & Trim(T_jaar.Text)
+                bt_ber_afs.PerformClick()
+            Case Keys.F4
+                T_afsdatum.Text = "30-4-" & Trim(T_jaar.Text)
+                bt_ber_afs.PerformClick()
+            Case Keys.F5
+                T_afsdatum.Text = "31-5-" & Trim(T_jaar.Text)
+                bt_ber_afs.PerformClick()
+            Case Keys.F6
+                T_afsdatum.Text = "30-6-" & Trim(T_jaar.Text)
+                bt_ber_afs.PerformClick()
+            Case Keys.F7
+                T_afsdatum.Text = "31-7-" & Trim(T_jaar.Text)
+                bt_ber_afs.PerformClick()
+            Case Keys.F8
+                T_afsdatum.Text = "31-8-" & Trim(T_jaar.Text)
+                bt_ber_afs.PerformClick()
+            Case Keys.F9
+                T_afsdatum.Text = "30-9-" & Trim(T_jaar.Text)
+                bt_ber_afs.PerformClick()
+            Case Keys.F10
+                T_afsdatum.Text = "31-10-" & Trim(T_jaar.Text)
+                bt_ber_afs.PerformClick()
+            Case Keys.F11
+                T_afsdatum.Text = "30-11-" & Trim(T_jaar.Text)
+                bt_ber_afs.PerformClick()
+            Case Keys.F12
+                T_afsdatum.Text = "31-12-" & Trim(T_jaar.Text)
+                bt_ber_afs.PerformClick()
+            Case Keys.D1, _
+                Keys.D2, _
+                Keys.D3, _
+                Keys.D4, _
+                Keys.D5, _
+                Keys.D6, _
+                Keys.D7, _
+                Keys.D8, _
+                Keys.D9
+                ' The D1 to D9 key codes equal the character codes of "1" to "9", so Chr yields
+                ' the digit. Passing the property to TryParse writes that digit into the dialog as
+                ' its starting value.
+                Dim xx As String : xx = Chr(e.KeyValue)
+                If Int32.TryParse(xx, zoeknr.NumericUpDown1.Value) Then
+                    If zoeknr.ShowDialog() = Windows.Forms.DialogResult.OK Then zoeknummer(zoeknr.NumericUpDown1.Value)
+                End If
+            Case Keys.NumPad1, _
+                Keys.NumPad2, _
+                Keys.NumPad3, _
+                Keys.NumPad4, _
+                Keys.NumPad5, _
+                Keys.NumPad6, _
+                Keys.NumPad7, _
+                Keys.NumPad8, _
+                Keys.NumPad9
+                ' NumPad1 to NumPad9 are 48 above the character codes of "1" to "9". The zero keys
+                ' are not handled.
+                Dim xx As String : xx = Chr(e.KeyValue - 48)
+                If Int32.TryParse(xx, zoeknr.NumericUpDown1.Value) Then
+                    If zoeknr.ShowDialog() = Windows.Forms.DialogResult.OK Then zoeknummer(zoeknr.NumericUpDown1.Value)
+                End If
+        End Select
+    End Sub
+
+    Sub afschrijvingen()
+        afs_datum = Convert.ToDateTime(T_afsdatum.Text)
+        ' This is 31 December of the previous year: a period end of 30-6-2010 gives 31-12-2009.
+        afs_datum_vj = "31-12-" + afs_datum.Year.ToString
+        afs_datum_vj = afs_datum_vj.AddYears(-1)
+
+        ' From 2007 on, the 31-12-2006 book value and the new percentages are calculated before
+        ' the depreciation, in that order, and the check dialog follows.
+        Select Case afs_datum.Year
+            Case Is <= 2006
+                filterinit(T_afsdatum.Text) : bereken_afschrijvingen()
+            Case Is >= 2007
+                filterinit(T_afsdatum.Text) : bereken_bw31122006() : bereken_afsperc_nw() : bereken_afschrijvingen()
+                F_toets_bdmwaarde.ShowDialog()
+        End Select
+
+    End Sub
+
+    Private Sub bereken_afschrijvingen()
+
+        Dim x As Object = 0
+
+        For i As Object = 0 To adgv.Rows.Count - 1
+            x = Bereken_dagen_jaar(x, i, afs_datum)
+            ' Column 18 is filled only when column 25 is "f", otherwise 0. Column 19 is always
+            ' calculated.
+            If adgv.Rows(i).Cells(25).Value.ToString = "f" Then
+                adgv.Rows(i).Cells(18).Value = afs_per_jaar(x, i)
+            Else
+                adgv.Rows(i).Cells(18).Value = 0
+            End If
+
+            x = Bereken_dagen_jaar_c(x, i, afs_datum)
+            adgv.Rows(i).Cells(19).Value = afs_per_jaar_c(x, i)
+
+        Next
+
+    End Sub
+
+End Class

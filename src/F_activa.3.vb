@@ -1,0 +1,459 @@
+Partial Public Class F_activa
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Only rates above 20 (case "0") or 10 (case "3") are recalculated; 20% equals a five-year
+    ''' period and 10% a ten-year period, so lower rates already meet those periods. Cell 22 is
+    ''' cleared first, so every row that does not qualify ends with 0.
+    ''' </summary>
+    Private Sub bereken_afsperc_nw()
+        'berekent de nieuwe afschrijvingsperc. (afschrijvingsperiode 5 respectievelijk 10 jaar)
+        'voor activa die t/m 31-12-2006 in gebruik zijn genomen
+
+        Dim aankoop_vervalperiode As Object = 1826.25 '5 * 365.25
+        Dim aankoop2_vervalperiode As Object = 3652.5 '10 * 365.25
+        ' Cell 15 holds the status that filterinit sets, so rows with "3" (not yet in use, or
+        ' disinvested in an earlier year) are skipped.
+        Dim x
+        Dim d31122007 As Date
+        Dim aant_dgn As Object = 0
+        Dim vervalperiode As Object = 0
+        d31122007 = CDate("31-12-2006")
+
+        For x = 0 To adgv.Rows.Count - 1
+            adgv.Rows(x).Cells(22).Value = 0
+            If adgv.Rows(x).Cells(6).Value <= d31122007 Then
+                Select Case adgv.Rows(x).Cells(1).Value.ToString
+                    Case "0"
+                        If adgv.Rows(x).Cells(15).Value <> "3" Then
+                            If adgv.Rows(x).Cells(8).Value > 20 Then
+                                aant_dgn = d31122007.Subtract(adgv.Rows(x).Cells(6).Value).totaldays
+                                If aant_dgn < 0 Then
+                                    aant_dgn = 0
+                                End If
+                                vervalperiode = aankoop_vervalperiode - aant_dgn
+                                ' The rate spreads what is left of the period over the remaining
+                                ' years, e.g. in use 31-12-2003: 1826.25 - 1095 = 731.25 days,
+                                ' 731.25 / 365.25 ≈ 2.0 years, rate ≈ 49.95%.
+                                adgv.Rows(x).Cells(22).Value = 100 / (vervalperiode / 365.25)
+                                If adgv.Rows(x).Cells(10).Value + adgv.Rows(x).Cells(11).Value = adgv.Rows(x).Cells(23).Value Then
+                                    adgv.Rows(x).Cells(22).Value = 0
+                                End If
+                                ' An asset in use longer than five years gives a negative
+                                ' remaining period and so a negative rate, which is set to 0 here.
+                                If adgv.Rows(x).Cells(22).Value < 0 Then
+                                    adgv.Rows(x).Cells(22).Value = 0
+                                End If
+                                If adgv.Rows(x).Cells(27).Value = 1 Then
+                                    adgv.Rows(x).Cells(22).Value = 0
+                                End If
+                            End If
+                        End If
+                    Case "3"
+                        If adgv.Rows(x).Cells(15).Value <> "3" Then
+                            If adgv.Rows(x).Cells(8).Value > 10 Then
+                                aant_dgn = d31122007.Subtract(adgv.Rows(x).Cells(6).Value).totaldays
+                                If aant_dgn < 0 Then
+                                    aant_dgn = 0
+                                End If
+                                vervalperiode = aankoop2_vervalperiode - aant_dgn
+                                adgv.Rows(x).Cells(22).Value = 100 / (vervalperiode / 365.25)
+                                If adgv.Rows(x).Cells(10).Value + adgv.Rows(x).Cells(11).Value = adgv.Rows(x).Cells(23).Value Then
+                                    adgv.Rows(x).Cells(22).Value = 0
+                                End If
+                            End If
+                        End If
+                End Select
+            End If
+        Next
+    End Sub
+
+    Private Sub bereken_bw31122006()
+
+        'berekent restant boekwaarde per 31-12-2006
+
+        Dim boekw_na_aankoop
+        Dim x
+        Dim d31122006 As Date
+        Dim aant_dgn
+        d31122006 = CDate("31-12-2006")
+        aant_dgn = 0
+        For x = 0 To adgv.Rows.Count - 1
+            ' Only rows whose cell 23 is still 0 are filled, so a stored value is kept when this
+            ' runs again.
+            If adgv.Rows(x).Cells(6).Value <= d31122006 And adgv.Rows(x).Cells(23).Value = 0 Then
+                aant_dgn = general.bereken_dagen(aant_dgn, x, d31122006)
+                boekw_na_aankoop = general.boekwaarde(aant_dgn, x)
+                adgv.Rows(x).Cells(23).Value = boekw_na_aankoop
+            End If
+        Next
+    End Sub
+
+    Private Sub bereken_cum_afs()
+        'berekent de cumulatieve afschrijvingen fiscaal en commercieel t/m het ingevulde jaar
+
+        Dim boekwaarde_11, boekwaarde_11c
+        Dim x
+        Dim op6jr As Date
+        Dim aant_dgn
+        Dim mln As Integer = 1
+        ' CDate parses with the current culture, so this day-first text needs a matching date
+        ' format, and TxtKeuze must hold a year.
+        Dim dt As String = "31-12-" & Trim(F_cum_afs.TxtKeuze.Text)
+        op6jr = CDate(dt)
+
+        aant_dgn = 0
+        ' filterinit reloads the rows and sets the status in cell 15, which the loop below reads,
+        ' so it must run first.
+        filterinit(op6jr)
+        For x = 0 To adgv.Rows.Count - 1
+            If adgv.Rows(x).Cells(7).Value < 0 Then
+                mln = -1
+            Else
+                mln = 1
+            End If
+            adgv.Rows(x).Cells(22).Value = 0
+            adgv.Rows(x).Cells(23).Value = 0
+            aant_dgn = general.bereken_dagen(aant_dgn, x, op6jr)
+            boekwaarde_11 = general.boekwaarde(aant_dgn, x)
+            boekwaarde_11c = general.boekwaarde_c(aant_dgn, x)
+            If adgv.Rows(x).Cells(15).Value.ToString = "3" Or adgv.Rows(x).Cells(8).Value.ToString = "0" Or adgv.Rows(x).Cells(25).Value.ToString = "c" Then
+                'cumulatieve waarde op 0 indien categorie = 3, niet afschrijven of commercieel
+                adgv.Rows(x).Cells(16).Value = 0
+            Else
+                ' Fiscal cumulative = cost - cell 10 - fiscal book value, e.g. 10000 - 1000 - 6000
+                ' = 3000.
+                adgv.Rows(x).Cells(16).Value = ((adgv.Rows(x).Cells(7).Value * mln) - (adgv.Rows(x).Cells(10).Value * mln)) - (boekwaarde_11 * mln)
+                adgv.Rows(x).Cells(16).Value = adgv.Rows(x).Cells(16).Value * mln
+            End If
+            If adgv.Rows(x).Cells(15).Value.ToString = "3" Or adgv.Rows(x).Cells(9).Value.ToString = "0" Then
+                'commerciele cumulatieve waarde op 0 indien categorie = 3 of niet afschrijven
+                adgv.Rows(x).Cells(17).Value = 0
+            Else
+                ' The commercial figure deducts only the commercial book value, e.g. 10000 - 5500
+                ' = 4500.
+                adgv.Rows(x).Cells(17).Value = (adgv.Rows(x).Cells(7).Value * mln) - (boekwaarde_11c * mln)
+                adgv.Rows(x).Cells(17).Value = adgv.Rows(x).Cells(17).Value * mln
+            End If
+        Next
+
+    End Sub
+
+
+    Private Sub bt_ber_afs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt_ber_afs.Click
+        ' ctrldatum rtn True or False
+        If general.ctrldatum(T_afsdatum.Text) = False Then
+            F_afs_dialog.Text = "Afschrijvingsdatum"
+            F_afs_dialog.label1.Text = "Geldige datum voor huidig boekjaar invoeren"
+            F_afs_dialog.TS_annuleren.Visible = False
+            F_afs_dialog.TS_ok.Visible = True
+            F_afs_dialog.ShowDialog()
+            T_afsdatum.Text = "31-12-" & T_jaar.Text
+            T_afsdatum.Focus()
+            T_afsdatum.Select(0, T_afsdatum.Text.Length)  'Selection starts at position 0 and is T_afsdatum.Text.Length characters long
+        Else
+            ' Val gives 0 for a non-numeric year, so the link and valuation checks then do not
+            ' run.
+            If Val(T_jaar.Text) > 2006 Then
+                If controlekoppeling() = False Then
+                    Exit Sub
+                End If
+                If controlewoz() = False Then
+                    Exit Sub
+                End If
+            End If
+            filter_leeg()
+            afschrijvingen()
+            Me.Cursor = Cursors.AppStarting
+
+            update_database()
+            naam_org = T_naam.Text
+
+            ' Without a licence the name is replaced only while the report dialog is open, and is
+            ' restored afterwards.
+            If licentie = False Then
+                T_naam.Text = "GEEN licentie"
+                nawdgv.Rows(0).Cells(3).Value = "GEEN licentie"
+            End If
+
+            adgv.SuspendLayout()
+
+            F_las_afs.ShowDialog()
+
+            If licentie = False Then
+                T_naam.Text = naam_org
+                nawdgv.Rows(0).Cells(3).Value = naam_org
+            End If
+
+            ' Marks all rows unchanged, so the Update on closing does not resend what
+            ' update_database wrote or the temporary name change.
+            LasDataSet.AcceptChanges()
+            Call init_view()
+            T_afsdatum.Select(0, 0)
+            filter_herstel()
+            adgv.ResumeLayout()
+            adgv.Focus()
+            Me.Cursor = Cursors.Default
+        End If
+    End Sub
+
+    Private Sub com_kolom()
+        ' layout voor de commerciele kolommen
+        Me.TB_fisc_com.Font = New Font(Me.TB_fisc_com.Font, FontStyle.Regular)
+        Me.TB_fiscaal.Font = New Font(Me.TB_fiscaal.Font, FontStyle.Regular)
+        Me.TB_com.Font = New Font(Me.TB_com.Font, FontStyle.Bold)
+        afschper.Visible = False
+        afs_p_c.Visible = True
+        herinvres.Visible = False
+        restwrd.Visible = False
+        rw_c.Visible = True
+        cum_afs.Visible = False
+        cum_afs_c.Visible = True
+        afs.Visible = False
+        afs_bak.Visible = False
+        ingebruik.Visible = False
+        ingebruik_c.Visible = True
+        My.Settings.fiscom = "c"
+    End Sub
+
+    Function controlekoppeling() As Object
+        ' controleert gebouw/grond relaties
+        Dim aant_mutaties As Double
+        ' Any building still held in the chosen year whose object refers to itself blocks the
+        ' calculation until it is corrected in F_ctrl_toeb. RIGHT(..., 4) compares the year as
+        ' text, so the stored date must end in a four-digit year.
+        aant_mutaties = Val(general.ExecuteSQLReturn("select count(id) from activa where id = gebouw and gb_gw = '2' and (Dd_desinvest = '' or Dd_desinvest IS NULL OR RIGHT(Dd_desinvest, 4) >= '" & Val(T_jaar.Text) & "')"))
+        If aant_mutaties > 0 Then
+            F_ctrl_toeb.ShowDialog()
+            init_view()
+            Me.Cursor = Cursors.Default
+            Return False
+        End If
+        Return True
+    End Function
+
+
+    Function controlewoz() As Object
+        ' controleert of voor grond een woz-waarde van het boekjaar aanwezig is
+        Dim sql As String
+        Dim aant_mutaties As Double
+        ' Land (gb_gw '1') invested on or before the year, not disinvested before it and with no
+        ' woz row for that year, blocks the calculation.
+        sql = "select activa.id, activa.gb_gw, activa.middel, activa.investering, activa.aanschaf from activa where activa.gb_gw = '1' and (Dd_desinvest = '' or Dd_desinvest IS NULL OR RIGHT(Dd_desinvest, 4) >= '" & Val(T_jaar.Text) & "')" &
+            "and RIGHT(Investering, 4) <= '" & Val(T_jaar.Text) & "' and activa.id not in ( select middel from woz where jaar = '" & Val(T_jaar.Text) & "')"
+        aant_mutaties = Val(general.ExecuteSQLReturn(sql))
+        If aant_mutaties = 0 Then
+            Return True
+        End If
+        Me.Cursor = Cursors.Default
+        ctrl_woz.ShowDialog()
+        Return False
+
+    End Function
+
+
+    Private Sub F_activa_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+
+        Cursor.Current = Cursors.AppStarting
+        ' Validate commits the cell being edited before EndEdit and Update.
+        Me.Validate()
+        ' Each table is saved in its own Try, so a failure on NAW still lets activa be saved.
+        Try
+            NAWBindingSource.EndEdit()
+            NAWTableAdapter.Update(LasDataSet.NAW)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Fout")
+        End Try
+
+        Try
+            ActivaBindingSource.EndEdit()
+            ActivaTableAdapter.Update(LasDataSet.activa)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Fout")
+        End Try
+
+
+        LasDataSet.AcceptChanges()
+
+        adgv = Nothing
+
+        wozdgv = Nothing
+
+        nawdgv = Nothing
+
+        LasDataSet.Clear()
+
+        F_k_groep.Dispose()
+        Me.Dispose()
+
+    End Sub
+
+    Private Sub F_activa_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.Show()
+        If ontwikkeling = False Then
+            MEkostenplaatsen.Visible = False
+        End If
+        If ontwikkeling = False Then
+            MElokaties.Visible = False
+        End If
+        If ontwikkeling = False Then
+            ME_hisafs.Visible = False
+        End If
+
+        'controle extra velden
+        DoesFieldExist("activa", "aantekening", activapath)
+        DoesFieldExist("activa", "factuur", activapath)
+        DateFieldExist("activa", "ingebruik_c", activapath)
+        ME_log.Visible = existTable("log")
+        ' Runs after DateFieldExist so that ingebruik_c exists. Rows without a commercial in-use
+        ' date take the fiscal one.
+        ExecuteSQL("UPDATE activa set ingebruik_c = ingebruik where (ingebruik_c IS NULL)")
+
+        Dim dcol_tekening As New DataGridViewTextBoxColumn
+        dcol_tekening.HeaderText = "Aan tekening"
+        dcol_tekening.Width = 70
+        dcol_tekening.DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+        ' DataPropertyName binds the added column to the field checked above.
+        dcol_tekening.DataPropertyName = "aantekening"
+        dcol_tekening.Name = "aantekening"
+        adgv.Columns.Add(dcol_tekening)
+
+        Dim dcol_e_document As New DataGridViewTextBoxColumn
+        dcol_e_document.HeaderText = "E-document"
+        dcol_e_document.Width = 80
+        dcol_e_document.DataPropertyName = "factuur"
+        dcol_e_document.Name = "factuur"
+        adgv.Columns.Add(dcol_e_document)
+
+        Me.KeyPreview = True
+        ' Drops the last four characters of the path, e.g. a dot and a three-letter extension.
+        titel = Mid(activapath, 1, Len(activapath) - 4)
+        Me.Text = My.Application.Info.ProductName & "                                             Activastaat " & titel
+
+        ' Cells change only from code, not by typing in the grid.
+        Me.adgv.EditMode = DataGridViewEditMode.EditProgrammatically
+
+        If grondslag = "aw-rw" Then
+            Me.TextBox14.Text = "Grondslag :  aw - rw - hir"
+        Else
+            Me.TextBox14.Text = "Grondslag :  aw - hir"
+        End If
+
+        wozdgv.Visible = False
+        'kolom selectievakjes uitzetten
+        F_kolom.woz_cor.Checked = False
+        F_kolom.afsperc_nw.Checked = False
+        F_kolom.bw31122006.Checked = False
+        F_kolom.Berekening_gebouw.Checked = False
+        F_kolom.com_afs_lj.Checked = False
+        F_kolom.com_afs_vj.Checked = False
+        F_kolom.fc_kolom.Checked = False
+        F_kolom.fisc_afs_lj.Checked = False
+        F_kolom.Fisc_afs_vj.Checked = False
+        'kolommen fc, woz_cor, afsperc_nw, bw31122006
+        woz_cor.Visible = False
+        afsperc_nw.Visible = False
+        bw31122006.Visible = False
+        fc.Visible = False
+        'verstopte kolommen
+        afs.Visible = False
+        afs_c.Visible = False
+        afs_bak.Visible = False
+        afs_bak_c.Visible = False
+
+
+        Dim wc As String = My.Settings.fiscom.ToString
+        ' An empty setting falls back to the fiscal layout. Any other unknown value leaves the
+        ' columns as set above.
+        Select Case wc
+            Case ""
+                fisc_kolom()
+            Case "f"
+                fisc_kolom()
+            Case "c"
+                com_kolom()
+            Case "fc"
+                fisc_com_kolom()
+        End Select
+
+        gb_gw.ToolTipText = "Activa soort"
+        investering.HeaderText = "Datum investering"
+        ingebruik.HeaderText = "Ingebruik fiscaal"
+        ingebruik_c.HeaderText = "Ingebruik commerc"
+        Aanschaf.HeaderText = "Bedrag investering"
+        afschper.HeaderText = "Afs.% fiscaal"
+        afschper.ToolTipText = "Fiscaal afschrijvings percentage"
+        afs_p_c.HeaderText = "Afs.% commerc"
+        afs_p_c.ToolTipText = "Commerciëel afschrijvings percentage"
+        herinvres.HeaderText = "Herinvest. reserve"
+        herinvres.ToolTipText = "Herinvestering reserve"
+        restwrd.HeaderText = "Rw fiscaal"
+        restwrd.ToolTipText = "Residuwaarde fiscaal"
+        rw_c.HeaderText = "Rw commerc"
+        rw_c.ToolTipText = "Residuwaarde commerciëel"
+        bedragdesinv.HeaderText = "Bedrag desinvest."
+        Dd_desinvest.HeaderText = "Datum desinvest."
+        Dd_desinvest.ToolTipText = "Datum desinvestering"
+        cum_afs.HeaderText = "Cum_afs fiscaal"
+        cum_afs.ToolTipText = "cumulatieve afschrijvingen fiscaal, t/m voorgaand boekjaar"
+        cum_afs_c.HeaderText = "Cum_afs commerc"
+        cum_afs_c.ToolTipText = "cumulatieve afschrijvingen commerciëel, t/m voorgaand boekjaar"
+        afs.HeaderText = "Afs fiscaal"
+        afs_c.HeaderText = "Afs commerc"
+
+        gebouw.HeaderText = "Obj ect"
+
+        adgv.ColumnHeadersHeight = 40
+        ingebruik_c.DisplayIndex = 7
+        init_view()
+    End Sub
+
+
+    Private Sub factuurw()
+        If adgv.RowCount = 0 Then Exit Sub
+        Factuur.ShowDialog()
+    End Sub
+
+    Private Sub filterinit(ByVal afsdatum As Object)
+        afs_datum = afsdatum
+        ' Uses the same disinvestment filter as the fill below, so only the rows that are loaded
+        ' are reset.
+        ExecuteSQL("UPDATE activa set afs = 0, afs_c = 0, woz_cor = 0, wozwaarde = 0, belegging = '' where (Dd_desinvest IS NULL) OR (RIGHT(Dd_desinvest, 4) >= '" & selectiejaar & "') OR (Dd_desinvest = '')")
+        ActivaTableAdapter.SelectCommand(0).CommandText = "SELECT * FROM activa"
+
+        ActivaTableAdapter.FillByWhere(LasDataSet.activa, "select * from activa where (Dd_desinvest IS NULL) OR (RIGHT(Dd_desinvest, 4) >= " & selectiejaar & ") OR (Dd_desinvest = '')")
+
+        'BEREKEN
+        Dim intRow As Integer
+        ' Status in cell 15: "1" in use in the year of afs_datum, "0" in use earlier, "3" not yet
+        ' in use. The checks below run later and override it.
+        For intRow = 0 To adgv.Rows.Count - 1
+            If CDate(adgv.Rows(intRow).Cells(5).Value.ToString) <= afs_datum Then
+                If adgv.Rows(intRow).Cells(5).Value.year.ToString = afs_datum.Year.ToString Then
+                    adgv.Rows(intRow).Cells(15).Value = "1"
+                Else
+                    adgv.Rows(intRow).Cells(15).Value = "0"
+                End If
+            Else
+                adgv.Rows(intRow).Cells(15).Value = "3"
+            End If
+            If Not String.IsNullOrEmpty(adgv.Rows(intRow).Cells(13).Value.ToString) Then
+                ' A date in cell 13 within the same year and on or before afs_datum sets status
+                ' "2".
+                If CDate(adgv.Rows(intRow).Cells(13).Value.ToString) <= afs_datum And Convert.ToDateTime(adgv.Rows(intRow).Cells(13).Value.ToString).Year = afs_datum.Year Then
+                    adgv.Rows(intRow).Cells(15).Value = "2"
+                End If
+            End If
+            If Not String.IsNullOrEmpty(adgv.Rows(intRow).Cells(13).Value.ToString) Then
+                ' A date in cell 13 in an earlier year sets status "3", whatever was set above.
+                If Convert.ToDateTime(adgv.Rows(intRow).Cells(13).Value.ToString).Year < afs_datum.Year Then
+                    adgv.Rows(intRow).Cells(15).Value = "3"
+                End If
+            End If
+        Next
+
+
+    End Sub
+
+
+End Class
