@@ -41,6 +41,7 @@ Namespace System.Windows.Forms
             For Each rtab In Tabs
                 Dim rij As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .WrapContents = False}
                 For Each paneel In rtab.Panels
+                    ' Mono sizes a ToolStrip neither to 32-pixel images nor in the control's font by itself.
                     Dim balk As New ToolStrip With {.GripStyle = ToolStripGripStyle.Hidden, .Dock = DockStyle.None, .Location = New Point(3, 16), .ImageScalingSize = New Size(32, 32), .MinimumSize = New Size(0, 58), .Font = Font}
                     For Each item In paneel.Items
                         balk.Items.Add(item.Maak(False))
