@@ -6,8 +6,8 @@ Public Class grootboek
     Private Sub grootboek_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         dgv_grtbk.DataSource = CreateDataTable("SELECT DISTINCT activa.Groep AS groep, grtbk.vw, grtbk.vwoms, grtbk.bal, grtbk.baloms FROM activa LEFT JOIN grtbk ON activa.Groep = grtbk.groep ORDER BY activa.Groep")
         dgv_grtbk.Columns(0).ReadOnly = True
-        dgv_grtbk.Columns(1).HeaderText = "Rekening V&W"
-        dgv_grtbk.Columns(2).HeaderText = "Omschrijving V&W"
+        dgv_grtbk.Columns(1).HeaderText = "Rekening V/W"
+        dgv_grtbk.Columns(2).HeaderText = "Omschrijving V/W"
         dgv_grtbk.Columns(3).HeaderText = "Rekening balans"
         dgv_grtbk.Columns(4).HeaderText = "Omschrijving balans"
         T_dagboek.Text = F_activa.LasDataSet.NAW.Rows(0)("dagboek").ToString

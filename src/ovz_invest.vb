@@ -14,7 +14,7 @@ Public Class ovz_invest
             Case "des_investeringen.rpt"
                 sql = "SELECT *, RIGHT(Dd_desinvest, 4) AS boekjaar FROM activa"
             Case "samenvatting_investeringen.rpt"
-                sql = "SELECT Groep, COUNT(id) AS aantal, SUM(Aanschaf) AS Aanschaf, RIGHT(Investering, 4) AS boekjaar FROM activa GROUP BY Groep, RIGHT(Investering, 4)"
+                sql = "SELECT Groep, COUNT(id) AS aantal, SUM(Aanschaf) AS bedrag, RIGHT(Investering, 4) AS boekjaar FROM activa GROUP BY Groep, RIGHT(Investering, 4)"
             Case "woz_overz.rpt"
                 sql = "SELECT Woz.*, activa.Middel AS object, Woz.jaar AS boekjaar FROM Woz INNER JOIN activa ON Woz.Middel = activa.id"
             Case "opmerkingen.rpt"

@@ -70,7 +70,7 @@ Public Class OverzichtTests
         Assert.Equal(12000.0, rapporten(1).Tabellen.Tables(0).Rows(0)("Bedragdesinv"))
         Dim samen = rapporten(2).Tabellen.Tables(0)
         Assert.Equal("Gebouwen,Vervoer", Kolom(samen, "Groep"))
-        Assert.Equal({grid("Gebouwen"), grid("Vervoer")}, samen.Select().Select(Function(r) CDbl(r("Aanschaf"))).ToArray())
+        Assert.Equal({grid("Gebouwen"), grid("Vervoer")}, samen.Select().Select(Function(r) CDbl(r("bedrag"))).ToArray())
         Assert.Equal("1,1", Kolom(samen, "aantal"))
         Dim woz = rapporten(3).Tabellen.Tables(0)
         Assert.Equal("Pand", Kolom(woz, "object"))
