@@ -1,4 +1,9 @@
-' SKELETON: completed by the issue that names this form.
+''' <summary>Adds a row to table lokatie.</summary>
 Public Class Lokatie_add
-    Inherits System.Windows.Forms.Form
+    Inherits kostenplaats_add
+
+    Public Sub New()
+        tabel = "lokatie"
+        Text = "Lokatie toevoegen"
+    End Sub
 End Class

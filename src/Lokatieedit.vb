@@ -1,4 +1,12 @@
-' SKELETON: completed by the issue that names this form.
+''' <summary>Changes the current row of lokaties.DGV.</summary>
 Public Class Lokatieedit
-    Inherits System.Windows.Forms.Form
+    Inherits Lokatie_add
+
+    Public Sub New()
+        Text = "Lokatie wijzigen"
+    End Sub
+
+    Protected Overrides Function regel() As DataGridViewRow
+        Return lokaties.DGV.CurrentRow
+    End Function
 End Class

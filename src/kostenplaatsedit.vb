@@ -1,4 +1,12 @@
-' SKELETON: completed by the issue that names this form.
+''' <summary>Changes the current row of Kostenplaats.DGV.</summary>
 Public Class kostenplaatsedit
-    Inherits System.Windows.Forms.Form
+    Inherits kostenplaats_add
+
+    Public Sub New()
+        Text = "Kostenplaats wijzigen"
+    End Sub
+
+    Protected Overrides Function regel() As DataGridViewRow
+        Return Kostenplaats.DGV.CurrentRow
+    End Function
 End Class
