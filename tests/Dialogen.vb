@@ -41,6 +41,14 @@ Public Module Dialogen
         Next
         If modaal Is Nothing Then Return
         behandeld.Add(modaal)
+        ' Once hidden, the form may be shown again within the same action and needs answering again.
+        Dim verborgen As EventHandler = Nothing
+        verborgen = Sub(s, a)
+                        If modaal.Visible Then Return
+                        behandeld.Remove(modaal)
+                        RemoveHandler modaal.VisibleChanged, verborgen
+                    End Sub
+        AddHandler modaal.VisibleChanged, verborgen
         If acties.Count = 0 Then
             Onverwacht.Add(modaal.Name & ": " & modaal.Text)
             modaal.DialogResult = DialogResult.Cancel
