@@ -1,0 +1,156 @@
+''' <summary>
+''' The register's editing jobs 7-13 (issue 5), each through F_activa's own buttons or their
+''' right-click twins, on an activastaat with assets of the types 0, 1, 2 and 3.
+''' </summary>
+Public Class Register2Tests
+    Private machine, pand, verbouwing, goodwill As Integer
+    Private ReadOnly berichten As New List(Of String)
+    Private pad As String
+
+    Private Sub Staat()
+        pad = NieuweLas()
+        machine = Activum("Machine", "1-7-2006", 10000, 20, cum_afs:=4000)
+        pand = Activum("Pand", "1-3-2005", 200000, 3, gb_gw:="1", groep:="Gebouwen")
+        verbouwing = Activum("Verbouwing", "1-1-2006", 50000, 5, gb_gw:="2", groep:="Gebouwen")
+        goodwill = Activum("Goodwill", "1-1-2005", 30000, 10, gb_gw:="3", groep:="Goodwill")
+    End Sub
+
+    ''' <summary>Opens the register from the Menu, runs the job in it and closes it (which saves).</summary>
+    Private Sub Register(ByVal job As Action(Of mitaro.F_activa))
+        Dialogen.Reset()
+        mitaro.My.Settings.methode = "aw-rw"
+        Dialogen.Beantwoord(Sub(f)
+                                job(CType(f, mitaro.F_activa))
+                                f.Close()
+                            End Sub)
+        OpenRecent(pad)
+        Assert.Empty(Dialogen.Onverwacht)
+        Assert.Equal(0, Dialogen.Open)
+    End Sub
+
+    ''' <summary>Queues the form's action, with an OK for each message it is to show first.</summary>
+    Private Sub Dialoog(ByVal actie As Action(Of Form))
+        Dialogen.Beantwoord(actie)
+    End Sub
+
+    Private Function Waarde(ByVal sql As String) As String
+        Return general.ExecuteSQLReturn(sql)
+    End Function
+
+    Private Function Kolom(ByVal a As mitaro.F_activa, ByVal n As Integer) As String
+        Dim s As New List(Of String)
+        For Each r As DataGridViewRow In a.adgv.Rows
+            s.Add(r.Cells(n).Value.ToString)
+        Next
+        Return String.Join(",", s)
+    End Function
+
+    <Fact>
+    Public Sub Groep_wijzigen_hernoemt_de_groep_overal()
+        Staat()
+        Dim machine2 = Activum("Boor", "1-1-2007", 500, 20)
+        Dim grid As String = ""
+        Register(Sub(a)
+                     general.ExecuteSQL("INSERT INTO grtbk (groep, vw, bal) VALUES ('Machines', '4100', '0200')")
+                     a.findrow(machine)
+                     Dialoog(Sub(f)
+                                 Dim w = CType(f, mitaro.F_w_groep)
+                                 Assert.Equal("Machines", w.CB_groep.Text)
+                                 Dialogen.Beantwoord(Ok(berichten))
+                                 w.CB_groep.Text = " "
+                                 w.BT_ok.PerformClick()
+                                 w.CB_groep.Text = "Werktuigen"
+                                 w.BT_ok.PerformClick()
+                             End Sub)
+                     a.me_WijzigGroep.PerformClick()
+                     grid = Kolom(a, 2) & "/" & a.adgv.CurrentRow.Cells(0).Value.ToString
+                 End Sub)
+        Assert.Equal({"Geen groepsnaam ingevuld"}, berichten.ToArray)
+        Assert.Equal("Gebouwen,Gebouwen,Goodwill,Werktuigen,Werktuigen/" & machine, grid)
+        Assert.Equal("2", Waarde("SELECT count(*) FROM activa WHERE groep = 'Werktuigen'"))
+        Assert.Equal("Werktuigen", Waarde("SELECT groep FROM grtbk"))
+    End Sub
+
+    <Fact>
+    Public Sub Koppelen_en_overzicht_koppelingen()
+        Staat()
+        Dim gekoppeld As String = ""
+        Register(Sub(a)
+                     a.findrow(verbouwing)
+                     Dialoog(Sub(f)
+                                 Dim k = CType(f, mitaro.F_K_gebouw)
+                                 k.CB_object.SelectedValue = pand
+                                 k.BT_koppel.PerformClick()
+                             End Sub)
+                     a.KoppelActivumTsm.PerformClick()
+                     Assert.Equal(pand.ToString, a.adgv.CurrentRow.Cells(4).Value.ToString)
+                     a.findrow(pand)
+                     Dialoog(Sub(f)
+                                 Dim o = CType(f, mitaro.F_overz_gebouw)
+                                 For Each r As DataGridViewRow In o.DGV.Rows
+                                     gekoppeld &= r.Cells("Middel").Value.ToString
+                                 Next
+                                 o.BTok.PerformClick()
+                             End Sub)
+                     a.TB_ovz_kop.PerformClick()
+                 End Sub)
+        Assert.Equal("Verbouwing", gekoppeld)
+        Assert.Equal(pand.ToString, Waarde("SELECT gebouw FROM activa WHERE id = " & verbouwing))
+    End Sub
+
+    <Fact>
+    Public Sub Splitsen_maakt_een_nieuw_activum_met_aantekening()
+        Staat()
+        Dim grid As String = ""
+        Register(Sub(a)
+                     a.findrow(machine)
+                     Dialoog(Sub(f)
+                                 Dim s = CType(f, mitaro.splits)
+                                 Dialogen.Beantwoord(Ok(berichten))
+                                 s.T_bedrag.Text = "10000"
+                                 s.BT_ok.PerformClick()
+                                 s.T_middel.Text = "Machine deel"
+                                 s.T_bedrag.Text = "2500"
+                                 s.BT_ok.PerformClick()
+                             End Sub)
+                     a.SplitsRegelTSM.PerformClick()
+                     grid = Kolom(a, 3) & "/" & a.adgv.CurrentRow.Cells(3).Value.ToString
+                 End Sub)
+        Assert.Equal({"Bedrag moet tussen 0 en 10000,00 liggen"}, berichten.ToArray)
+        Assert.Equal("Pand,Verbouwing,Goodwill,Machine,Machine deel/Machine deel", grid)
+        Dim nieuw = Waarde("SELECT max(id) FROM activa")
+        Assert.Equal("2500|1000|" & nieuw & "|2008", Waarde("SELECT CAST(Aanschaf AS INTEGER) || '|' || CAST(cum_afs AS INTEGER) || '|' || gebouw || '|' || aantekening FROM activa WHERE id = " & nieuw))
+        Assert.Equal("7500|3000", Waarde("SELECT CAST(Aanschaf AS INTEGER) || '|' || CAST(cum_afs AS INTEGER) FROM activa WHERE id = " & machine))
+        Assert.StartsWith("Gesplitst uit " & machine & " Machine: 2500", Waarde("SELECT opm FROM opmerkingen WHERE soort = 'S' AND activaid = " & nieuw))
+    End Sub
+
+    <Fact>
+    Public Sub Woz_gegevens_per_jaar()
+        Staat()
+        Register(Sub(a)
+                     a.findrow(pand)
+                     Dialoog(Sub(f)
+                                 Dim w = CType(f, mitaro.F_Woz)
+                                 Dialogen.Beantwoord(Ok(berichten))
+                                 w.T_wjaar.Text = "2004"
+                                 w.T_woz.Text = "150000"
+                                 w.T_grond.Text = "50000"
+                                 w.BT_opslaan.PerformClick()
+                                 w.T_wjaar.Text = "2008"
+                                 w.BT_opslaan.PerformClick()
+                                 w.T_woz.Text = "160000"
+                                 w.CB_eigen.Checked = False
+                                 w.BT_opslaan.PerformClick()
+                                 w.T_wjaar.Text = "2009"
+                                 w.BT_opslaan.PerformClick()
+                                 Assert.Equal(2, w.DGV.Rows.Count)
+                                 w.DGV.CurrentCell = w.DGV.Rows(1).Cells("jaar")
+                                 w.BT_verwijder.PerformClick()
+                                 w.BTok.PerformClick()
+                             End Sub)
+                     a.TB_woz.PerformClick()
+                 End Sub)
+        Assert.Equal({"Vul een jaar vanaf 2005 en de bedragen in"}, berichten.ToArray)
+        Assert.Equal(pand & "|2008|160000|50000|N", Waarde("SELECT group_concat(Middel || '|' || jaar || '|' || CAST(woz AS INTEGER) || '|' || CAST(Waarde_grond AS INTEGER) || '|' || eigengebruik) FROM woz"))
+    End Sub
+End Class
