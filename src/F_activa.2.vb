@@ -157,7 +157,7 @@ Partial Public Class F_activa
 
     End Sub
 
-    Private Sub adgv_CellMouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles adgv.CellMouseDown
+    Private Sub adgv_CellMouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles adgv.CellMouseDown, adgv.ColumnHeaderMouseClick
         If e.Button = Windows.Forms.MouseButtons.Right Then
             ' A right click on the header row (index -1) opens the column dialog. On a cell it
             ' first moves the current cell, so later actions use the clicked row.

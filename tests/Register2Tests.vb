@@ -153,4 +153,110 @@ Public Class Register2Tests
         Assert.Equal({"Vul een jaar vanaf 2005 en de bedragen in"}, berichten.ToArray)
         Assert.Equal(pand & "|2008|160000|50000|N", Waarde("SELECT group_concat(Middel || '|' || jaar || '|' || CAST(woz AS INTEGER) || '|' || CAST(Waarde_grond AS INTEGER) || '|' || eigengebruik) FROM woz"))
     End Sub
+    ''' <summary>A job's form with a message, answered OK, before its own action.</summary>
+    Private Sub Factuur(ByVal a As mitaro.F_activa, ByVal actie As Action(Of mitaro.Factuur), Optional ByVal antwoord As Action(Of Form) = Nothing, Optional ByVal knop As ToolStripItem = Nothing)
+        Dialoog(Sub(f)
+                    Dialogen.Beantwoord(If(antwoord, Ok(berichten)))
+                    actie(CType(f, mitaro.Factuur))
+                    f.Close()
+                End Sub)
+        CType(If(knop, a.FactuurTSM), ToolStripItem).PerformClick()
+        ' Dialogen answers a form again only after it was seen hidden: the next opening gets a new one.
+        mitaro.My.MyProject.Forms.Factuur = Nothing
+    End Sub
+
+    <Fact>
+    Public Sub E_document_toevoegen_openen_en_verwijderen()
+        Staat()
+        Dim bestand = IO.Path.Combine(IO.Path.GetDirectoryName(pad), "nota.txt")
+        IO.File.WriteAllText(bestand, "nota 1")
+        Dim geopend As String = "", merk As String = "", aantal As Integer
+        Register(Sub(a)
+                     a.findrow(goodwill)
+                     Factuur(a, Sub(d)
+                                    d.T_bestand.Text = bestand & "x"
+                                    d.BT_toevoegen.PerformClick()
+                                    d.T_beschrijving.Text = "Nota"
+                                    d.T_bestand.Text = bestand
+                                    d.BT_toevoegen.PerformClick()
+                                End Sub)
+                     Factuur(a, Sub(d)
+                                    d.BT_openen.PerformClick()
+                                    geopend = IO.File.ReadAllText(IO.Path.Combine(general.templas, "nota.txt"))
+                                End Sub)
+                     merk = a.adgv.CurrentRow.Cells(31).Value.ToString
+                 End Sub)
+        Assert.Equal({"Bestand " & bestand & "x niet gevonden", "Geen programma gevonden om nota.txt te openen"}, berichten.ToArray)
+        Assert.Equal("nota 1|J", geopend & "|" & merk)
+        Assert.Equal("J|Nota|nota.txt|" & goodwill, Waarde("SELECT factuur FROM activa WHERE id = " & goodwill) & "|" & Waarde("SELECT beschrijving || '|' || bestandsnaam || '|' || activumnr FROM edoc"))
+        Register(Sub(a)
+                     a.findrow(goodwill)
+                     Factuur(a, Sub(d) d.BT_verwijder.PerformClick(), Annuleer(), a.me_factuur)
+                     Factuur(a, Sub(d)
+                                    d.BT_verwijder.PerformClick()
+                                    aantal = d.DGV.Rows.Count
+                                End Sub, Ok())
+                 End Sub)
+        Assert.Equal("0||0", aantal & "|" & Waarde("SELECT factuur FROM activa WHERE id = " & goodwill) & "|" & Waarde("SELECT count(*) FROM edoc"))
+    End Sub
+
+    <Fact>
+    Public Sub Instellingen_tonen_kolommen_en_houden_de_mail()
+        Staat()
+        mitaro.My.Settings.mailadres = "boekhouding@klant.nl"
+        Dim zichtbaar As New List(Of Boolean)
+        Register(Sub(a)
+                     Dialoog(Sub(f)
+                                 Dim k = CType(f, mitaro.F_kolom)
+                                 Assert.Equal("boekhouding@klant.nl", k.Txt_mailadres.Text)
+                                 k.Txt_mailserver.Text = "smtp.klant.nl"
+                                 k.fisc_afs_lj.Checked = True
+                                 k.woz_cor.Checked = True
+                                 k.BT_ok.PerformClick()
+                             End Sub)
+                     a.ME_Kolommen.PerformClick()
+                     zichtbaar.AddRange({a.afs.Visible, a.woz_cor.Visible, a.afs_c.Visible})
+                     ' A right click on the column header opens the same dialog.
+                     Dialoog(Sub(f)
+                                 CType(f, mitaro.F_kolom).fisc_afs_lj.Checked = False
+                                 f.Close()
+                             End Sub)
+                     Dim kop = a.adgv.GetCellDisplayRectangle(3, -1, False)
+                     For Each m In {"OnMouseDown", "OnMouseUp", "OnMouseClick"}
+                         GetType(DataGridView).GetMethod(m, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(a.adgv, {New MouseEventArgs(MouseButtons.Right, 1, kop.X + 5, kop.Y + 5, 0)})
+                     Next
+                     zichtbaar.AddRange({a.afs.Visible, a.woz_cor.Visible})
+                 End Sub)
+        Assert.Equal({True, True, False, False, True}, zichtbaar.ToArray)
+        Assert.Equal("smtp.klant.nl|boekhouding@klant.nl", mitaro.My.Settings.mailserver & "|" & mitaro.My.Settings.mailadres)
+    End Sub
+
+    <Fact>
+    Public Sub Filters_weergaven_en_sluiten_met_opslaan()
+        Staat()
+        Dim rijen As New List(Of String)
+        Register(Sub(a)
+                     a.groepah.Text = "bouw"
+                     rijen.Add(Kolom(a, 3))
+                     a.Middelah.Text = "Ver"
+                     rijen.Add(Kolom(a, 3))
+                     a.groepah.Text = ""
+                     a.Middelah.Text = ""
+                     a.invesah.Text = "2005"
+                     rijen.Add(Kolom(a, 3))
+                     a.invesah.Text = ""
+                     rijen.Add(Kolom(a, 3))
+                     a.TB_com.PerformClick()
+                     rijen.Add(a.afschper.Visible & "," & a.afs_p_c.Visible & "," & mitaro.My.Settings.fiscom)
+                     a.TB_fisc_com.PerformClick()
+                     rijen.Add(a.afschper.Visible & "," & a.afs_p_c.Visible & "," & mitaro.My.Settings.fiscom)
+                     a.TB_fiscaal.PerformClick()
+                     rijen.Add(a.afschper.Visible & "," & a.afs_p_c.Visible & "," & mitaro.My.Settings.fiscom)
+                     a.findrow(goodwill)
+                     a.adgv.CurrentRow.Cells(7).Value = 35000
+                 End Sub)
+        Assert.Equal({"Pand,Verbouwing", "Verbouwing", "Pand,Goodwill", "Pand,Verbouwing,Goodwill,Machine",
+                      "False,True,c", "True,True,fc", "True,False,f"}, rijen.ToArray)
+        Assert.Equal("35000", Waarde("SELECT CAST(Aanschaf AS INTEGER) FROM activa WHERE id = " & goodwill))
+    End Sub
 End Class
