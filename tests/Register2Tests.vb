@@ -28,7 +28,7 @@ Public Class Register2Tests
         Assert.Equal(0, Dialogen.Open)
     End Sub
 
-    ''' <summary>Queues the form's action, with an OK for each message it is to show first.</summary>
+    ''' <summary>Queues the action for the job's form.</summary>
     Private Sub Dialoog(ByVal actie As Action(Of Form))
         Dialogen.Beantwoord(actie)
     End Sub
