@@ -24,6 +24,33 @@ Partial Public Class F_activa
         Next
     End Sub
 
+    Private zoektekst As String = ""
+
+    ''' <summary>
+    ''' Vraagt een tekst en gaat naar het volgende activum (na de huidige rij, zo nodig weer van
+    ''' boven af) waarvan de omschrijving die tekst bevat.
+    ''' </summary>
     Private Sub zoekstring()
+        ' Mono's InputBox returns "" without asking, so the question is a small form of its own.
+        Dim vraag As New Form With {.Text = "Zoek in de omschrijving naar", .FormBorderStyle = Windows.Forms.FormBorderStyle.FixedToolWindow, .StartPosition = FormStartPosition.CenterParent, .ClientSize = New Size(300, 50)}
+        Dim tekst As New TextBox With {.Text = zoektekst, .Dock = DockStyle.Top}
+        Dim ok As New Button With {.Text = "Ok", .DialogResult = Windows.Forms.DialogResult.OK, .Dock = DockStyle.Bottom}
+        vraag.Controls.AddRange({ok, tekst})
+        vraag.AcceptButton = ok
+        If vraag.ShowDialog() <> Windows.Forms.DialogResult.OK Or tekst.Text = "" Or adgv.RowCount = 0 Then Exit Sub
+        zoektekst = tekst.Text
+        Dim start As Integer = adgv.CurrentCell.RowIndex + 1
+        For n As Integer = 0 To adgv.RowCount - 1
+            Dim rij As DataGridViewRow = adgv.Rows((start + n) Mod adgv.RowCount)
+            If InStr(rij.Cells(3).Value.ToString, zoektekst, CompareMethod.Text) > 0 Then
+                adgv.CurrentCell = rij.Cells(3)
+                Exit Sub
+            End If
+        Next
+        F_afs_dialog.Text = "Zoeken"
+        F_afs_dialog.label1.Text = "Geen activum gevonden met """ & zoektekst & """"
+        F_afs_dialog.TS_annuleren.Visible = False
+        F_afs_dialog.TS_ok.Visible = True
+        F_afs_dialog.ShowDialog()
     End Sub
 End Class

@@ -127,13 +127,13 @@ Public Class editactiva
             str += ", groep = " & general.DBText(T_groep.Text) & ""
             logfile("groep", cT_groep, T_groep.Text)
         End If
-        If cCBwa <> F_activa.adgv.CurrentRow.Cells(15).Value.ToString Then               'willekeurig
+        If cCBwa <> F_activa.adgv.CurrentRow.Cells(27).Value.ToString Then               'willekeurig
             str += ", ondergrond = '" & cCBwa & "'"
-            logfile("willekeurige afs", F_activa.adgv.CurrentRow.Cells(15).Value.ToString, cCBwa)
+            logfile("willekeurige afs", F_activa.adgv.CurrentRow.Cells(27).Value.ToString, cCBwa)
         End If
-        If cCBherw <> F_activa.adgv.CurrentRow.Cells(16).Value.ToString Then             'herwaardering
+        If cCBherw <> F_activa.adgv.CurrentRow.Cells(25).Value.ToString Then             'herwaardering
             str += ", fc = '" & cCBherw & "'"
-            logfile("herwaardering", F_activa.adgv.CurrentRow.Cells(16).Value.ToString, cCBherw)
+            logfile("herwaardering", F_activa.adgv.CurrentRow.Cells(25).Value.ToString, cCBherw)
         End If
         If cTxtkoppeling <> Txtkoppeling.Text Then                  'gekoppeld aan
             If Txtavs.Text = "2" And Not String.IsNullOrEmpty(Txtkoppeling.Text) Then
@@ -226,7 +226,7 @@ Public Class editactiva
         If Len(middel) > 50 Then
             middel = Strings.Left(middel, 50)
         End If
-        general.ExecuteSQL("insert into log (activaid, activaoms, boekjaar, gebruiker, datum, veld, oud, nieuw) values (" & general.DBNum(F_activa.adgv.CurrentRow.Cells(0).Value.ToString) & " , " & general.DBText(middel) & " , " & general.DBText(F_activa.nawdgv.CurrentRow.Cells(7).Value.ToString) & " , " & general.DBText(My.User.Name.Substring(My.User.Name.ToString.LastIndexOf("\") + 1)) & " , " & general.DBText(CStr(Now)) & " , " & general.DBText(veld) & " , " & general.DBText(oud) & " , " & general.DBText(nieuw) & ")")
+        general.ExecuteSQL("insert into log (activaid, activaoms, boekjaar, gebruiker, datum, veld, oud, nieuw) values (" & general.DBNum(F_activa.adgv.CurrentRow.Cells(0).Value.ToString) & " , " & general.DBText(middel) & " , " & general.DBText(F_activa.nawdgv.Rows(0).Cells(7).Value.ToString) & " , " & general.DBText(My.User.Name.Substring(My.User.Name.ToString.LastIndexOf("\") + 1)) & " , " & general.DBText(CStr(Now)) & " , " & general.DBText(veld) & " , " & general.DBText(oud) & " , " & general.DBText(nieuw) & ")")
     End Sub
 
     '   Validatie ********
@@ -437,8 +437,8 @@ Public Class editactiva
         ctxtcumcom = txtcumcom.Text
         ctxtrwfisc = txtrwfisc.Text
         ctxtrwcom = txtrwcom.Text
-        cCBwa = F_activa.adgv.CurrentRow.Cells(15).Value.ToString
-        cCBherw = F_activa.adgv.CurrentRow.Cells(16).Value.ToString
+        cCBwa = F_activa.adgv.CurrentRow.Cells(27).Value.ToString
+        cCBherw = F_activa.adgv.CurrentRow.Cells(25).Value.ToString
         cTxtkoppeling = Txtkoppeling.Text
         cTxtdatdes = Txtdatdes.Text
         cTxtbedragdes = Txtbedragdes.Text
