@@ -63,6 +63,9 @@ Public Class F_Wijzig_item
             End If
         Next
         rij.EndEdit()
+        ' Een andere groep of datum verschuift de rij in de gesorteerde grid; F_activa leest hierna
+        ' de huidige rij.
+        F_activa.findrow(rij("id"))
     End Sub
 
     ''' <summary>De controles van editactiva: omschrijving verplicht, bedragen numeriek (investering

@@ -31,12 +31,14 @@ Public Class opmerkingen
             c.Visible = c.Name = "jaar" Or c.Name = "opm"
         Next
         DGV.Columns("jaar").ReadOnly = True
-        DGV.Columns("jaar").FillWeight = 15
+        DGV.Columns("jaar").AutoSizeMode = DataGridViewAutoSizeColumnMode.AllCells
+        DGV.Columns("opm").AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill
         DGV.CurrentCell = DGV.Rows(DGV.RowCount - 1).Cells("opm")
     End Sub
 
     Protected Overrides Sub kies()
         DGV.EndEdit()
+        BindingContext(notities).EndCurrentEdit()
         Dim nieuw As DataRow = notities.Rows(notities.Rows.Count - 1)
         If Trim(nieuw("opm").ToString) = "" Then notities.Rows.Remove(nieuw)
         adapter.Update(notities)

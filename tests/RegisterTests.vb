@@ -103,6 +103,8 @@ Public Class RegisterTests
                                              w.TB_toevoegen.PerformClick()
                                              fout = w.ErrorProvider1.GetError(w.Txtaanschaf)
                                              Vul(w, Nothing, Nothing, Nothing, Nothing, "12000")
+                                             Dialogen.Beantwoord(Kies("Goodwill"))
+                                             w.K_groep.PerformClick()
                                              w.TB_toevoegen.PerformClick()
                                          End Sub)
                      a.TB_wijzig_activum.PerformClick()
@@ -110,8 +112,8 @@ Public Class RegisterTests
                  End Sub)
         Assert.Equal("Foutieve invoer, svp een bedrag invoeren ", fout)
         Assert.Equal("Draaibank", naam)
-        Assert.Equal("Draaibank,12000", Waarde("SELECT Middel, Aanschaf FROM activa WHERE id = ?", machine))
-        Assert.Equal("activum,Machine,Draaibank|bedrag investering,10000,00,12000", Waarde("SELECT veld, oud, nieuw FROM log WHERE activaid = ? ORDER BY id", machine))
+        Assert.Equal("Draaibank,12000,Goodwill|Pand,200000,Gebouwen|Aanbouw,50000,Gebouwen|Goodwill,40000,Goodwill", Waarde("SELECT Middel, Aanschaf, Groep FROM activa ORDER BY id"))
+        Assert.Equal("activum,Machine,Draaibank|groep,Machines,Goodwill|bedrag investering,10000,00,12000", Waarde("SELECT veld, oud, nieuw FROM log WHERE activaid = ? ORDER BY id", machine))
     End Sub
 
     <Fact>
