@@ -1,6 +1,6 @@
 Namespace My.Resources
 
-    ' Every image is a blank placeholder (Resources\blank.png): the program's own art is not in this tree.
+    ' Every image is one plain placeholder square (Resources\blank.png): the program's own art is not in this tree.
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Resources.Tools.StronglyTypedResourceBuilder", "4.0.0.0"), _
      Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
      Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute(), _
