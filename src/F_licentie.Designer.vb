@@ -48,6 +48,8 @@ Partial Class F_licentie
         Me.Controls.Add(Me.L_status)
         Me.L_pad.Text = "Licentiebestand"
         Me.TB_ok.Image = My.Resources.Resources.leeslicentie16
+        Me.TB_ok.Location = New System.Drawing.Point(320, 105)
+        Me.TB_annuleer.Location = New System.Drawing.Point(416, 105)
         Me.TB_ok.Text = "Inlezen"
         Me.TB_annuleer.Text = "Sluiten"
         Me.Name = "F_licentie"

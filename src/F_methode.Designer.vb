@@ -40,7 +40,7 @@ Partial Class F_methode
         '
         'TB_ok
         '
-        Me.TB_ok.Location = New System.Drawing.Point(184, 68)
+        Me.TB_ok.Location = New System.Drawing.Point(224, 68)
         Me.TB_ok.Size = New System.Drawing.Size(90, 23)
         Me.TB_ok.Image = My.Resources.Resources.ok
         Me.TB_ok.Text = "Ok"
@@ -50,7 +50,7 @@ Partial Class F_methode
         '
         'TB_annuleer
         '
-        Me.TB_annuleer.Location = New System.Drawing.Point(280, 68)
+        Me.TB_annuleer.Location = New System.Drawing.Point(320, 68)
         Me.TB_annuleer.Size = New System.Drawing.Size(90, 23)
         Me.TB_annuleer.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.TB_annuleer.Image = My.Resources.Resources.verwijder16
@@ -62,7 +62,7 @@ Partial Class F_methode
         'F_methode
         '
         Me.CancelButton = Me.TB_annuleer
-        Me.ClientSize = New System.Drawing.Size(382, 103)
+        Me.ClientSize = New System.Drawing.Size(422, 103)
         Me.Text = "Grondslag afschrijving"
         Me.Controls.Add(Me.RB_awrw)
         Me.Controls.Add(Me.RB_aw)

@@ -39,6 +39,8 @@ Partial Class F_opslaan_als
         Me.ClientSize = New System.Drawing.Size(518, 108)
         Me.Controls.Add(Me.L_naam)
         Me.Controls.Add(Me.T_naam)
+        Me.TB_ok.Location = New System.Drawing.Point(320, 73)
+        Me.TB_annuleer.Location = New System.Drawing.Point(416, 73)
         Me.TB_ok.Text = "Kopieer"
         Me.Name = "F_opslaan_als"
         Me.Text = "Prognose: activastaat kopieren"

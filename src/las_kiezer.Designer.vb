@@ -49,7 +49,6 @@ Partial Class las_kiezer
         '
         'TB_ok
         '
-        Me.TB_ok.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.TB_ok.Image = My.Resources.Resources.ok
         Me.TB_ok.Location = New System.Drawing.Point(320, 45)
         Me.TB_ok.Name = "TB_ok"
@@ -60,7 +59,6 @@ Partial Class las_kiezer
         '
         'TB_annuleer
         '
-        Me.TB_annuleer.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.TB_annuleer.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.TB_annuleer.Image = My.Resources.Resources.verwijder16
         Me.TB_annuleer.Location = New System.Drawing.Point(416, 45)
