@@ -19,15 +19,6 @@ Public Class MenuTests
     Private Shared Sub Geweigerd(ByVal knop As Button)
         Dialogen.Beantwoord(Ok(berichten))
         knop.PerformClick()
-        Gesloten()
-    End Sub
-
-    ''' <summary>
-    ''' Lets Dialogen see that the last modal form has closed (it looks on Idle), so the same form
-    ''' can be answered again when it opens next.
-    ''' </summary>
-    Private Shared Sub Gesloten()
-        GetType(Application).GetMethod("RaiseIdle", Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).Invoke(Nothing, {EventArgs.Empty})
     End Sub
 
     Private Shared Sub KlaarZonderFouten()
@@ -73,7 +64,6 @@ Public Class MenuTests
                                 CType(f, mitaro.F_inifile).TB_ok.PerformClick()
                             End Sub)
         Menu().RBopslag.PerformClick()
-        Gesloten()
         Assert.Equal(map & "/a", mitaro.My.Settings.datalokatie)
         ' Open without a data location asks it first; the picker then starts there. A file that
         ' is no activastaat is refused and the picker comes back.
@@ -140,7 +130,6 @@ Public Class MenuTests
                                     f.DialogResult = DialogResult.Cancel
                                 End Sub)
             Menu().RBleeslic.PerformClick()
-            Gesloten()
             Menu().RBinfo.PerformClick()
             KlaarZonderFouten()
             Assert.False(general.licentie)
@@ -184,7 +173,6 @@ Public Class MenuTests
                                 d.T_pad.Text = pad
                                 Dialogen.Beantwoord(Annuleer())
                                 d.TB_ok.PerformClick()
-                                Gesloten()
                                 na_annuleren = IO.File.Exists(pad) And IO.File.Exists(pad & "bak")
                                 Dialogen.Beantwoord(Ok())
                                 d.TB_ok.PerformClick()
@@ -230,10 +218,8 @@ Public Class MenuTests
                                       End Sub
         Dialogen.Beantwoord(lees, lees, lees)
         OpenRecent(a)
-        Gesloten()
         mitaro.My.Settings.ro2 = b
         m.Ro2T.PerformClick()
-        Gesloten()
         Assert.Equal({b, a}, {m.Ro1T.Text, m.Ro2T.Text})
         Assert.True(m.Ro1T.Visible And m.Ro2T.Visible And m.RoWis.Visible)
         m.Ro2T.PerformClick()
