@@ -1,0 +1,84 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class F_cum_afs
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.Label1 = New System.Windows.Forms.Label
+        Me.TxtKeuze = New System.Windows.Forms.TextBox
+        Me.TS = New System.Windows.Forms.ToolStrip
+        Me.TS_ok = New System.Windows.Forms.ToolStripButton
+        Me.TS_annuleren = New System.Windows.Forms.ToolStripButton
+        Me.TS.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'Label1
+        '
+        Me.Label1.Location = New System.Drawing.Point(12, 15)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(200, 20)
+        Me.Label1.Text = "Cumulatieve afschrijvingen t/m jaar"
+        '
+        'TxtKeuze
+        '
+        Me.TxtKeuze.Location = New System.Drawing.Point(218, 12)
+        Me.TxtKeuze.MaxLength = 4
+        Me.TxtKeuze.Name = "TxtKeuze"
+        Me.TxtKeuze.Size = New System.Drawing.Size(50, 20)
+        '
+        'TS
+        '
+        Me.TS.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.TS.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
+        Me.TS.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TS_ok, Me.TS_annuleren})
+        Me.TS.Name = "TS"
+        '
+        'TS_ok
+        '
+        Me.TS_ok.Image = My.Resources.Resources.ok
+        Me.TS_ok.Name = "TS_ok"
+        Me.TS_ok.Text = "OK"
+        '
+        'TS_annuleren
+        '
+        Me.TS_annuleren.Image = My.Resources.Resources.verwijder16
+        Me.TS_annuleren.Name = "TS_annuleren"
+        Me.TS_annuleren.Text = "Annuleren"
+        '
+        'F_cum_afs
+        '
+        Me.ClientSize = New System.Drawing.Size(290, 75)
+        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.TxtKeuze)
+        Me.Controls.Add(Me.TS)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "F_cum_afs"
+        Me.ShowInTaskbar = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Cumulatieve afschrijvingen herberekenen"
+        Me.TS.ResumeLayout(False)
+        Me.TS.PerformLayout()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents TxtKeuze As System.Windows.Forms.TextBox
+    Friend WithEvents TS As System.Windows.Forms.ToolStrip
+    Friend WithEvents TS_ok As System.Windows.Forms.ToolStripButton
+    Friend WithEvents TS_annuleren As System.Windows.Forms.ToolStripButton
+End Class
