@@ -30,7 +30,7 @@ Public Class F_toets_bdmwaarde
                 r.Cells(18).Value -= r.Cells(24).Value
                 cor += r.Cells(24).Value
             Next
-            LV.Items.Add(New ListViewItem(New String() {obj.Cells(3).Value.ToString, Format(w(0)("woz"), "0.00"), Format(bodem, "0.00"), Format(bw + cor, "0.00"), Format(cor, "0.00")}))
+            LV.Items.Add(New ListViewItem(New String() {obj.Cells(3).Value.ToString, Format(w(0)("woz"), "#,##0.00"), Format(bodem, "#,##0.00"), Format(bw + cor, "#,##0.00"), Format(cor, "#,##0.00")}))
         Next
         Label1.Text = "Bodemwaarde " & afs_datum.Year & ": 50 % van de WOZ bij eigen gebruik, 100 % bij belegging"
     End Sub

@@ -74,7 +74,7 @@ Public Class AfschrijvingTests
         ' 152000 - 6000 zou onder 50 % van 300000 komen: fiscaal 2000 (correctie 4000), commercieel 6000.
         Assert.Equal({904.92, 904.92, 6000, 497.27, 497.27, 2000, 6000, 4000},
                      {afs("Machine"), afs_c("Machine"), afs("Auto"), afs("Printer"), afs_c("Printer"), afs("Pand"), afs_c("Pand"), Waarden("woz_cor")("Pand")})
-        Assert.Equal("Pand/300000,00/150000,00/150000,00/4000,00", toets)
+        Assert.Equal("Pand/300.000,00/150.000,00/150.000,00/4.000,00", toets)
         Assert.Equal("Klant BV", general.lees_nawveld(pad, "Naam"))
     End Sub
 
