@@ -20,7 +20,7 @@ Partial Module general
         Return Math.Max(0, datum.Subtract(rij(i)(6).Value).Days + 1)
     End Function
 
-    ''' <summary>Fiscale boekwaarde na dagen in gebruik, e.g. 10000 - 1000 HIR - 3000 = 6000.</summary>
+    ''' <summary>Fiscale boekwaarde na dagen in gebruik, bv. 10000 - 1000 HIR - 3000 = 6000.</summary>
     Public Function boekwaarde(ByVal dagen As Object, ByVal i As Object) As Object
         Dim ah As Double = rij(i)(7).Value - rij(i)(10).Value
         Return ah - afs(i, ah - rw(i, 11), rij(i)(8).Value, jaren(rij(i)(6).Value, tot(i, dagen)), ah - rij(i)(11).Value)
@@ -28,7 +28,7 @@ Partial Module general
 
     Public Function boekwaarde_c(ByVal dagen As Object, ByVal i As Object) As Object
         Dim a As Double = rij(i)(7).Value
-        Return a - afs(i, a - rw(i, 12), rij(i)(9).Value, jaren(rij(i)(29).Value, tot(i, dagen)), a - rij(i)(12).Value)
+        Return a - afs(i, a - rw(i, 12), rij(i)(9).Value, jaren(in_gebruik(i, 29), tot(i, dagen)), a - rij(i)(12).Value)
     End Function
 
     ''' <summary>Dagen in gebruik in het jaar van datum t/m datum; status 2 tot de desinvestering, 3 niets.</summary>
@@ -67,6 +67,11 @@ Partial Module general
         Return CDate(rij(i)(6).Value).AddDays(dagen - 1)
     End Function
 
+    ''' <summary>De ingebruikdatum van kolom 6 of 29; zonder commerciële datum geldt de fiscale, zoals F_activa_Load die vult.</summary>
+    Private Function in_gebruik(ByVal i As Object, ByVal kolom As Integer) As Date
+        Return If(IsDBNull(rij(i)(kolom).Value), rij(i)(6).Value, rij(i)(kolom).Value)
+    End Function
+
     Private Function jaardagen(ByVal jaar As Integer) As Integer
         Return DateSerial(jaar, 12, 31).DayOfYear
     End Function
@@ -94,7 +99,7 @@ Partial Module general
     Private Function dagen_jaar(ByVal i As Object, ByVal datum As Date, ByVal kolom As Integer) As Integer
         If rij(i)(15).Value.ToString = "3" Then Return 0
         If rij(i)(15).Value.ToString = "2" AndAlso CDate(rij(i)(13).Value) < datum Then datum = CDate(rij(i)(13).Value)
-        Dim van As Date = rij(i)(kolom).Value
+        Dim van As Date = in_gebruik(i, kolom)
         If van.Year < datum.Year Then van = DateSerial(datum.Year, 1, 1)
         Return Math.Max(0, datum.Subtract(van).Days + 1)
     End Function

@@ -132,7 +132,6 @@ Partial Module general
         Next
         ExecuteSQL("UPDATE activa SET fc = 'f' WHERE fc IS NULL OR fc = ''")
         ExecuteSQL("UPDATE activa SET ondergrond = '0' WHERE ondergrond IS NULL OR ondergrond = ''")
-        ExecuteSQL("UPDATE activa SET ingebruik_c = Ingebruik WHERE ingebruik_c IS NULL")
     End Sub
 
     ''' <summary>
