@@ -13,6 +13,19 @@ Public Class periodeafs
     ''' each date, worked out per row as bereken_afschrijvingen does, and the difference: the
     ''' journal entry between the two dates, with the group's accounts from grtbk and NAW (dagboek).
     ''' </summary>
+    ''' <summary>
+    ''' The status filterinit gives a row for datum, which the depreciation functions read: 3 not yet in
+    ''' use or disposed of in an earlier year, 2 disposed of in the year by datum, 1 in use since this
+    ''' year, 0 since an earlier one.
+    ''' </summary>
+    Private Function status(ByVal rij As DataGridViewRow, ByVal datum As Date) As String
+        Dim desinvest As String = rij.Cells(13).Value.ToString
+        If desinvest <> "" AndAlso CDate(desinvest).Year < datum.Year Then Return "3"
+        If desinvest <> "" AndAlso CDate(desinvest) <= datum Then Return "2"
+        If CDate(rij.Cells(5).Value) > datum Then Return "3"
+        Return If(CDate(rij.Cells(5).Value).Year = datum.Year, "1", "0")
+    End Function
+
     Private Sub TB_ok_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TB_ok.Click
         Dim datums() As TextBox = {T_datum1, T_datum2}
         For Each datum As TextBox In datums
@@ -40,6 +53,7 @@ Public Class periodeafs
                         rijen(groep) = New per_afs(groep, 0, 0, 0, 0, 0, 0, g("vw").ToString, g("vwoms").ToString, g("bal").ToString, g("baloms").ToString)
                     Next
                 End If
+                F_activa.adgv.Rows(i).Cells(15).Value = status(F_activa.adgv.Rows(i), afs_datum)
                 ' Column 18 of bereken_afschrijvingen: only a row with fc "f" has fiscal depreciation.
                 x = Bereken_dagen_jaar(x, i, afs_datum)
                 Dim fiscaal As Double = If(F_activa.adgv.Rows(i).Cells(25).Value.ToString = "f", afs_per_jaar(x, i), 0)

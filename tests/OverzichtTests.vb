@@ -100,16 +100,8 @@ Public Class OverzichtTests
         general.ExecuteSQL("INSERT INTO grtbk (groep, vw, vwoms, bal, baloms) VALUES ('Vervoer', '4300', 'Afschrijving vervoer', '0300', 'Vervoermiddelen')")
         general.ExecuteSQL("UPDATE NAW SET dagboek = 'MEM'")
         Dim rapport As ReportDocument = Nothing
-        Dim verwacht As New Dictionary(Of String, Double)
-        InRegister(pad, Sub(a)
-                            rapport = Journaal(a, "30-6-2008", "31-12-2008")
-                            ' Fiscal depreciation through the second date, by the same general functions.
-                            For i = 0 To a.adgv.Rows.Count - 1
-                                Dim x = general.Bereken_dagen_jaar(0, i, New Date(2008, 12, 31))
-                                Dim groep = a.adgv.Rows(i).Cells(2).Value.ToString
-                                verwacht(groep) = If(verwacht.ContainsKey(groep), verwacht(groep), 0) + CDbl(general.afs_per_jaar(x, i))
-                            Next
-                        End Sub)
+        ' No calculation ran before: the bus, disposed of on 1-9-2008, still stops there.
+        InRegister(pad, Sub(a) rapport = Journaal(a, "30-6-2008", "31-12-2008"))
         Dim rijen = rapport.Tabellen.Tables("gegevens")
         Assert.Equal("Gebouwen,Vervoer", Kolom(rijen, "groep"))
         Assert.Equal(",4300", Kolom(rijen, "vw"))
@@ -117,10 +109,10 @@ Public Class OverzichtTests
         Assert.Equal(",0300", Kolom(rijen, "bal"))
         Assert.Equal(",Vervoermiddelen", Kolom(rijen, "baloms"))
         Assert.Equal("MEM", rapport.Tabellen.Tables("NAW").Rows(0)("dagboek"))
+        ' Pand 6000 x 122/366 and x 306/366; bus 6000 x 182/366 and x 245/366, auto 5000 x 184/366.
+        Assert.Equal("2000|5016,39|3016,39|2983,61|6530,05|3546,44", String.Join("|", From r In rijen.Rows.Cast(Of DataRow)() From k In {"periode1", "periode2", "saldo"} Select Format(CDbl(r(k)), "0.##")))
         For Each r As DataRow In rijen.Rows
-            Assert.Equal(CDbl(r("periode2")) - CDbl(r("periode1")), CDbl(r("saldo")), 2)
             Assert.Equal(CDbl(r("periode2c")) - CDbl(r("periode1c")), CDbl(r("saldoc")), 2)
-            Assert.Equal(verwacht(r("groep").ToString), CDbl(r("periode2")), 2)
         Next
     End Sub
 
