@@ -35,14 +35,6 @@ Public Class AfschrijvingTests
         Return CType(CType(f, F_las_afs).CrystalReportViewer1.ReportSource, ReportDocument).Tabellen
     End Function
 
-    ''' <summary>Een lege modale ronde, zodat Dialogen ziet dat het vorige venster dicht is voor het opnieuw opent.</summary>
-    Private Shared Sub Rust()
-        Dialogen.Beantwoord(Sub(f) f.Close())
-        Using t As New Form
-            t.ShowDialog()
-        End Using
-    End Sub
-
     Private Shared Sub Roep(ByVal a As F_activa, ByVal naam As String, ByVal ParamArray args() As Object)
         GetType(F_activa).GetMethod(naam, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(a, args)
     End Sub
@@ -223,7 +215,6 @@ Public Class AfschrijvingTests
             Dialogen.Beantwoord(Annuleer())
             a.ME_CummulatieveAfschrijvingen.PerformClick()
             jaren.Add(a.T_jaar.Text & " " & Waarden("cum_afs")("Machine"))
-            Rust()
             Dialogen.Beantwoord(Sub(f)
                 Dim c = CType(f, F_cum_afs)
                 jaren.Add(c.TxtKeuze.Text)
@@ -255,7 +246,6 @@ Public Class AfschrijvingTests
                 CType(f, F_cum_afs_2007).TS_ok.PerformClick()
             End Sub, Annuleer())
             a.ME_cumafs2006.PerformClick()
-            Rust()
             Roep(a, "adgv_CellDoubleClick", a.adgv, New DataGridViewCellEventArgs(16, 0))
         End Sub)
         Assert.Equal({14000, 14500, 16000}, {Waarden("cum_afs")("Auto"), Waarden("cum_afs_c")("Auto"), Waarden("bw31122006")("Auto")})
@@ -282,7 +272,6 @@ Public Class AfschrijvingTests
             End Sub)
             a.ME_Verw_Desinvesteringen.PerformClick()
             aantal.Add(a.adgv.Rows.Count)
-            Rust()
             Dialogen.Beantwoord(Sub(f) CType(f, F_verw_desinv).TS_ok.PerformClick())
             a.ME_Verw_Desinvesteringen.PerformClick()
             aantal.Add(a.adgv.Rows.Count)
