@@ -13,6 +13,10 @@ Public Class nw_activa
     ''' An empty or existing file name is refused and the form stays open.
     ''' </summary>
     Private Sub TB_ok_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TB_ok.Click
+        ' As Open does, a missing data location is asked for first.
+        If My.Settings.datalokatie.ToString = "" Then
+            F_inifile.ShowDialog()
+        End If
         If las_kiezer.naam_geweigerd(T_bestand.Text) Then Exit Sub
         activapath = las_kiezer.las_pad(T_bestand.Text)
         maak_activastaat(activapath, T_nummer.Text, T_naam.Text, T_adres.Text, T_postcode.Text, T_woonplaats.Text, N_jaar.Value.ToString)

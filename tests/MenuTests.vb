@@ -40,6 +40,12 @@ Public Class MenuTests
                                 n.T_bestand.Text = "nieuw"
                                 n.T_nummer.Text = "7" : n.T_naam.Text = "Bakker" : n.T_adres.Text = "Kerkstraat 2"
                                 n.T_postcode.Text = "4321 CD" : n.T_woonplaats.Text = "Elders" : n.N_jaar.Value = 2009
+                                ' Without a data location OK asks for it first, as Open does.
+                                mitaro.My.Settings.datalokatie = ""
+                                Dialogen.Beantwoord(Sub(i)
+                                                        CType(i, mitaro.F_inifile).T_pad.Text = map
+                                                        CType(i, mitaro.F_inifile).TB_ok.PerformClick()
+                                                    End Sub)
                                 Dialogen.Beantwoord(Sub(a)
                                                         register = CType(a, mitaro.F_activa).T_naam.Text & "/" & CType(a, mitaro.F_activa).T_jaar.Text
                                                         a.Close()
