@@ -5,15 +5,6 @@
 ''' </summary>
 Public Class Factuur
 
-    Private Function lees(ByVal sql As String, ByVal id As Object) As DataTable
-        Dim tabel As New DataTable
-        Using conn As New OleDb.OleDbConnection(cnnString), adapter As New OleDb.OleDbDataAdapter(sql, conn)
-            adapter.SelectCommand.Parameters.AddWithValue("?", id)
-            adapter.Fill(tabel)
-        End Using
-        Return tabel
-    End Function
-
     Private Sub melding(ByVal tekst As String)
         F_afs_dialog.Text = "E-document"
         F_afs_dialog.label1.Text = tekst
@@ -23,7 +14,7 @@ Public Class Factuur
     End Sub
 
     Private Sub vul_grid()
-        DGV.DataSource = lees("SELECT id, beschrijving, bestandsnaam FROM edoc WHERE activumnr = ? ORDER BY id", F_activa.adgv.CurrentRow.Cells(0).Value)
+        DGV.DataSource = CreateDataTable("SELECT id, beschrijving, bestandsnaam FROM edoc WHERE activumnr = ? ORDER BY id", F_activa.adgv.CurrentRow.Cells(0).Value)
         DGV.Columns(0).Visible = False
         F_activa.adgv.CurrentRow.Cells(31).Value = If(DGV.RowCount > 0, "J", "")
     End Sub
@@ -56,7 +47,7 @@ Public Class Factuur
     Private Sub BT_openen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_openen.Click
         If DGV.CurrentRow Is Nothing Then Exit Sub
         Dim bestand As String = IO.Path.Combine(templas, DGV.CurrentRow.Cells(2).Value.ToString)
-        IO.File.WriteAllBytes(bestand, lees("SELECT bestand FROM edoc WHERE id = ?", DGV.CurrentRow.Cells(0).Value).Rows(0)(0))
+        IO.File.WriteAllBytes(bestand, CreateDataTable("SELECT bestand FROM edoc WHERE id = ?", DGV.CurrentRow.Cells(0).Value).Rows(0)(0))
         Try
             Process.Start(bestand)
         Catch ex As Exception

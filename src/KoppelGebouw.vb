@@ -11,11 +11,6 @@ Public Class KoppelGebouw
     End Sub
 
     Protected Overrides Function gegevens() As DataTable
-        Dim t As New DataTable
-        Using a As New OleDb.OleDbDataAdapter("select id, middel, investering from activa where gb_gw = '1' and id <> ? order by id", New OleDb.OleDbConnection(cnnString))
-            a.SelectCommand.Parameters.AddWithValue("@p0", activa_id)
-            a.Fill(t)
-        End Using
-        Return t
+        Return CreateDataTable("select id, middel, investering from activa where gb_gw = '1' and id <> ? order by id", activa_id)
     End Function
 End Class

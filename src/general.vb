@@ -20,15 +20,7 @@ Partial Module general
     ''' Runs one statement; the values after sql fill its ? parameters in order.
     ''' </summary>
     Public Sub ExecuteSQL(ByVal sql As String, ByVal ParamArray waarden() As Object)
-        Using conn As New OleDb.OleDbConnection(cnnString)
-            conn.Open()
-            Using cmd As New OleDb.OleDbCommand(sql, conn)
-                For i As Integer = 0 To waarden.Length - 1
-                    cmd.Parameters.AddWithValue("@p" & i, waarden(i))
-                Next
-                cmd.ExecuteNonQuery()
-            End Using
-        End Using
+        uitvoeren(cnnString, sql, waarden)
     End Sub
 
     ''' <summary>
@@ -45,14 +37,39 @@ Partial Module general
         End Using
     End Function
 
-    Public Function CreateDataTable(ByVal sql As String, Optional ByVal pad As String = "") As DataTable
-        Dim cs As String = cnnString
-        If pad <> "" Then cs = "Provider=Microsoft.Jet.OleDb.4.0;data source=" & pad
+    ''' <summary>
+    ''' The rows of sql; the values after sql fill its ? parameters in order.
+    ''' </summary>
+    Public Function CreateDataTable(ByVal sql As String, ByVal ParamArray waarden() As Object) As DataTable
+        Return lezen(cnnString, sql, waarden)
+    End Function
+
+    Private Function verbinding(ByVal pad As String) As String
+        Return "Provider=Microsoft.Jet.OleDb.4.0;data source=" & pad
+    End Function
+
+    Private Function opdracht(ByVal sql As String, ByVal conn As OleDb.OleDbConnection, ByVal waarden() As Object) As OleDb.OleDbCommand
+        Dim cmd As New OleDb.OleDbCommand(sql, conn)
+        For i As Integer = 0 To waarden.Length - 1
+            cmd.Parameters.AddWithValue("@p" & i, waarden(i))
+        Next
+        Return cmd
+    End Function
+
+    Private Sub uitvoeren(ByVal cs As String, ByVal sql As String, ByVal waarden() As Object)
+        Using conn As New OleDb.OleDbConnection(cs)
+            conn.Open()
+            Using cmd As OleDb.OleDbCommand = opdracht(sql, conn, waarden)
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
+
+    Private Function lezen(ByVal cs As String, ByVal sql As String, ByVal waarden() As Object) As DataTable
         Dim tabel As New DataTable
         Using conn As New OleDb.OleDbConnection(cs)
             conn.Open()
-            Using adapter As New OleDb.OleDbDataAdapter()
-                adapter.SelectCommand = New OleDb.OleDbCommand(sql, conn)
+            Using adapter As New OleDb.OleDbDataAdapter(opdracht(sql, conn, waarden))
                 adapter.Fill(tabel)
             End Using
         End Using
@@ -81,18 +98,13 @@ Partial Module general
     End Function
 
     Private Function veldAanwezig(ByVal tabel As String, ByVal veld As String, ByVal pad As String, ByVal soort As String) As Boolean
-        If CreateDataTable("SELECT * FROM [" & tabel & "] WHERE 1 = 0", pad).Columns.Contains(veld) Then Return True
-        Using conn As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OleDb.4.0;data source=" & pad)
-            conn.Open()
-            Using cmd As New OleDb.OleDbCommand("ALTER TABLE [" & tabel & "] ADD COLUMN [" & veld & "] " & soort, conn)
-                cmd.ExecuteNonQuery()
-            End Using
-        End Using
+        If lezen(verbinding(pad), "SELECT * FROM [" & tabel & "] WHERE 1 = 0", {}).Columns.Contains(veld) Then Return True
+        uitvoeren(verbinding(pad), "ALTER TABLE [" & tabel & "] ADD COLUMN [" & veld & "] " & soort, {})
         Return False
     End Function
 
     Public Function lees_nawveld(ByVal pad As String, ByVal veld As String) As String
-        Dim naw As DataTable = CreateDataTable("SELECT * FROM NAW", pad)
+        Dim naw As DataTable = lezen(verbinding(pad), "SELECT * FROM NAW", {})
         If naw.Rows.Count = 0 OrElse Not naw.Columns.Contains(veld) Then Return ""
         Return naw.Rows(0)(veld).ToString
     End Function
@@ -111,7 +123,7 @@ Partial Module general
     ''' activa_groep. open_av adds the other tables and fields when the file is opened.
     ''' </summary>
     Public Sub maak_activastaat(ByVal pad As String, ByVal nummer As String, ByVal naam As String, ByVal adres As String, ByVal postcode As String, ByVal woonplaats As String, ByVal jaar As String)
-        cnnString = "Provider=Microsoft.Jet.OleDb.4.0;data source=" & pad & ""
+        cnnString = verbinding(pad)
         ExecuteSQL("CREATE TABLE NAW ([Id] COUNTER PRIMARY KEY, [Nummer] integer, [vlgnr] integer, [Naam] TEXT(50), [Adres] TEXT(50), [Postcode] TEXT(10), [Woonplaats] TEXT(50), [jaar] TEXT(4), [afsdatum] TEXT(10), [vj_jaar] TEXT(4), [commercieel] TEXT(1))")
         ExecuteSQL("CREATE TABLE activa ([id] COUNTER PRIMARY KEY, [gb_gw] TEXT(1), [Groep] TEXT(100), [Middel] TEXT(50), [gebouw] integer, [Investering] DATETIME, [Ingebruik] DATETIME, [Aanschaf] DOUBLE, [Afschperc] DOUBLE, [afs_p_c] DOUBLE, [Herinvres] DOUBLE, [Restwrd] DOUBLE, [rw_c] DOUBLE, [Dd_desinvest] TEXT(10), [Bedragdesinv] DOUBLE, [filter] TEXT(1), [cum_afs] DOUBLE, [cum_afs_c] DOUBLE, [afs] DOUBLE, [afs_c] DOUBLE, [afs_bak] DOUBLE, [afs_bak_c] DOUBLE, [afsperc_nw] DOUBLE, [bw31122006] DOUBLE, [woz_cor] DOUBLE, [fc] TEXT(1), [wozwaarde] DOUBLE, [ondergrond] TEXT(1), [belegging] TEXT(1))")
         ExecuteSQL("CREATE TABLE Woz ([id] COUNTER PRIMARY KEY, [Middel] integer, [jaar] TEXT(4), [woz] DOUBLE, [Waarde_grond] DOUBLE, [eigengebruik] TEXT(1))")
