@@ -92,11 +92,7 @@ Public Class F_Wijzig_item
             Return False
         End If
         If CDate(Txtdatinvest.Text) > CDate(Txtdatingebr.Text) Then
-            F_afs_dialog.Text = "Foutieve datum"
-            F_afs_dialog.label1.Text = "De ingebruikdatum moet groter of gelijk zijn aan de investeringsdatum"
-            F_afs_dialog.TS_annuleren.Visible = False
-            F_afs_dialog.TS_ok.Visible = True
-            F_afs_dialog.ShowDialog()
+            F_afs_dialog.Meld("Foutieve datum", "De ingebruikdatum moet groter of gelijk zijn aan de investeringsdatum")
             Return False
         End If
         Return True

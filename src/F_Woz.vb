@@ -30,11 +30,7 @@ Public Class F_Woz
     Private Sub BT_opslaan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_opslaan.Click
         ' A year before the investment year, or amounts that are no numbers, are refused.
         If Not IsNumeric(T_wjaar.Text) OrElse Val(T_wjaar.Text) < investeringsjaar Or Not IsNumeric(T_woz.Text) Or Not IsNumeric(T_grond.Text) Then
-            F_afs_dialog.Text = "WOZ-gegevens"
-            F_afs_dialog.label1.Text = "Vul een jaar vanaf " & investeringsjaar & " en de bedragen in"
-            F_afs_dialog.TS_annuleren.Visible = False
-            F_afs_dialog.TS_ok.Visible = True
-            F_afs_dialog.ShowDialog()
+            F_afs_dialog.Meld("WOZ-gegevens", "Vul een jaar vanaf " & investeringsjaar & " en de bedragen in")
             Exit Sub
         End If
         Dim woz As DataTable = F_activa.LasDataSet.Woz

@@ -47,10 +47,6 @@ Partial Public Class F_activa
                 Exit Sub
             End If
         Next
-        F_afs_dialog.Text = "Zoeken"
-        F_afs_dialog.label1.Text = "Geen activum gevonden met """ & zoektekst & """"
-        F_afs_dialog.TS_annuleren.Visible = False
-        F_afs_dialog.TS_ok.Visible = True
-        F_afs_dialog.ShowDialog()
+        F_afs_dialog.Meld("Zoeken", "Geen activum gevonden met """ & zoektekst & """")
     End Sub
 End Class

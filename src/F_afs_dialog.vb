@@ -4,6 +4,17 @@
 ''' </summary>
 Public Class F_afs_dialog
 
+    ''' <summary>
+    ''' A message with only OK: titel as the caption, tekst as the text.
+    ''' </summary>
+    Friend Sub Meld(ByVal titel As String, ByVal tekst As String)
+        Me.Text = titel
+        label1.Text = tekst
+        TS_annuleren.Visible = False
+        TS_ok.Visible = True
+        Me.ShowDialog()
+    End Sub
+
     Private Sub TS_ok_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TS_ok.Click
         Me.DialogResult = Windows.Forms.DialogResult.OK
     End Sub

@@ -14,11 +14,7 @@ Public Class F_w_groep
 
     Private Sub BT_ok_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_ok.Click
         If Trim(CB_groep.Text) = "" Then
-            F_afs_dialog.Text = "Wijzig groepsnaam"
-            F_afs_dialog.label1.Text = "Geen groepsnaam ingevuld"
-            F_afs_dialog.TS_annuleren.Visible = False
-            F_afs_dialog.TS_ok.Visible = True
-            F_afs_dialog.ShowDialog()
+            F_afs_dialog.Meld("Wijzig groepsnaam", "Geen groepsnaam ingevuld")
             Exit Sub
         End If
         ' The grid sorts on the group, so the row is made current again for the caller to read.

@@ -5,14 +5,6 @@
 ''' </summary>
 Public Class Factuur
 
-    Private Sub melding(ByVal tekst As String)
-        F_afs_dialog.Text = "E-document"
-        F_afs_dialog.label1.Text = tekst
-        F_afs_dialog.TS_annuleren.Visible = False
-        F_afs_dialog.TS_ok.Visible = True
-        F_afs_dialog.ShowDialog()
-    End Sub
-
     Private Sub vul_grid()
         DGV.DataSource = CreateDataTable("SELECT id, beschrijving, bestandsnaam FROM edoc WHERE activumnr = ? ORDER BY id", F_activa.adgv.CurrentRow.Cells(0).Value)
         DGV.Columns(0).Visible = False
@@ -35,7 +27,7 @@ Public Class Factuur
 
     Private Sub BT_toevoegen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_toevoegen.Click
         If Not IO.File.Exists(T_bestand.Text) Then
-            melding("Bestand " & T_bestand.Text & " niet gevonden")
+            F_afs_dialog.Meld("E-document", "Bestand " & T_bestand.Text & " niet gevonden")
             Exit Sub
         End If
         ExecuteSQL("INSERT INTO edoc (activumnr, beschrijving, bestandsnaam, bestand) VALUES (?, ?, ?, ?)", F_activa.adgv.CurrentRow.Cells(0).Value, T_beschrijving.Text, IO.Path.GetFileName(T_bestand.Text), IO.File.ReadAllBytes(T_bestand.Text))
@@ -51,7 +43,7 @@ Public Class Factuur
         Try
             Process.Start(bestand)
         Catch ex As Exception
-            melding("Geen programma gevonden om " & IO.Path.GetFileName(bestand) & " te openen")
+            F_afs_dialog.Meld("E-document", "Geen programma gevonden om " & IO.Path.GetFileName(bestand) & " te openen")
         End Try
     End Sub
 

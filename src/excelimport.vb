@@ -44,11 +44,7 @@ Public Class excelimport
             fouten = "Bestand kan niet gelezen worden: " & ex.Message
         End Try
         If fouten <> "" Then
-            F_afs_dialog.Text = "Import"
-            F_afs_dialog.label1.Text = "Er is niets geïmporteerd." & vbCrLf & fouten
-            F_afs_dialog.TS_annuleren.Visible = False
-            F_afs_dialog.TS_ok.Visible = True
-            F_afs_dialog.ShowDialog()
+            F_afs_dialog.Meld("Import", "Er is niets geïmporteerd." & vbCrLf & fouten)
             Exit Sub
         End If
         cnnString = "Provider=Microsoft.Jet.OleDb.4.0;data source=" & activapath

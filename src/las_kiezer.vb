@@ -18,11 +18,7 @@ Public Class las_kiezer
     ''' </summary>
     Friend Shared Function geweigerd(ByVal fout As Boolean, ByVal tekst As String) As Boolean
         If fout Then
-            F_afs_dialog.Text = "Fout"
-            F_afs_dialog.label1.Text = tekst
-            F_afs_dialog.TS_annuleren.Visible = False
-            F_afs_dialog.TS_ok.Visible = True
-            F_afs_dialog.ShowDialog()
+            F_afs_dialog.Meld("Fout", tekst)
         End If
         Return fout
     End Function

@@ -30,11 +30,7 @@ Public Class periodeafs
         Dim datums() As TextBox = {T_datum1, T_datum2}
         For Each datum As TextBox In datums
             If Not IsDate(datum.Text) OrElse CDate(datum.Text).Year <> Val(F_activa.T_jaar.Text) Then
-                F_afs_dialog.Text = "Periodieke afschrijvingen"
-                F_afs_dialog.label1.Text = "De datum " & datum.Text & " ligt niet in boekjaar " & F_activa.T_jaar.Text
-                F_afs_dialog.TS_annuleren.Visible = False
-                F_afs_dialog.TS_ok.Visible = True
-                F_afs_dialog.ShowDialog()
+                F_afs_dialog.Meld("Periodieke afschrijvingen", "De datum " & datum.Text & " ligt niet in boekjaar " & F_activa.T_jaar.Text)
                 datum.Focus()
                 Exit Sub
             End If

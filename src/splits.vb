@@ -20,11 +20,7 @@ Public Class splits
         If IsNumeric(T_bedrag.Text) And oud("Aanschaf") <> 0 Then deel = CDbl(T_bedrag.Text) / oud("Aanschaf")
         ' Only a part of the amount can be split off, not nothing or all of it.
         If deel <= 0 Or deel >= 1 Then
-            F_afs_dialog.Text = "Splitsen activum"
-            F_afs_dialog.label1.Text = "Bedrag moet tussen 0 en " & Format(oud("Aanschaf"), "0.00") & " liggen"
-            F_afs_dialog.TS_annuleren.Visible = False
-            F_afs_dialog.TS_ok.Visible = True
-            F_afs_dialog.ShowDialog()
+            F_afs_dialog.Meld("Splitsen activum", "Bedrag moet tussen 0 en " & Format(oud("Aanschaf"), "0.00") & " liggen")
             Exit Sub
         End If
         sysaant = "Gesplitst uit " & oud("id") & " " & oud("Middel") & ": " & T_bedrag.Text & " van " & Format(oud("Aanschaf"), "0.00")
