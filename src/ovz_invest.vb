@@ -4,24 +4,26 @@ Public Class ovz_invest
 
     ''' <summary>
     ''' The report named in F_activa.overzicht gets the rows of the book year its name says, and the
-    ''' client's NAW row. Each query gives the year as boekjaar; the rows of T_jaar are kept.
+    ''' client's NAW row.
     ''' </summary>
     Private Sub ovz_invest_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim sql As String = ""
         Select Case F_activa.overzicht
             Case "investeringen.rpt"
-                sql = "SELECT *, RIGHT(Investering, 4) AS boekjaar FROM activa"
+                sql = "SELECT * FROM activa WHERE RIGHT(Investering, 4) = ?"
             Case "des_investeringen.rpt"
-                sql = "SELECT *, RIGHT(Dd_desinvest, 4) AS boekjaar FROM activa"
+                sql = "SELECT * FROM activa WHERE RIGHT(Dd_desinvest, 4) = ?"
             Case "samenvatting_investeringen.rpt"
-                sql = "SELECT Groep, COUNT(id) AS aantal, SUM(Aanschaf) AS bedrag, RIGHT(Investering, 4) AS boekjaar FROM activa GROUP BY Groep, RIGHT(Investering, 4)"
+                sql = "SELECT Groep, COUNT(id) AS aantal, SUM(Aanschaf) AS bedrag FROM activa WHERE RIGHT(Investering, 4) = ? GROUP BY Groep"
             Case "woz_overz.rpt"
-                sql = "SELECT Woz.*, activa.Middel AS object, Woz.jaar AS boekjaar FROM Woz INNER JOIN activa ON Woz.Middel = activa.id"
+                sql = "SELECT Woz.*, activa.Middel AS object FROM Woz INNER JOIN activa ON Woz.Middel = activa.id WHERE Woz.jaar = ?"
             Case "opmerkingen.rpt"
-                sql = "SELECT opmerkingen.*, activa.Middel, opmerkingen.jaar AS boekjaar FROM opmerkingen INNER JOIN activa ON opmerkingen.activaid = activa.id"
+                sql = "SELECT opmerkingen.*, activa.Middel FROM opmerkingen INNER JOIN activa ON opmerkingen.activaid = activa.id WHERE opmerkingen.jaar = ?"
         End Select
         Dim gegevens As New DataSet
-        gegevens.Tables.Add(New DataView(CreateDataTable(sql), "boekjaar = '" & Trim(F_activa.T_jaar.Text) & "'", "", DataViewRowState.CurrentRows).ToTable(Replace(F_activa.overzicht, ".rpt", "")))
+        Dim rijen As DataTable = CreateDataTable(sql, Trim(F_activa.T_jaar.Text))
+        rijen.TableName = Replace(F_activa.overzicht, ".rpt", "")
+        gegevens.Tables.Add(rijen)
         gegevens.Tables.Add(F_activa.LasDataSet.NAW.Copy())
 
         Dim rapport As New ReportDocument
