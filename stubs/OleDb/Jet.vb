@@ -35,10 +35,10 @@ Namespace OleDb
             End If
             ' Jet allows ALTER TABLE t ADD y without COLUMN.
             sql = Regex.Replace(sql, "^(\s*ALTER\s+TABLE\s+(\[[^\]]*\]|\S+)\s+ADD\s+)(?!COLUMN\b)", "$1COLUMN ", RegexOptions.IgnoreCase)
-            ' RIGHT and LEFT are join words in SQLite: the functions are JETRIGHT and JETLEFT there.
-            sql = Regex.Replace(sql, "\b(RIGHT|LEFT)\s*\(", "JET$1(", RegexOptions.IgnoreCase)
+            ' RIGHT is a join word in SQLite: the function is JETRIGHT there.
+            sql = Regex.Replace(sql, "\bRIGHT\s*\(", "JETRIGHT(", RegexOptions.IgnoreCase)
             ' RIGHT(x, 4) >= 2007: Jet compares text with a bare number as numbers.
-            Return Regex.Replace(sql, "\b(JET(?:RIGHT|LEFT)\([^()]*\))(\s*(?:<>|[<>]=?|=)\s*-?\d+(?:\.\d+)?)(?![\w'.])", "CAST($1 AS NUMERIC)$2", RegexOptions.IgnoreCase)
+            Return Regex.Replace(sql, "\b(JETRIGHT\([^()]*\))(\s*(?:<>|[<>]=?|=)\s*-?\d+(?:\.\d+)?)(?![\w'.])", "CAST($1 AS NUMERIC)$2", RegexOptions.IgnoreCase)
         End Function
 
         ' A value as SQLite stores it; a Date as the program writes it, "31-12-2008".

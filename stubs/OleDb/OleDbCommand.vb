@@ -1,5 +1,5 @@
 ' Stand-in for the Jet OLE DB 4.0 provider (Provider=Microsoft.Jet.OleDb.4.0), handing on to SQLite:
-' a command, its parameters (bound by position, as Jet does, whether written ? or @name) and its reader.
+' a command and its parameters (bound by position, as Jet does, whether written ? or @name).
 Namespace OleDb
 
     Public Class OleDbCommand
@@ -48,14 +48,6 @@ Namespace OleDb
             Return t.Rows(0)(0)
         End Function
 
-        Public Function ExecuteReader() As OleDbDataReader
-            Dim t As New DataTable
-            Using cmd As SqliteCommand = Maak(), r As SqliteDataReader = cmd.ExecuteReader()
-                Jet.Lees(r, t)
-            End Using
-            Return New OleDbDataReader(t)
-        End Function
-
         Public Sub Dispose() Implements IDisposable.Dispose
         End Sub
 
@@ -74,80 +66,6 @@ Namespace OleDb
             Add(p)
             Return p
         End Function
-    End Class
-
-    ' Rows read in full when executed; Read, Item(index or name), GetString etc. as on any reader.
-    Public Class OleDbDataReader
-        Implements IDisposable
-        Private ReadOnly r As DataTableReader
-
-        Friend Sub New(ByVal t As DataTable)
-            r = t.CreateDataReader()
-        End Sub
-
-        Public Function Read() As Boolean
-            Return r.Read()
-        End Function
-
-        Default Public ReadOnly Property Item(ByVal i As Integer) As Object
-            Get
-                Return r(i)
-            End Get
-        End Property
-
-        Default Public ReadOnly Property Item(ByVal name As String) As Object
-            Get
-                Return r(name)
-            End Get
-        End Property
-
-        Public ReadOnly Property HasRows As Boolean
-            Get
-                Return r.HasRows
-            End Get
-        End Property
-
-        Public ReadOnly Property FieldCount As Integer
-            Get
-                Return r.FieldCount
-            End Get
-        End Property
-
-        Public Function GetName(ByVal i As Integer) As String
-            Return r.GetName(i)
-        End Function
-
-        Public Function GetValue(ByVal i As Integer) As Object
-            Return r.GetValue(i)
-        End Function
-
-        Public Function IsDBNull(ByVal i As Integer) As Boolean
-            Return r.IsDBNull(i)
-        End Function
-
-        Public Function GetString(ByVal i As Integer) As String
-            Return Convert.ToString(r.GetValue(i))
-        End Function
-
-        Public Function GetInt32(ByVal i As Integer) As Integer
-            Return Convert.ToInt32(r.GetValue(i))
-        End Function
-
-        Public Function GetDouble(ByVal i As Integer) As Double
-            Return Convert.ToDouble(r.GetValue(i))
-        End Function
-
-        Public Function GetDateTime(ByVal i As Integer) As Date
-            Return Convert.ToDateTime(r.GetValue(i))
-        End Function
-
-        Public Sub Close()
-            r.Close()
-        End Sub
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            r.Close()
-        End Sub
     End Class
 
 End Namespace

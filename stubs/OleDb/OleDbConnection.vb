@@ -10,7 +10,6 @@ Namespace OleDb
 
         Shared Sub New()
             SqliteFunction.RegisterFunction(GetType(JetRight))
-            SqliteFunction.RegisterFunction(GetType(JetLeft))
         End Sub
 
         Public Sub New()
@@ -64,22 +63,13 @@ Namespace OleDb
 
     End Class
 
-    ' RIGHT(text, n) and LEFT(text, n) as in Jet SQL.
+    ' RIGHT(text, n) as in Jet SQL.
     <SqliteFunction(Name:="JETRIGHT", Arguments:=2, FuncType:=FunctionType.Scalar)>
     Friend Class JetRight
         Inherits SqliteFunction
         Public Overrides Function Invoke(ByVal args() As Object) As Object
             If IsDBNull(args(0)) OrElse args(0) Is Nothing Then Return Nothing
             Return Strings.Right(Convert.ToString(args(0), CultureInfo.InvariantCulture), CInt(args(1)))
-        End Function
-    End Class
-
-    <SqliteFunction(Name:="JETLEFT", Arguments:=2, FuncType:=FunctionType.Scalar)>
-    Friend Class JetLeft
-        Inherits SqliteFunction
-        Public Overrides Function Invoke(ByVal args() As Object) As Object
-            If IsDBNull(args(0)) OrElse args(0) Is Nothing Then Return Nothing
-            Return Strings.Left(Convert.ToString(args(0), CultureInfo.InvariantCulture), CInt(args(1)))
         End Function
     End Class
 

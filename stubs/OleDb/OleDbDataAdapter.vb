@@ -33,11 +33,6 @@ Namespace OleDb
             End Try
         End Function
 
-        Public Function Fill(ByVal ds As DataSet, ByVal tableName As String) As Integer
-            If Not ds.Tables.Contains(tableName) Then ds.Tables.Add(tableName)
-            Return Fill(ds.Tables(tableName))
-        End Function
-
         ' Added rows are inserted (a new autonumber comes back into the row), modified rows updated
         ' and deleted rows deleted by key.
         Public Function Update(ByVal t As DataTable) As Integer
