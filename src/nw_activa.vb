@@ -17,9 +17,16 @@ Public Class nw_activa
         If My.Settings.datalokatie.ToString = "" Then
             F_inifile.ShowDialog()
         End If
-        If las_kiezer.naam_geweigerd(T_bestand.Text) Then Exit Sub
+        If las_kiezer.naam_geweigerd(T_bestand.Text) OrElse klant_geweigerd() Then Exit Sub
         activapath = las_kiezer.las_pad(T_bestand.Text)
         maak_activastaat(activapath, T_nummer.Text, T_naam.Text, T_adres.Text, T_postcode.Text, T_woonplaats.Text, N_jaar.Value.ToString)
         Me.DialogResult = Windows.Forms.DialogResult.OK
     End Sub
+
+    ''' <summary>
+    ''' What a derived form requires besides the file name; a new activastaat needs nothing more.
+    ''' </summary>
+    Protected Overridable Function klant_geweigerd() As Boolean
+        Return False
+    End Function
 End Class

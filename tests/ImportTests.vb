@@ -22,7 +22,7 @@ Public Class ImportTests
                                 i.T_bestand.Text = "import"
                                 i.T_nummer.Text = "7"
                                 i.T_naam.Text = "Import BV"
-                                i.T_jaar.Text = "2008"
+                                i.N_jaar.Value = 2008
                                 i.TB_ok.PerformClick()
                             End Sub,
                             Sub(f)
