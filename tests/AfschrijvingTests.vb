@@ -12,17 +12,6 @@ Public Class AfschrijvingTests
         Return NieuweLas(jaar)
     End Function
 
-    Private Shared Sub Open(ByVal pad As String, ByVal methode As String, ByVal actie As Action(Of F_activa))
-        mitaro.My.Settings.methode = methode
-        Dialogen.Beantwoord(Sub(f)
-            actie(CType(f, F_activa))
-            f.Close()
-        End Sub)
-        OpenRecent(pad)
-        Assert.Empty(Dialogen.Onverwacht)
-        Assert.Equal(0, Dialogen.Open)
-    End Sub
-
     Private Shared Function Waarden(ByVal veld As String) As Dictionary(Of String, Double)
         Dim d As New Dictionary(Of String, Double)
         For Each r As DataRow In general.CreateDataTable("SELECT Middel, " & veld & " FROM activa").Rows
@@ -48,7 +37,7 @@ Public Class AfschrijvingTests
         Dim pand = Activum("Pand", "1-1-2000", 200000, 3, gb_gw:="1", groep:="Gebouwen", cum_afs:=48000)
         general.ExecuteSQL("INSERT INTO woz (Middel, jaar, woz, Waarde_grond, eigengebruik) VALUES (?, '2008', 300000, 0, 'J')", pand)
         Dim naam As String = "", rijen As Integer, toets As String = ""
-        Open(pad, "aw-rw", Sub(a)
+        InRegister(pad, Sub(a)
             Dialogen.Beantwoord(Sub(t)
                 toets = String.Join("/", CType(t, F_toets_bdmwaarde).LV.Items(0).SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(s) s.Text))
                 t.DialogResult = DialogResult.OK
@@ -80,7 +69,7 @@ Public Class AfschrijvingTests
             lijsten.Add(Rapport(l).Tables("activa").Select("afs > 0").Length)
             l.DialogResult = DialogResult.OK
         End Sub
-        Open(pad, "aw-rw", Sub(a)
+        InRegister(pad, Sub(a)
             Dialogen.Beantwoord(Ok(), lijst, Ok(), lijst)
             a.bt_ber_afs.PerformClick()
             a.ME_OpenNieuwBoekjaar.PerformClick()
@@ -89,7 +78,7 @@ Public Class AfschrijvingTests
         Assert.Equal({2, 2}, lijsten.ToArray())
         Assert.True(IO.File.Exists(pad & "2008"))
         Assert.Equal({904.92, 904.92, 24000, 24000, 0}, {Waarden("cum_afs")("Machine"), Waarden("afs_bak")("Machine"), Waarden("cum_afs")("Auto"), Waarden("cum_afs_c")("Auto"), Waarden("afs")("Auto")})
-        Open(pad, "aw-rw", Sub(a)
+        InRegister(pad, Sub(a)
             a.ME_VorigBoekjaar.PerformClick()
             jaren.Add(a.T_jaar.Text & " " & a.T_afsdatum.Text & " " & a.ME_VorigBoekjaar.Enabled)
         End Sub)
@@ -103,7 +92,7 @@ Public Class AfschrijvingTests
         Activum("Machine", "1-7-2008", 10000, 20, 1000)
         Activum("Auto", "1-1-2005", 30000, 20, cum_afs:=18000)
         Dim bericht As New List(Of String), datums As New List(Of String), afs As New List(Of Double)
-        Open(pad, "aw-rw", Sub(a)
+        InRegister(pad, Sub(a)
             a.T_afsdatum.Text = "31-12-2007"
             Dialogen.Beantwoord(Ok(bericht))
             a.bt_ber_afs.PerformClick()
@@ -130,7 +119,7 @@ Public Class AfschrijvingTests
         Dim pand = Activum("Pand", "1-1-2007", 100000, 2, gb_gw:="1", groep:="Gebouwen", cum_afs:=2000)
         Dim inrichting = Activum("Inrichting", "1-1-2008", 10000, 10, gb_gw:="2", groep:="Gebouwen")
         Dim lijsten As New List(Of Integer)
-        Open(pad, "aw-rw", Sub(a)
+        InRegister(pad, Sub(a)
             Dialogen.Beantwoord(Sub(f)
                 Dim k = CType(f, F_ctrl_toeb)
                 lijsten.Add(k.LB_activa.Items.Count)
@@ -173,7 +162,7 @@ Public Class AfschrijvingTests
         Activum("Inrichting", "1-1-2008", 10000, 10, gb_gw:="2")
         Activum("Oud pand", "1-1-2001", 50000, 2, gb_gw:="1", desinvest:="1-2-2007")
         Dim lijst As New List(Of String)
-        Open(pad, "aw-rw", Sub(a)
+        InRegister(pad, Sub(a)
             Dialogen.Beantwoord(Sub(f)
                 Dim k = CType(f, F_ctrl_toeb)
                 lijst.Add(k.LB_activa.GetItemText(k.LB_activa.Items(0)) & "/" & k.CB_object.Items.Count)
@@ -193,7 +182,7 @@ Public Class AfschrijvingTests
     Public Sub Eerste_boekjaar_zet_jaar_en_afschrijvingsdatum_van_een_lege_activastaat()
         Dim pad = Las()
         Dim jaar As String = ""
-        Open(pad, "aw-rw", Sub(a)
+        InRegister(pad, Sub(a)
             Dialogen.Beantwoord(Sub(f)
                 CType(f, F_stand_bkjr).NumericUpDown1.Value = 2005
                 CType(f, F_stand_bkjr).TS_ok.PerformClick()
@@ -211,7 +200,7 @@ Public Class AfschrijvingTests
         Activum("Machine", "1-7-2006", 10000, 20, 1000)
         Activum("Auto", "1-1-2005", 30000, 20)
         Dim jaren As New List(Of String)
-        Open(pad, "aw-rw", Sub(a)
+        InRegister(pad, Sub(a)
             Dialogen.Beantwoord(Annuleer())
             a.ME_CummulatieveAfschrijvingen.PerformClick()
             jaren.Add(a.T_jaar.Text & " " & Waarden("cum_afs")("Machine"))
@@ -237,7 +226,7 @@ Public Class AfschrijvingTests
         Dim pad = Las("2007")
         Activum("Auto", "1-1-2005", 30000, 25, cum_afs:=15000)
         Dim aan As New List(Of Boolean)
-        Open(pad, "aw-rw", Sub(a)
+        InRegister(pad, Sub(a)
             a.adgv.CurrentCell = a.adgv(3, 0)
             aan.Add(a.ME_cumafs2006.Enabled)
             Dialogen.Beantwoord(Sub(f)
@@ -250,7 +239,7 @@ Public Class AfschrijvingTests
         End Sub)
         Assert.Equal({14000, 14500, 16000}, {Waarden("cum_afs")("Auto"), Waarden("cum_afs_c")("Auto"), Waarden("bw31122006")("Auto")})
         general.ExecuteSQL("UPDATE naw SET jaar = '2008'")
-        Open(pad, "aw-rw", Sub(a)
+        InRegister(pad, Sub(a)
             aan.Add(a.ME_cumafs2006.Enabled)
             Roep(a, "adgv_CellDoubleClick", a.adgv, New DataGridViewCellEventArgs(17, 0))
         End Sub)
@@ -265,7 +254,7 @@ Public Class AfschrijvingTests
         Activum("Nu", "1-1-2003", 1000, 20, desinvest:="30-6-2008")
         Activum("Machine", "1-7-2008", 10000, 20)
         Dim aantal As New List(Of Integer)
-        Open(pad, "aw-rw", Sub(a)
+        InRegister(pad, Sub(a)
             Dialogen.Beantwoord(Sub(f)
                 aantal.Add(CType(f, F_verw_desinv).LB_activa.Items.Count)
                 CType(f, F_verw_desinv).TS_annuleren.PerformClick()
@@ -289,10 +278,10 @@ Public Class AfschrijvingTests
         Activum("Subsidie oud", "1-1-2004", -2000, 20, cum_afs:=-1900)
         general.ExecuteSQL("UPDATE activa SET fc = 'c' WHERE id = ?", Activum("Software", "1-1-2008", 3000, 20))
         Activum("Nieuw", "1-1-2009", 5000, 20)
-        Open(pad, "aw", Sub(a)
+        InRegister(pad, Sub(a)
             Dialogen.Beantwoord(Ok(), Ok())
             a.bt_ber_afs.PerformClick()
-        End Sub)
+        End Sub, "aw")
         Dim afs = Waarden("afs"), afs_c = Waarden("afs_c")
         ' Oud (grondslag aw): 2000 per jaar, maar niet onder de restwaarde: 10000 - 7500 - 1000 = 1500.
         ' Auto: boekwaarde 31-12-2006 15000 x 100 / ((1826,25 - 729) / 365,25) %; commercieel 25 % van 30000.

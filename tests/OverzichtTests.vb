@@ -20,19 +20,6 @@ Public Class OverzichtTests
         Return pad
     End Function
 
-    ''' <summary>Opens pad from the Menu, runs actie in F_activa and closes it.</summary>
-    Private Shared Sub InRegister(ByVal pad As String, ByVal actie As Action(Of mitaro.F_activa))
-        Dialogen.Reset()
-        mitaro.My.Settings.methode = "aw-rw"
-        Dialogen.Beantwoord(Sub(f)
-                                actie(CType(f, mitaro.F_activa))
-                                f.Close()
-                            End Sub)
-        OpenRecent(pad)
-        Assert.Empty(Dialogen.Onverwacht)
-        Assert.Equal(0, Dialogen.Open)
-    End Sub
-
     Private Shared Function Verslag(ByVal viewer As CrystalDecisions.Windows.Forms.CrystalReportViewer) As ReportDocument
         Return CType(viewer.ReportSource, ReportDocument)
     End Function

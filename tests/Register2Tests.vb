@@ -15,19 +15,6 @@ Public Class Register2Tests
         goodwill = Activum("Goodwill", "1-1-2005", 30000, 10, gb_gw:="3", groep:="Goodwill")
     End Sub
 
-    ''' <summary>Opens the register from the Menu, runs the job in it and closes it (which saves).</summary>
-    Private Sub Register(ByVal job As Action(Of mitaro.F_activa))
-        Dialogen.Reset()
-        mitaro.My.Settings.methode = "aw-rw"
-        Dialogen.Beantwoord(Sub(f)
-                                job(CType(f, mitaro.F_activa))
-                                f.Close()
-                            End Sub)
-        OpenRecent(pad)
-        Assert.Empty(Dialogen.Onverwacht)
-        Assert.Equal(0, Dialogen.Open)
-    End Sub
-
     ''' <summary>Queues the action for the job's form.</summary>
     Private Sub Dialoog(ByVal actie As Action(Of Form))
         Dialogen.Beantwoord(actie)
@@ -50,7 +37,7 @@ Public Class Register2Tests
         Staat()
         Dim machine2 = Activum("Boor", "1-1-2007", 500, 20)
         Dim grid As String = ""
-        Register(Sub(a)
+        InRegister(pad, Sub(a)
                      general.ExecuteSQL("INSERT INTO grtbk (groep, vw, bal) VALUES ('Machines', '4100', '0200')")
                      a.findrow(machine)
                      Dialoog(Sub(f)
@@ -75,7 +62,7 @@ Public Class Register2Tests
     Public Sub Koppelen_en_overzicht_koppelingen()
         Staat()
         Dim gekoppeld As String = ""
-        Register(Sub(a)
+        InRegister(pad, Sub(a)
                      a.findrow(verbouwing)
                      Dialoog(Sub(f)
                                  Dim k = CType(f, mitaro.F_K_gebouw)
@@ -102,7 +89,7 @@ Public Class Register2Tests
     Public Sub Splitsen_maakt_een_nieuw_activum_met_aantekening()
         Staat()
         Dim grid As String = ""
-        Register(Sub(a)
+        InRegister(pad, Sub(a)
                      a.findrow(machine)
                      Dialoog(Sub(f)
                                  Dim s = CType(f, mitaro.splits)
@@ -127,7 +114,7 @@ Public Class Register2Tests
     <Fact>
     Public Sub Woz_gegevens_per_jaar()
         Staat()
-        Register(Sub(a)
+        InRegister(pad, Sub(a)
                      a.findrow(pand)
                      Dialoog(Sub(f)
                                  Dim w = CType(f, mitaro.F_Woz)
@@ -171,7 +158,7 @@ Public Class Register2Tests
         Dim bestand = IO.Path.Combine(IO.Path.GetDirectoryName(pad), "nota.txt")
         IO.File.WriteAllText(bestand, "nota 1")
         Dim geopend As String = "", merk As String = "", aantal As Integer
-        Register(Sub(a)
+        InRegister(pad, Sub(a)
                      a.findrow(goodwill)
                      Factuur(a, Sub(d)
                                     d.T_bestand.Text = bestand & "x"
@@ -189,7 +176,7 @@ Public Class Register2Tests
         Assert.Equal({"Bestand " & bestand & "x niet gevonden", "Geen programma gevonden om nota.txt te openen"}, berichten.ToArray)
         Assert.Equal("nota 1|J", geopend & "|" & merk)
         Assert.Equal("J|Nota|nota.txt|" & goodwill, Waarde("SELECT factuur FROM activa WHERE id = " & goodwill) & "|" & Waarde("SELECT beschrijving || '|' || bestandsnaam || '|' || activumnr FROM edoc"))
-        Register(Sub(a)
+        InRegister(pad, Sub(a)
                      a.findrow(goodwill)
                      Factuur(a, Sub(d) d.BT_verwijder.PerformClick(), Annuleer(), a.me_factuur)
                      Factuur(a, Sub(d)
@@ -205,7 +192,7 @@ Public Class Register2Tests
         Staat()
         mitaro.My.Settings.mailadres = "boekhouding@klant.nl"
         Dim zichtbaar As New List(Of Boolean)
-        Register(Sub(a)
+        InRegister(pad, Sub(a)
                      Dialoog(Sub(f)
                                  Dim k = CType(f, mitaro.F_kolom)
                                  Assert.Equal("boekhouding@klant.nl", k.Txt_mailadres.Text)
@@ -235,7 +222,7 @@ Public Class Register2Tests
     Public Sub Filters_weergaven_en_sluiten_met_opslaan()
         Staat()
         Dim rijen As New List(Of String)
-        Register(Sub(a)
+        InRegister(pad, Sub(a)
                      a.groepah.Text = "bouw"
                      rijen.Add(Kolom(a, 3))
                      a.Middelah.Text = "Ver"

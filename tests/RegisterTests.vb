@@ -7,36 +7,18 @@ Public Class RegisterTests
 
     ''' <summary>An activastaat of 2008 with assets of types 0-3; werk runs in the open F_activa.</summary>
     Private Function Register(ByVal werk As Action(Of mitaro.F_activa)) As String
-        Dialogen.Reset()
         Dim pad = NieuweLas()
         machine = Activum("Machine", "1-7-2008", 10000, 20, 1000)
         pand = Activum("Pand", "1-3-2008", 200000, 3, gb_gw:="1", groep:="Gebouwen")
         aanbouw = Activum("Aanbouw", "1-5-2008", 50000, 3, gb_gw:="2", groep:="Gebouwen")
         goodwill = Activum("Goodwill", "1-1-2008", 40000, 10, gb_gw:="3", groep:="Goodwill")
         general.ExecuteSQL("INSERT INTO woz (Middel, jaar, woz, Waarde_grond, eigengebruik) VALUES (?, '2008', 150000, 50000, 'J')", pand)
-        mitaro.My.Settings.methode = "aw-rw"
-        Dialogen.Beantwoord(Sub(f)
-                                Try
-                                    werk(CType(f, mitaro.F_activa))
-                                Finally
-                                    f.Close()
-                                End Try
-                            End Sub)
-        OpenRecent(pad)
-        Assert.Empty(Dialogen.Onverwacht)
-        Assert.Equal(0, Dialogen.Open)
+        InRegister(pad, werk)
         Return pad
     End Function
 
     Private Shared Function Waarde(ByVal sql As String, ByVal ParamArray w() As Object) As String
-        Dim t As New DataTable
-        Using a As New OleDb.OleDbDataAdapter(sql, New OleDb.OleDbConnection(general.cnnString))
-            For i = 0 To w.Length - 1
-                a.SelectCommand.Parameters.AddWithValue("@p" & i, w(i))
-            Next
-            a.Fill(t)
-        End Using
-        Return String.Join("|", t.Select().Select(Function(r) String.Join(",", r.ItemArray.Select(Function(x) If(TypeOf x Is Date, CDate(x).ToString("d-M-yyyy"), x.ToString)))))
+        Return String.Join("|", general.CreateDataTable(sql, w).Select().Select(Function(r) String.Join(",", r.ItemArray.Select(Function(x) If(TypeOf x Is Date, CDate(x).ToString("d-M-yyyy"), x.ToString)))))
     End Function
 
     Private Shared Function Kies(ByVal tekst As String) As Action(Of Form)

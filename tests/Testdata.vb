@@ -31,6 +31,25 @@ Public Module Testdata
         Return m
     End Function
 
+    ''' <summary>
+    ''' Opens pad from the Menu with this methode, runs actie in F_activa, closes it (which saves) and
+    ''' checks that every dialog was answered as queued.
+    ''' </summary>
+    Public Sub InRegister(ByVal pad As String, ByVal actie As Action(Of mitaro.F_activa), Optional ByVal methode As String = "aw-rw")
+        Dialogen.Reset()
+        mitaro.My.Settings.methode = methode
+        Dialogen.Beantwoord(Sub(f)
+                                Try
+                                    actie(CType(f, mitaro.F_activa))
+                                Finally
+                                    f.Close()
+                                End Try
+                            End Sub)
+        OpenRecent(pad)
+        Assert.Empty(Dialogen.Onverwacht)
+        Assert.Equal(0, Dialogen.Open)
+    End Sub
+
     ''' <summary>Opens pad from the Menu's recent list, as a user clicking it would.</summary>
     Public Sub OpenRecent(ByVal pad As String)
         Dim m = Menu()
