@@ -15,8 +15,9 @@ Partial Module general
         Return IsDate(datum) AndAlso CDate(datum).Year = Val(F_activa.T_jaar.Text)
     End Function
 
-    ''' <summary>Dagen in gebruik (fiscaal) van de ingebruikdatum t/m datum.</summary>
+    ''' <summary>Dagen in gebruik (fiscaal) van de ingebruikdatum t/m datum, of t/m een eerdere desinvestering.</summary>
     Public Function bereken_dagen(ByVal x As Object, ByVal i As Object, ByVal datum As Date) As Object
+        If IsDate(rij(i)(13).Value) AndAlso CDate(rij(i)(13).Value) < datum Then datum = CDate(rij(i)(13).Value)
         Return Math.Max(0, datum.Subtract(rij(i)(6).Value).Days + 1)
     End Function
 

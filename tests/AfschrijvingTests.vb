@@ -199,6 +199,7 @@ Public Class AfschrijvingTests
         Dim pad = Las()
         Activum("Machine", "1-7-2006", 10000, 20, 1000)
         Activum("Auto", "1-1-2005", 30000, 20)
+        Activum("Weg", "1-1-2005", 5000, 20, desinvest:="30-6-2007")
         Dim jaren As New List(Of String)
         InRegister(pad, Sub(a)
             Dialogen.Beantwoord(Annuleer())
@@ -217,8 +218,8 @@ Public Class AfschrijvingTests
             jaren.Add(a.T_jaar.Text)
         End Sub)
         Assert.Equal({"2008 0", "2007", "True", "2008"}, jaren.ToArray())
-        ' 9000 x 20 % x (184 / 365 + 1) en 30000 x 20 % x 3.
-        Assert.Equal({2707.4, 2707.4, 18000}, {Waarden("cum_afs")("Machine"), Waarden("cum_afs_c")("Machine"), Waarden("cum_afs")("Auto")})
+        ' 9000 x 20 % x (184 / 365 + 1), 30000 x 20 % x 3 en 5000 x 20 % x (2 + 181 / 365) tot de desinvestering.
+        Assert.Equal({2707.4, 2707.4, 18000, 2495.89, 2495.89}, {Waarden("cum_afs")("Machine"), Waarden("cum_afs_c")("Machine"), Waarden("cum_afs")("Auto"), Waarden("cum_afs")("Weg"), Waarden("cum_afs_c")("Weg")})
     End Sub
 
     <Fact>
