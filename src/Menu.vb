@@ -97,7 +97,7 @@ Public Class Menu
             F_inifile.ShowDialog()
         End If
         Dim fBrowse As New OpenFileDialog
-        fBrowse.Filter = "activa staten (*.las)|*.Las|Lasbackup (*.lasbak)|*.lasbak"
+        fBrowse.Filter = "activa staten (*.las)|*.las|Lasbackup (*.lasbak)|*.lasbak"
         fBrowse.Title = "Selecteer een activastaat"
         fBrowse.InitialDirectory = My.Settings.datalokatie
         fBrowse.FilterIndex = 1

@@ -262,7 +262,9 @@ Public Class MenuTests
     <Fact>
     Public Sub Esc_sluit_het_menu()
         Dim m = Menu()
-        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(m, {New KeyEventArgs(Keys.Escape)})
+        ' The key reaches the link that has the focus (WM_KEYDOWN), as when a user presses it.
+        Dim toets = Message.Create(m.LinkLabel1.Handle, &H100, New IntPtr(Keys.Escape), IntPtr.Zero)
+        GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(m.LinkLabel1, {toets})
         Assert.True(m.IsDisposed)
     End Sub
 End Class

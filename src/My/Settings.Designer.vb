@@ -33,6 +33,15 @@ Namespace My
             End Get
         End Property
 
+        ' Mono saves a setting that still holds its default as "" (methode "init" would read back
+        ' as ""), so each value is set to itself before saving.
+        Public Overrides Sub Save()
+            For Each p As Global.System.Configuration.SettingsProperty In Properties
+                Me(p.Name) = Me(p.Name)
+            Next
+            MyBase.Save()
+        End Sub
+
         <Global.System.Configuration.UserScopedSettingAttribute(), _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
          Global.System.Configuration.DefaultSettingValueAttribute("")> _
