@@ -87,6 +87,11 @@ Public Class F_Wijzig_item
                 If eerste Is Nothing Then eerste = velden()(i)
             End If
         Next
+        ' Mono adds an error icon to the TableLayoutPanel right after its field, and the panel lays
+        ' it in the first free cell; it goes beside its field instead.
+        For Each icoon As Control In TLP.Controls
+            If TLP.GetCellPosition(icoon).Row = -1 Then TLP.SetCellPosition(icoon, New TableLayoutPanelCellPosition(2, TLP.GetRow(TLP.Controls(TLP.Controls.GetChildIndex(icoon) - 1))))
+        Next
         If eerste IsNot Nothing Then
             eerste.Focus()
             Return False

@@ -9,6 +9,14 @@ Partial Public Class F_activa
     Protected Overrides Sub OnLoad(ByVal e As EventArgs)
         nawdgv.AllowUserToAddRows = False
         nawdgv.Handle.ToString()
+        ' Mono draws a tool-strip text box only as wide as the text box itself (0 px for the date),
+        ' and its font needs more room than the designer's sizes: the boxes get a width and the
+        ' filter captions their height.
+        T_afsdatum.TextBox.MinimumSize = New Size(90, 0)
+        BindingNavigatorPositionItem2.TextBox.MinimumSize = New Size(50, 0)
+        For Each bijschrift As Label In {Lgroep, Lmiddel, Linvestering}
+            bijschrift.Height = 15
+        Next
         MyBase.OnLoad(e)
     End Sub
 

@@ -38,12 +38,12 @@ Partial Class F_cum_afs_2007
         '
         Me.Label2.Location = New System.Drawing.Point(12, 38)
         Me.Label2.Name = "Label2"
-        Me.Label2.Size = New System.Drawing.Size(150, 20)
+        Me.Label2.Size = New System.Drawing.Size(175, 20)
         Me.Label2.Text = "Cum. afs. t/m 2006 fiscaal"
         '
         'T_cum
         '
-        Me.T_cum.Location = New System.Drawing.Point(170, 35)
+        Me.T_cum.Location = New System.Drawing.Point(195, 35)
         Me.T_cum.Name = "T_cum"
         Me.T_cum.Size = New System.Drawing.Size(100, 20)
         Me.T_cum.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -52,12 +52,12 @@ Partial Class F_cum_afs_2007
         '
         Me.Label3.Location = New System.Drawing.Point(12, 64)
         Me.Label3.Name = "Label3"
-        Me.Label3.Size = New System.Drawing.Size(150, 20)
+        Me.Label3.Size = New System.Drawing.Size(175, 20)
         Me.Label3.Text = "Cum. afs. t/m 2006 commerc."
         '
         'T_cum_c
         '
-        Me.T_cum_c.Location = New System.Drawing.Point(170, 61)
+        Me.T_cum_c.Location = New System.Drawing.Point(195, 61)
         Me.T_cum_c.Name = "T_cum_c"
         Me.T_cum_c.Size = New System.Drawing.Size(100, 20)
         Me.T_cum_c.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -83,7 +83,7 @@ Partial Class F_cum_afs_2007
         '
         'F_cum_afs_2007
         '
-        Me.ClientSize = New System.Drawing.Size(284, 120)
+        Me.ClientSize = New System.Drawing.Size(309, 120)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.T_cum)

@@ -53,8 +53,10 @@ Partial Class ctrl_woz
         '
         Me.L_woz.Text = "WOZ"
         Me.T_woz.Name = "T_woz"
+        Me.T_woz.TextBox.MinimumSize = New System.Drawing.Size(80, 0)
         Me.L_grond.Text = "Waarde grond"
         Me.T_grond.Name = "T_grond"
+        Me.T_grond.TextBox.MinimumSize = New System.Drawing.Size(80, 0)
         Me.T_grond.Text = "0"
         '
         'TS_eigen
@@ -78,7 +80,7 @@ Partial Class ctrl_woz
         '
         'ctrl_woz
         '
-        Me.ClientSize = New System.Drawing.Size(520, 260)
+        Me.ClientSize = New System.Drawing.Size(640, 260)
         Me.Controls.Add(Me.LB_object)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.TS)

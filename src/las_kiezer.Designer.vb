@@ -50,9 +50,9 @@ Partial Class las_kiezer
         'TB_ok
         '
         Me.TB_ok.Image = My.Resources.Resources.ok
-        Me.TB_ok.Location = New System.Drawing.Point(320, 45)
+        Me.TB_ok.Location = New System.Drawing.Point(300, 45)
         Me.TB_ok.Name = "TB_ok"
-        Me.TB_ok.Size = New System.Drawing.Size(90, 23)
+        Me.TB_ok.Size = New System.Drawing.Size(110, 23)
         Me.TB_ok.TabIndex = 8
         Me.TB_ok.Text = "Ok"
         Me.TB_ok.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
