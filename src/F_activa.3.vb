@@ -211,6 +211,8 @@ Partial Public Class F_activa
         cum_afs_c.Visible = True
         afs.Visible = False
         afs_bak.Visible = False
+        afs_c.Visible = F_kolom.com_afs_lj.Checked
+        afs_bak_c.Visible = F_kolom.com_afs_vj.Checked
         ingebruik.Visible = False
         ingebruik_c.Visible = True
         My.Settings.fiscom = "c"

@@ -17,6 +17,11 @@ Partial Public Class F_activa
         cum_afs_c.Visible = True
         ingebruik.Visible = True
         ingebruik_c.Visible = True
+        ' This year's and last year's depreciation show again as ticked in F_kolom.
+        afs.Visible = F_kolom.fisc_afs_lj.Checked
+        afs_c.Visible = F_kolom.com_afs_lj.Checked
+        afs_bak.Visible = F_kolom.Fisc_afs_vj.Checked
+        afs_bak_c.Visible = F_kolom.com_afs_vj.Checked
         ' The chosen column view is stored as "fc".
         My.Settings.fiscom = "fc"
     End Sub
@@ -38,6 +43,8 @@ Partial Public Class F_activa
         afs_bak_c.Visible = False
         ingebruik.Visible = True
         ingebruik_c.Visible = False
+        afs.Visible = F_kolom.fisc_afs_lj.Checked
+        afs_bak.Visible = F_kolom.Fisc_afs_vj.Checked
         ' The fiscal-only view is stored as "f" and hides every commercial column.
         My.Settings.fiscom = "f"
     End Sub

@@ -198,11 +198,18 @@ Public Class Register2Tests
                                  Assert.Equal("boekhouding@klant.nl", k.Txt_mailadres.Text)
                                  k.Txt_mailserver.Text = "smtp.klant.nl"
                                  k.fisc_afs_lj.Checked = True
+                                 k.com_afs_lj.Checked = True
                                  k.woz_cor.Checked = True
                                  k.BT_ok.PerformClick()
                              End Sub)
                      a.ME_Kolommen.PerformClick()
                      zichtbaar.AddRange({a.afs.Visible, a.woz_cor.Visible, a.afs_c.Visible})
+                     ' A view hides the other side's columns; the next view shows them again as ticked.
+                     a.TB_com.PerformClick()
+                     a.TB_fiscaal.PerformClick()
+                     zichtbaar.Add(a.afs.Visible)
+                     a.TB_fisc_com.PerformClick()
+                     zichtbaar.Add(a.afs_c.Visible)
                      ' A right click on the column header opens the same dialog.
                      Dialoog(Sub(f)
                                  CType(f, mitaro.F_kolom).fisc_afs_lj.Checked = False
@@ -214,7 +221,7 @@ Public Class Register2Tests
                      Next
                      zichtbaar.AddRange({a.afs.Visible, a.woz_cor.Visible})
                  End Sub)
-        Assert.Equal({True, True, False, False, True}, zichtbaar.ToArray)
+        Assert.Equal({True, True, True, True, True, False, True}, zichtbaar.ToArray)
         Assert.Equal("smtp.klant.nl|boekhouding@klant.nl", mitaro.My.Settings.mailserver & "|" & mitaro.My.Settings.mailadres)
     End Sub
 
