@@ -469,14 +469,15 @@ Partial Public Class F_activa
         By_id = adgv.CurrentRow.Cells(0).Value.ToString()
 
         If splits.ShowDialog <> DialogResult.Cancel Then
-            update_database()
             nieuwId = 0
             ' The split record is taken to be the one with the highest id. The note and the
-            ' aantekening year are attached to that record.
-            nieuwId = ExecuteSQLReturn("select max(id) from activa")
-            ExecuteSQL("insert into opmerkingen (activaid, jaar, opm, soort) values (" & nieuwId.ToString & " , '" & T_jaar.Text & "' , '" & Replace(splits.sysaant, "'", "''") & "', 'S')")
+            ' aantekening year are attached to that record, once it is saved.
+            If update_database() Then
+                nieuwId = ExecuteSQLReturn("select max(id) from activa")
+                ExecuteSQL("insert into opmerkingen (activaid, jaar, opm, soort) values (" & nieuwId.ToString & " , '" & T_jaar.Text & "' , '" & Replace(splits.sysaant, "'", "''") & "', 'S')")
 
-            ExecuteSQL("update activa set aantekening = '" & T_jaar.Text & "' where id = " & nieuwId.ToString & "")
+                ExecuteSQL("update activa set aantekening = '" & T_jaar.Text & "' where id = " & nieuwId.ToString & "")
+            End If
 
             init_view()
             findrow(nieuwId)
@@ -589,11 +590,9 @@ Partial Public Class F_activa
         By_id = adgv.CurrentRow.Cells(0).Value.ToString
 
         If F_desinvesteer.ShowDialog <> DialogResult.Cancel Then
-            update_database()
-
             ' Disposing of an object copies its disposal date (cell 13) to every asset whose
-            ' gebouw equals the object's gebouw.
-            If adgv.CurrentRow.Cells(1).Value = 1 Then
+            ' gebouw equals the object's gebouw, once the object's own date is saved.
+            If update_database() AndAlso adgv.CurrentRow.Cells(1).Value = 1 Then
                 ExecuteSQL("UPDATE activa SET Dd_desinvest = '" & adgv.CurrentRow.Cells(13).Value.ToString & "' " & "where gebouw = " & adgv.CurrentRow.Cells(4).Value & "")
             End If
 

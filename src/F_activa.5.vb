@@ -16,9 +16,11 @@ Partial Public Class F_activa
         splitsActiva()
     End Sub
 
-    Sub update_database()
+    ''' <summary>Saves NAW and activa; False when the activa rows could not be saved (the error is shown).</summary>
+    Function update_database() As Boolean
 
         Validate()
+        update_database = True
 
         Try
             NAWBindingSource.EndEdit()
@@ -31,9 +33,10 @@ Partial Public Class F_activa
             ActivaTableAdapter.Update(LasDataSet.activa)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Fout")
+            update_database = False
         End Try
 
-    End Sub
+    End Function
 
     Private Sub WijzActivum()
         If adgv.RowCount <> 0 Then
@@ -51,18 +54,21 @@ Partial Public Class F_activa
             wie_kiest = "wijzig_item"
             If F_Wijzig_item.ShowDialog <> Windows.Forms.DialogResult.Cancel Then
 
-                update_database()
+                ' A failed save leaves the linked rows and WOZ values alone; init_view shows what
+                ' the database holds.
+                If update_database() Then
 
-                nieuwe_status = adgv.CurrentRow.Cells(1).Value.ToString
-                If vorige_status = "1" And vorige_status <> nieuwe_status Then
-                    ExecuteSQL("update activa set gebouw = id where gebouw = " & adgv.CurrentRow.Cells(4).Value & "")
-                    ExecuteSQL("delete from woz where middel = " & adgv.CurrentRow.Cells(4).Value & "")
-                End If
+                    nieuwe_status = adgv.CurrentRow.Cells(1).Value.ToString
+                    If vorige_status = "1" And vorige_status <> nieuwe_status Then
+                        ExecuteSQL("update activa set gebouw = id where gebouw = " & adgv.CurrentRow.Cells(4).Value & "")
+                        ExecuteSQL("delete from woz where middel = " & adgv.CurrentRow.Cells(4).Value & "")
+                    End If
 
-                nieuwe_groep = adgv.CurrentRow.Cells(2).Value.ToString
-                If vorige_groep <> nieuwe_groep Then
-                    nieuwe_groep = Replace(nieuwe_groep, "'", "''")
-                    ExecuteSQL("UPDATE activa SET groep = '" & nieuwe_groep & "' where gebouw = " & vorige_gebouw & "")
+                    nieuwe_groep = adgv.CurrentRow.Cells(2).Value.ToString
+                    If vorige_groep <> nieuwe_groep Then
+                        nieuwe_groep = Replace(nieuwe_groep, "'", "''")
+                        ExecuteSQL("UPDATE activa SET groep = '" & nieuwe_groep & "' where gebouw = " & vorige_gebouw & "")
+                    End If
                 End If
 
                 init_view()
@@ -89,6 +95,8 @@ Partial Public Class F_activa
         Dim nieuwe_status
         Dim nieuwe_groep
 
+        ' As in WijzActivum: with no rows there is no current asset to edit.
+        If adgv.RowCount = 0 Then Exit Sub
         By_id = adgv.CurrentRow.Cells(0).Value.ToString
         vorige_groep = adgv.CurrentRow.Cells(2).Value.ToString
         vorige_gebouw = adgv.CurrentRow.Cells(4).Value.ToString

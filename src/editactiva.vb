@@ -21,6 +21,10 @@ Public Class editactiva
     Friend rij As String
     Friend str As String
     Friend wijzigingen As Boolean
+    ' The values of str's ? parameters, and the log and link statements that run only once the
+    ' update itself has been written.
+    Friend waarden As New List(Of Object)
+    Friend uitgesteld As New List(Of String)
 
     Private Sub avsoms()
         Select Case Txtavs.Text
@@ -45,15 +49,18 @@ Public Class editactiva
     End Sub
     Private Sub bepaal_wijzigingen()
         str = ""
+        waarden.Clear()
+        uitgesteld.Clear()
         If cTxtavs <> Txtavs.Text Then                              'Activasoort
-            str += ", gb_gw = '" & Txtavs.Text & "'"
+            str += ", gb_gw = ?"
+            waarden.Add(Txtavs.Text)
             logfile("AvS", cTxtavs, Txtavs.Text)
 
             If cTxtavs = "1" And Not (Txtavs.Text = cTxtavs) Then
-                general.ExecuteSQL("update activa set gebouw = id where gebouw = " & cTxtkoppeling)
+                uitgesteld.Add("update activa set gebouw = id where gebouw = " & cTxtkoppeling)
             End If
             If Not (Txtavs.Text = cTxtavs) And cTxtavs = "2" Then
-                general.ExecuteSQL("update activa set gebouw = id where id = " & F_activa.adgv.CurrentRow.Cells(0).Value.ToString)
+                uitgesteld.Add("update activa set gebouw = id where id = " & F_activa.adgv.CurrentRow.Cells(0).Value.ToString)
             End If
         End If
         If cTxtdatinvest <> Txtdatinvest.Text Then                  'datum investering
@@ -175,7 +182,10 @@ Public Class editactiva
                 Exit Sub
             End If
             str = "update activa set " & Strings.Right(str, Len(str) - 1)
-            general.ExecuteSQL(str & " where id = " & F_activa.adgv.CurrentRow.Cells(0).Value.ToString & "")
+            general.ExecuteSQL(str & " where id = " & F_activa.adgv.CurrentRow.Cells(0).Value.ToString & "", waarden.ToArray())
+            For Each sql As String In uitgesteld
+                general.ExecuteSQL(sql)
+            Next
             Me.DialogResult = Windows.Forms.DialogResult.OK
             Me.Close()
             Me.Dispose()
@@ -212,9 +222,10 @@ Public Class editactiva
     End Sub
     Private Sub K_kop_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles K_kop.Click
         KoppelGebouw.activa_id = F_activa.By_id
-        KoppelGebouw.ShowDialog()
-        txtkopoms.Text = general.ExecuteSQLReturn("select middel from activa where id = " & KoppelGebouw.DGV.CurrentRow.Cells(0).Value & "")
-        Txtkoppeling.Text = general.ExecuteSQLReturn("select id from activa where id = " & KoppelGebouw.DGV.CurrentRow.Cells(0).Value & "")
+        If KoppelGebouw.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            txtkopoms.Text = general.ExecuteSQLReturn("select middel from activa where id = " & KoppelGebouw.DGV.CurrentRow.Cells(0).Value & "")
+            Txtkoppeling.Text = general.ExecuteSQLReturn("select id from activa where id = " & KoppelGebouw.DGV.CurrentRow.Cells(0).Value & "")
+        End If
         txtkopoms.Refresh()
         Txtkoppeling.Refresh()
     End Sub
@@ -226,7 +237,7 @@ Public Class editactiva
         If Len(middel) > 50 Then
             middel = Strings.Left(middel, 50)
         End If
-        general.ExecuteSQL("insert into log (activaid, activaoms, boekjaar, gebruiker, datum, veld, oud, nieuw) values (" & general.DBNum(F_activa.adgv.CurrentRow.Cells(0).Value.ToString) & " , " & general.DBText(middel) & " , " & general.DBText(F_activa.nawdgv.Rows(0).Cells(7).Value.ToString) & " , " & general.DBText(My.User.Name.Substring(My.User.Name.ToString.LastIndexOf("\") + 1)) & " , " & general.DBText(CStr(Now)) & " , " & general.DBText(veld) & " , " & general.DBText(oud) & " , " & general.DBText(nieuw) & ")")
+        uitgesteld.Add("insert into log (activaid, activaoms, boekjaar, gebruiker, datum, veld, oud, nieuw) values (" & general.DBNum(F_activa.adgv.CurrentRow.Cells(0).Value.ToString) & " , " & general.DBText(middel) & " , " & general.DBText(F_activa.nawdgv.Rows(0).Cells(7).Value.ToString) & " , " & general.DBText(My.User.Name.Substring(My.User.Name.ToString.LastIndexOf("\") + 1)) & " , " & general.DBText(CStr(Now)) & " , " & general.DBText(veld) & " , " & general.DBText(oud) & " , " & general.DBText(nieuw) & ")")
     End Sub
 
     '   Validatie ********

@@ -91,6 +91,17 @@ Public Class RegisterTests
                                          End Sub)
                      a.TB_wijzig_activum.PerformClick()
                      naam = a.adgv.CurrentRow.Cells(3).Value.ToString
+                     ' A save the database refuses is shown, and the group is not renamed after it.
+                     general.ExecuteSQL("CREATE TRIGGER weiger BEFORE UPDATE OF Middel ON activa BEGIN SELECT RAISE(ABORT, 'geweigerd'); END")
+                     a.findrow(pand)
+                     Dialogen.Beantwoord(Sub(f)
+                                             Dialogen.Beantwoord(Kies("Goodwill"))
+                                             CType(f, mitaro.F_Wijzig_item).K_groep.PerformClick()
+                                             Dialogen.Beantwoord(Ok())
+                                             CType(f, mitaro.F_Wijzig_item).TB_toevoegen.PerformClick()
+                                         End Sub)
+                     a.TB_wijzig_activum.PerformClick()
+                     general.ExecuteSQL("DROP TRIGGER weiger")
                  End Sub)
         Assert.Equal("Foutieve invoer, svp een bedrag invoeren ", fout)
         Assert.Equal("Draaibank", naam)
@@ -100,9 +111,13 @@ Public Class RegisterTests
 
     <Fact>
     Public Sub Wijzigen_in_het_eerste_boekjaar_via_editactiva()
-        Dim soort As String = ""
+        Dim soort As String = "", koppeling As String = "", datum As New List(Of String)
         Register(Sub(a)
                      general.ExecuteSQL("UPDATE NAW SET boekjaar1 = jaar")
+                     ' With no rows shown there is nothing to edit.
+                     a.Middelah.Text = "Kraan"
+                     a.TB_wijzig_activum.PerformClick()
+                     a.Middelah.Text = ""
                      a.findrow(machine)
                      a.adgv.CurrentRow.Cells(15).Value = "1"
                      Dialogen.Beantwoord(Sub(f)
@@ -110,6 +125,16 @@ Public Class RegisterTests
                                              Dialogen.Beantwoord(Kies("2"))
                                              e.K_avs.PerformClick()
                                              soort = e.Txtavsoms.Text
+                                             Dialogen.Beantwoord(Annuleer())
+                                             e.K_kop.PerformClick()
+                                             koppeling = e.Txtkoppeling.Text
+                                             ' A refused date saves nothing and logs nothing.
+                                             Dim investering = e.Txtdatinvest.Text
+                                             e.Txtdatinvest.Text = "1-12-2008"
+                                             Dialogen.Beantwoord(Ok(datum))
+                                             e.TB_toevoegen.PerformClick()
+                                             datum.Add(general.ExecuteSQLReturn("SELECT count(*) FROM log"))
+                                             e.Txtdatinvest.Text = investering
                                              Dialogen.Beantwoord(Kies(pand.ToString))
                                              e.K_kop.PerformClick()
                                              Dialogen.Beantwoord(Kies("Gebouwen"))
@@ -120,6 +145,8 @@ Public Class RegisterTests
                      a.TB_wijzig_activum.PerformClick()
                  End Sub)
         Assert.Equal("Behorend tot gebouw", soort)
+        Assert.Equal(machine.ToString, koppeling)
+        Assert.Equal({"De ingebruikdatum moet groter of gelijk zijn aan de investeringsdatum", "0"}, datum.ToArray)
         Assert.Equal("2,Gebouwen," & pand & ",1", Waarde("SELECT gb_gw, Groep, gebouw, ondergrond FROM activa WHERE id = ?", machine))
         Assert.Equal("AvS|groep|willekeurige afs|gekoppeld aan", Waarde("SELECT veld FROM log WHERE activaid = ? ORDER BY id", machine))
     End Sub
@@ -183,8 +210,19 @@ Public Class RegisterTests
 
     <Fact>
     Public Sub Desinvesteren_weigert_een_foute_datum()
-        Dim fout As String = ""
+        Dim fout As String = "", geweigerd As String = Nothing
         Register(Sub(a)
+                     ' A disposal the database refuses is not copied to the object's rows.
+                     general.ExecuteSQL("CREATE TRIGGER weiger BEFORE UPDATE OF Middel ON activa BEGIN SELECT RAISE(ABORT, 'geweigerd'); END")
+                     a.findrow(pand)
+                     Dialogen.Beantwoord(Sub(f)
+                                             Dialogen.Beantwoord(Ok())
+                                             CType(f, mitaro.F_desinvesteer).Txtdatdes.Text = "1-10-2008"
+                                             CType(f, mitaro.F_desinvesteer).TB_toevoegen.PerformClick()
+                                         End Sub)
+                     a.TB_desinvesteren.PerformClick()
+                     general.ExecuteSQL("DROP TRIGGER weiger")
+                     geweigerd = general.ExecuteSQLReturn("SELECT Dd_desinvest FROM activa WHERE id = " & pand)
                      a.findrow(pand)
                      Dialogen.Beantwoord(Sub(f)
                                              Dim d = CType(f, mitaro.F_desinvesteer)
@@ -197,6 +235,7 @@ Public Class RegisterTests
                                          End Sub)
                      a.TB_desinvesteren.PerformClick()
                  End Sub)
+        Assert.Equal("", geweigerd)
         Assert.Equal("Foutieve invoer, svp een geldige datum invoeren ", fout)
         Assert.Equal("15-10-2008,180000", Waarde("SELECT Dd_desinvest, Bedragdesinv FROM activa WHERE id = ?", pand))
     End Sub
