@@ -63,8 +63,9 @@ Public Class Menu
                 My.Settings.mailserver = "notes02.renbedor.example"
             End If
             If My.Settings.mailadres.ToString = "" Then
-                ' Mid from position 5 drops the first four characters of the Windows user name.
-                My.Settings.mailadres = Mid(My.User.Name.ToString(), 5) & "@renbedor.example"
+                ' Mid after the last backslash drops the domain of the Windows user name
+                ' ("DOMEIN\gebruiker").
+                My.Settings.mailadres = Mid(My.User.Name.ToString(), InStrRev(My.User.Name.ToString(), "\") + 1) & "@renbedor.example"
             End If
             My.Settings.Save()
         End If
@@ -103,9 +104,9 @@ Public Class Menu
         fBrowse.FilterIndex = 1
 
         If fBrowse.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            ' EndsWith is case-sensitive, so a name ending in ".LAS" is refused here. A refused
-            ' choice reopens the picker, and Cancel ends the loop.
-            If fBrowse.FileName.EndsWith(".las") = True Or fBrowse.FileName.EndsWith(".lasbak") Then
+            ' The extension is compared without regard to case, as open_av does, so ".LAS" is
+            ' taken too. A refused choice reopens the picker, and Cancel ends the loop.
+            If fBrowse.FileName.EndsWith(".las", StringComparison.OrdinalIgnoreCase) = True Or fBrowse.FileName.EndsWith(".lasbak", StringComparison.OrdinalIgnoreCase) Then
                 activapath = fBrowse.FileName
                 open_av()
             Else
