@@ -102,6 +102,8 @@ Partial Public Class F_activa
 
     End Sub
 
+    Private vet As Font
+
     Private Sub adgv_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles adgv.CellFormatting
 
 
@@ -147,12 +149,14 @@ Partial Public Class F_activa
         adgv.Rows(e.RowIndex).Cells(27).Value = 1 Then
             e.CellStyle.BackColor = Color.Khaki
         End If
-        ' Bold marks a row where this date differs from column 5.
+        ' Bold marks a row where this date differs from column 5; one bold font serves every cell.
         If e.ColumnIndex = adgv.Columns.Item(6).Index AndAlso adgv.Rows(e.RowIndex).Cells(5).Value <> adgv.Rows(e.RowIndex).Cells(6).Value Then
-            e.CellStyle.Font = New Font(e.CellStyle.Font, FontStyle.Bold)
+            If vet Is Nothing Then vet = New Font(e.CellStyle.Font, FontStyle.Bold)
+            e.CellStyle.Font = vet
         End If
         If e.ColumnIndex = adgv.Columns.Item(29).Index AndAlso adgv.Rows(e.RowIndex).Cells(5).Value <> adgv.Rows(e.RowIndex).Cells(29).Value Then
-            e.CellStyle.Font = New Font(e.CellStyle.Font, FontStyle.Bold)
+            If vet Is Nothing Then vet = New Font(e.CellStyle.Font, FontStyle.Bold)
+            e.CellStyle.Font = vet
         End If
 
     End Sub

@@ -61,6 +61,10 @@ Partial Public Class F_activa
                                 If adgv.Rows(x).Cells(10).Value + adgv.Rows(x).Cells(11).Value = adgv.Rows(x).Cells(23).Value Then
                                     adgv.Rows(x).Cells(22).Value = 0
                                 End If
+                                ' As for case "0": past the ten years the rate is 0, not negative.
+                                If adgv.Rows(x).Cells(22).Value < 0 Then
+                                    adgv.Rows(x).Cells(22).Value = 0
+                                End If
                             End If
                         End If
                 End Select

@@ -377,7 +377,7 @@ Partial Public Class F_activa
             '  die na te lopen regel is nodig in verband met herstellen van de
             '  positionering van de dgv na verwijderen van een activum
 
-            If adgv.CurrentRow.Index > 1 Then
+            If adgv.CurrentRow.Index > 0 Then
                 By_id = adgv(0, adgv.CurrentRow.Index - 1).Value
             End If
 
@@ -619,6 +619,7 @@ Partial Public Class F_activa
             Process.Start("http://www.assetdocs.example/drupal/Faq/A10")
             Cursor = Cursors.Default
         Catch
+            Cursor = Cursors.Default
             MsgBox("Waarschijnlijk is er GEEN internetverbinding", MsgBoxStyle.Information, "website niet gevonden")
         End Try
 

@@ -95,6 +95,8 @@ Public Class Kostenplaats
     End Sub
     Private Sub vul_grid()
         DGV.DataSource = general.CreateDataTable("Select * from kostenplaats order by code asc")
+        ' A new table brings new columns, which need the layout again.
+        opmaak_grid()
         ' Runs after every reload, so the edit and delete buttons follow the current row count.
         If DGV.RowCount > 0 Then
             TS_del.Enabled = True

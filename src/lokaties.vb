@@ -79,6 +79,8 @@ Public Class lokaties
     Private Sub vul_grid()
         ' Edit and delete are disabled on an empty grid because both read the current row.
         DGV.DataSource = CreateDataTable("Select * from lokatie order by code asc")
+        ' A new table brings new columns, which need the layout again.
+        opmaak_grid()
         If DGV.RowCount > 0 Then
             TS_del.Enabled = True
             TS_wijzig.Enabled = True

@@ -79,6 +79,7 @@ Public Class vierwkntabel
         conn.Open()
         comand = New OleDbCommand(sqlText, conn)
         str = Convert.ToString(comand.ExecuteScalar)
+        conn.Close()
         Return str
 
     End Function
