@@ -278,6 +278,8 @@ Partial Public Class F_activa
 
     Private Sub me_WijzigGroep_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles me_WijzigGroep.Click
         Dim oudeGroep, nieuweGroep As Object
+        ' With no rows there is no current asset whose group could change.
+        If adgv.RowCount = 0 Then Exit Sub
         By_id = adgv.CurrentRow.Cells(0).Value.ToString
         oudeGroep = adgv.CurrentRow.Cells(2).Value.ToString()
 
@@ -628,6 +630,7 @@ Partial Public Class F_activa
     Private Sub TB_koppeling_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TB_koppeling.Click, KoppelActivumTsm.Click
         ' eerst controleren of er gekoppeld kan worden - er moet toch wel min 1 gebouw zijn!!
         '===================================================================================
+        If adgv.RowCount = 0 Then Exit Sub
         If Val(ExecuteSQLReturn("select sum(gb_gw) from activa where gb_gw = '1'")) = 0 Then
             F_afs_dialog.Text = "Koppelen activum"
             F_afs_dialog.label1.Text = "Er zijn nog geen objecten waaraan gekoppeld kan worden"

@@ -39,6 +39,10 @@ Public Class Register2Tests
         Dim grid As String = ""
         InRegister(pad, Sub(a)
                      general.ExecuteSQL("INSERT INTO grtbk (groep, vw, bal) VALUES ('Machines', '4100', '0200')")
+                     ' With no rows shown there is no group to change.
+                     a.Middelah.Text = "Kraan"
+                     a.me_WijzigGroep.PerformClick()
+                     a.Middelah.Text = ""
                      a.findrow(machine)
                      Dialoog(Sub(f)
                                  Dim w = CType(f, mitaro.F_w_groep)
@@ -63,6 +67,11 @@ Public Class Register2Tests
         Staat()
         Dim gekoppeld As String = ""
         InRegister(pad, Sub(a)
+                     a.findrow(verbouwing)
+                     ' Koppel stays enabled when a filter then shows no rows; it links nothing.
+                     a.Middelah.Text = "Kraan"
+                     a.TB_koppeling.PerformClick()
+                     a.Middelah.Text = ""
                      a.findrow(verbouwing)
                      Dialoog(Sub(f)
                                  Dim k = CType(f, mitaro.F_K_gebouw)
