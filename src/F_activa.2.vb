@@ -202,7 +202,8 @@ Partial Public Class F_activa
         Select Case e.KeyCode
             Case Keys.Enter
                 ' This uses the same column mapping as the double-click handler; keep the two in
-                ' step.
+                ' step. With no rows there is no cell to act on.
+                If adgv.RowCount = 0 Then Exit Sub
                 If adgv.CurrentCell.ColumnIndex = 30 Then
                     aantekening()
                 ElseIf adgv.CurrentCell.ColumnIndex = 31 Then

@@ -117,6 +117,7 @@ Public Class RegisterTests
                      ' With no rows shown there is nothing to edit.
                      a.Middelah.Text = "Kraan"
                      a.TB_wijzig_activum.PerformClick()
+                     GetType(mitaro.F_activa).GetMethod("adgv_KeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(a, {a.adgv, New KeyEventArgs(Keys.Enter)})
                      a.Middelah.Text = ""
                      a.findrow(machine)
                      a.adgv.CurrentRow.Cells(15).Value = "1"
