@@ -1,13 +1,15 @@
 ''' <summary>
 ''' Wijzigt het huidige activum van F_activa: de velden van editactiva zonder cumulatieven,
 ''' koppeling en desinvestering. Elke wijziging gaat in de rij van de grid (update_database van
-''' F_activa slaat die op) en in de log, zoals editactiva logt.
+''' F_activa slaat die op) en, zodra die is opgeslagen, in de log, zoals editactiva logt.
 ''' </summary>
 Public Class F_Wijzig_item
     ' Per veld, in de volgorde van velden(): de kolom van F_activa.adgv en de naam in de log.
     Private ReadOnly kol() As Integer = {3, 2, 1, 5, 6, 29, 7, 10, 8, 9, 11, 12, 27, 25}
     Private ReadOnly naam() As String = {"activum", "groep", "AvS", "datum investering", "fiscaal ingebruik", "com. ingebruik", "bedrag investering", "HIR", "afs fisc", "afs com", "restwaarde fisc", "restwaarde com", "willekeurige afs", "herwaardering"}
     Private oud(13) As String
+    ' De logregels van de laatste wijziging; F_activa schrijft ze zodra de rij is opgeslagen.
+    Friend Shared logregels As New List(Of Object())
 
     Private Function velden() As Control()
         Return New Control() {TXTomschrijving, T_groep, CB_soort, Txtdatinvest, Txtdatingebr, Txtcomingebr, Txtaanschaf, txthir, Txtpercfisc, Txtperccom, txtrwfisc, txtrwcom, Cbwa, Cbherw}
@@ -56,9 +58,10 @@ Public Class F_Wijzig_item
 
     Protected Overridable Sub opslaan()
         Dim rij As DataRowView = F_activa.adgv.CurrentRow.DataBoundItem
+        logregels.Clear()
         For i As Integer = 0 To 13
             If tekst(i) <> oud(i) Then
-                ExecuteSQL("insert into log (activaid, activaoms, boekjaar, gebruiker, datum, veld, oud, nieuw) values (?, ?, ?, ?, ?, ?, ?, ?)", rij("id"), Strings.Left(rij("Middel").ToString, 50), F_activa.T_jaar.Text, My.User.Name.Substring(My.User.Name.LastIndexOf("\") + 1), Now, naam(i), oud(i), tekst(i))
+                logregels.Add(New Object() {rij("id"), Strings.Left(rij("Middel").ToString, 50), F_activa.T_jaar.Text, My.User.Name.Substring(My.User.Name.LastIndexOf("\") + 1), Now, naam(i), oud(i), tekst(i)})
                 rij(kolom(i)) = waarde(i)
             End If
         Next

@@ -54,9 +54,12 @@ Partial Public Class F_activa
             wie_kiest = "wijzig_item"
             If F_Wijzig_item.ShowDialog <> Windows.Forms.DialogResult.Cancel Then
 
-                ' A failed save leaves the linked rows and WOZ values alone; init_view shows what
-                ' the database holds.
+                ' A failed save writes no log and leaves the linked rows and WOZ values alone;
+                ' init_view shows what the database holds.
                 If update_database() Then
+                    For Each regel As Object() In F_Wijzig_item.logregels
+                        ExecuteSQL("insert into log (activaid, activaoms, boekjaar, gebruiker, datum, veld, oud, nieuw) values (?, ?, ?, ?, ?, ?, ?, ?)", regel)
+                    Next
 
                     nieuwe_status = adgv.CurrentRow.Cells(1).Value.ToString
                     If vorige_status = "1" And vorige_status <> nieuwe_status Then

@@ -107,6 +107,7 @@ Public Class RegisterTests
         Assert.Equal("Draaibank", naam)
         Assert.Equal("Draaibank,12000,Goodwill|Pand,200000,Gebouwen|Aanbouw,50000,Gebouwen|Goodwill,40000,Goodwill", Waarde("SELECT Middel, Aanschaf, Groep FROM activa ORDER BY id"))
         Assert.Equal("activum,Machine,Draaibank|groep,Machines,Goodwill|bedrag investering,10000,00,12000", Waarde("SELECT veld, oud, nieuw FROM log WHERE activaid = ? ORDER BY id", machine))
+        Assert.Equal("", Waarde("SELECT veld FROM log WHERE activaid = ?", pand))
     End Sub
 
     <Fact>
