@@ -1,5 +1,24 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class F_activa
     Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        ' The components container is disposed only on an explicit Dispose call. On the finalizer
+        ' path disposing is False, and the managed objects it holds may already have been
+        ' finalized. components can be Nothing when no designer component registered with it,
+        ' which is why it is checked first.
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        ' The base call runs whether or not components existed, so the form's window handle and
+        ' child controls are always released.
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
 
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
@@ -1939,4 +1958,174 @@ Partial Class F_activa
         Me.PerformLayout()
 
     End Sub
+
+    Friend WithEvents wozwaarde As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ondergrond As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents belegging As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ingebruik_c As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Middelah As System.Windows.Forms.TextBox
+    Friend WithEvents ME_hisafs As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator13 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator12 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MEkostenplaatsen As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MElokaties As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator15 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator14 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents groepah As System.Windows.Forms.TextBox
+    Friend WithEvents invesah As System.Windows.Forms.TextBox
+    Friend WithEvents Lmiddel As System.Windows.Forms.Label
+    Friend WithEvents Lgroep As System.Windows.Forms.Label
+    Friend WithEvents Linvestering As System.Windows.Forms.Label
+    Friend WithEvents LasDataSet As mitaro.lasDataSet
+    Friend WithEvents NAWBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents NAWTableAdapter As mitaro.lasDataSetTableAdapters.NAWTableAdapter
+    Friend WithEvents ActivaBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ActivaTableAdapter As mitaro.lasDataSetTableAdapters.activaTableAdapter
+    Friend WithEvents adgv As System.Windows.Forms.DataGridView
+    Friend WithEvents WozBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents WozTableAdapter As mitaro.lasDataSetTableAdapters.WozTableAdapter
+    Friend WithEvents wozdgv As System.Windows.Forms.DataGridView
+    Friend WithEvents T_naam As System.Windows.Forms.TextBox
+    Friend WithEvents T_adres As System.Windows.Forms.TextBox
+    Friend WithEvents T_pc As System.Windows.Forms.TextBox
+    Friend WithEvents T_wpl As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox4 As System.Windows.Forms.TextBox
+    Friend WithEvents NAWBindingSource1 As System.Windows.Forms.BindingSource
+    Friend WithEvents nawdgv As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridViewImageColumn1 As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents ActivagroepBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Activa_groepTableAdapter As mitaro.lasDataSetTableAdapters.activa_groepTableAdapter
+    Friend WithEvents BindingNavigator1 As System.Windows.Forms.BindingNavigator
+    Friend WithEvents BindingNavigatorCountItem2 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents BindingNavigatorMoveFirstItem2 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorPositionItem2 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents BindingNavigatorSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorMoveLastItem2 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents TB_activum_toev As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator8 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents TB_wijzig_activum As System.Windows.Forms.ToolStripButton
+    Friend WithEvents N_verw_activa As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents TB_woz As System.Windows.Forms.ToolStripButton
+    Friend WithEvents TB_koppeling As System.Windows.Forms.ToolStripButton
+    Friend WithEvents TB_ovz_kop As System.Windows.Forms.ToolStripButton
+    Friend WithEvents T_afsdatum As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents bt_ber_afs As System.Windows.Forms.ToolStripButton
+    Friend WithEvents T_jaar As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents middel_jaar As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Waarde_grond As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents W_middel As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents woz As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents jaar As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents eigengebruik As System.Windows.Forms.DataGridViewComboBoxColumn
+    Friend WithEvents woz_id As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn4 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn5 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn6 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn7 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn8 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents afsdatum As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents vj_jaar As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents commercieel As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TB_desinvesteren As System.Windows.Forms.ToolStripButton
+    Friend WithEvents TextBox7 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox6 As System.Windows.Forms.TextBox
+    Friend WithEvents T_volgnr As System.Windows.Forms.TextBox
+    Friend WithEvents T_clientnr As System.Windows.Forms.TextBox
+    Friend WithEvents TB_zoek As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsb_extra As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents ME_CummulatieveAfschrijvingen As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ME_Kolommen As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ME_Verw_Desinvesteringen As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ME_cumafs2006 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents TB_fiscaal As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents TB_com As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents TB_fisc_com As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents TextBox14 As System.Windows.Forms.TextBox
+    Friend WithEvents ToolStripSeparator8 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Tsb_overzichten As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents ME_woz As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ME_investeringen As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents me_Desinvesteringen As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TSB_boekjaar As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents ME_OpenNieuwBoekjaar As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ME_VorigBoekjaar As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ME_StandaardBoekjaar As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator9 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents TB_help As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents me_WijzigGroep As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ME_sam_invest As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TBsplits As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator10 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents TBaantekening As System.Windows.Forms.ToolStripButton
+    Friend WithEvents cm_activa As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ToevoegenActivumTsm As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WijzigenActivumTsm As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VerwijderenActivumTsm As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ZoekenTsm As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DesinvesterenActivumTsm As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents KoppelActivumTsm As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents overzichtkoppelingenTsm As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SplitsRegelTSM As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WOZWwaardeInvoerenTsm As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AantekeningTS As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents me_factuur As System.Windows.Forms.ToolStripButton
+    Friend WithEvents FactuurTSM As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MEnietgekoppeld As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MEOntbrWOZG As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator11 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MEperiodiekeafs As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MEjournaal As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents TextBox5 As System.Windows.Forms.TextBox
+    Friend WithEvents TBnietopslaan As System.Windows.Forms.ToolStripButton
+    Friend WithEvents MEovzaantekeningen As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ME_log As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents id As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents gb_gw As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents groep As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents middel As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents gebouw As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents investering As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ingebruik As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Aanschaf As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents afschper As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents afs_p_c As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents herinvres As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents restwrd As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents rw_c As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Dd_desinvest As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents bedragdesinv As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents filter As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents cum_afs As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents cum_afs_c As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents afs As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents afs_c As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents afs_bak As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents afs_bak_c As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents afsperc_nw As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents bw31122006 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents woz_cor As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents fc As System.Windows.Forms.DataGridViewTextBoxColumn
+
 End Class
