@@ -1,9 +1,4 @@
-Imports System.Data.OleDb
-Imports CrystalDecisions.Shared
-Imports CrystalDecisions.CrystalReports.Engine
-
 Partial Public Class F_activa
-    Inherits System.Windows.Forms.Form
 
     Private Sub aantekening()
         ' With no rows there is nothing to annotate.
@@ -288,43 +283,96 @@ Partial Public Class F_activa
         End Select
     End Sub
 
-    Sub afschrijvingen()
-        afs_datum = Convert.ToDateTime(T_afsdatum.Text)
-        ' This is 31 December of the previous year: a period end of 30-6-2010 gives 31-12-2009.
-        afs_datum_vj = "31-12-" + afs_datum.Year.ToString
-        afs_datum_vj = afs_datum_vj.AddYears(-1)
+    Private Sub factuurw()
+        If adgv.RowCount = 0 Then Exit Sub
+        Factuur.ShowDialog()
+    End Sub
 
-        ' From 2007 on, the 31-12-2006 book value and the new percentages are calculated before
-        ' the depreciation, in that order, and the check dialog follows.
-        Select Case afs_datum.Year
-            Case Is <= 2006
-                filterinit(T_afsdatum.Text) : bereken_afschrijvingen()
-            Case Is >= 2007
-                filterinit(T_afsdatum.Text) : bereken_bw31122006() : bereken_afsperc_nw() : bereken_afschrijvingen()
-                F_toets_bdmwaarde.ShowDialog()
+    Private Sub invesah_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles invesah.KeyPress
+        Select Case e.KeyChar
+            ' Digits, backspace (8) and the period (46) are let through.
+            Case "0"c To "9"c, Convert.ToChar(8), Convert.ToChar(46)
+                e.KeyChar.ToString()
+            Case Else
+                ' Clearing KeyChar drops the key.
+                e.KeyChar = Nothing
         End Select
+    End Sub
+
+    Private Sub filter_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Middelah.TextChanged, groepah.TextChanged, invesah.TextChanged
+        Dim z As String
+
+        ' The year filter applies only once four characters are typed. Shorter input filters on
+        ' name and group alone.
+        If Len(invesah.Text) = 4 Then
+            z = " and investering >= #1/1/" & invesah.Text & "# and investering <= #12/31/" & invesah.Text & "# "
+        Else
+            z = ""
+        End If
+        ' Single quotes are doubled so the typed text stays inside the filter's string literals.
+        ActivaBindingSource.Filter = "Middel like '%" & Replace(Middelah.Text, "'", "''") & "%' and groep like '%" & Replace(groepah.Text, "'", "''") & "%'" & z
+    End Sub
+
+    Private Sub filter_leeg()
+        groepfilter = groepah.Text
+        jaarfilter = invesah.Text
+        middelfilter = Middelah.Text
+        groepah.Text = ""
+        invesah.Text = ""
+        Middelah.Text = ""
 
     End Sub
 
-    Private Sub bereken_afschrijvingen()
+    Private Sub filter_herstel()
+        groepah.Text = groepfilter
+        invesah.Text = jaarfilter
+        Middelah.Text = middelfilter
+    End Sub
 
-        Dim x As Object = 0
-
-        For i As Object = 0 To adgv.Rows.Count - 1
-            x = Bereken_dagen_jaar(x, i, afs_datum)
-            ' Column 18 is filled only when column 25 is "f", otherwise 0. Column 19 is always
-            ' calculated.
-            If adgv.Rows(i).Cells(25).Value.ToString = "f" Then
-                adgv.Rows(i).Cells(18).Value = afs_per_jaar(x, i)
-            Else
-                adgv.Rows(i).Cells(18).Value = 0
+    Private Sub zoeknummer(ByVal zoekid As String)
+        Dim in_row As Integer = 0
+        For in_row = 0 To adgv.Rows.Count - 1
+            If adgv.Item(0, in_row).Value = Val(zoekid) Then
+                adgv.CurrentCell = adgv.Item(3, in_row)
             End If
-
-            x = Bereken_dagen_jaar_c(x, i, afs_datum)
-            adgv.Rows(i).Cells(19).Value = afs_per_jaar_c(x, i)
-
         Next
-
     End Sub
 
+    ''' <summary>
+    ''' Makes the row with this id the current row, on the description column.
+    ''' </summary>
+    Sub findrow(ByVal id As Object)
+        For Each rij As DataGridViewRow In adgv.Rows
+            If rij.Cells(0).Value.ToString = id.ToString Then
+                adgv.CurrentCell = rij.Cells(3)
+                Exit Sub
+            End If
+        Next
+    End Sub
+
+    Private zoektekst As String = ""
+
+    ''' <summary>
+    ''' Vraagt een tekst en gaat naar het volgende activum (na de huidige rij, zo nodig weer van
+    ''' boven af) waarvan de omschrijving die tekst bevat.
+    ''' </summary>
+    Private Sub zoekstring()
+        ' Mono's InputBox returns "" without asking, so the question is a small form of its own.
+        Dim vraag As New Form With {.Text = "Zoek in de omschrijving naar", .FormBorderStyle = Windows.Forms.FormBorderStyle.FixedToolWindow, .StartPosition = FormStartPosition.CenterParent, .ClientSize = New Size(300, 50)}
+        Dim tekst As New TextBox With {.Text = zoektekst, .Dock = DockStyle.Top}
+        Dim ok As New Button With {.Text = "Ok", .DialogResult = Windows.Forms.DialogResult.OK, .Dock = DockStyle.Bottom}
+        vraag.Controls.AddRange({ok, tekst})
+        vraag.AcceptButton = ok
+        If vraag.ShowDialog() <> Windows.Forms.DialogResult.OK Or tekst.Text = "" Or adgv.RowCount = 0 Then Exit Sub
+        zoektekst = tekst.Text
+        Dim start As Integer = adgv.CurrentCell.RowIndex + 1
+        For n As Integer = 0 To adgv.RowCount - 1
+            Dim rij As DataGridViewRow = adgv.Rows((start + n) Mod adgv.RowCount)
+            If InStr(rij.Cells(3).Value.ToString, zoektekst, CompareMethod.Text) > 0 Then
+                adgv.CurrentCell = rij.Cells(3)
+                Exit Sub
+            End If
+        Next
+        F_afs_dialog.Meld("Zoeken", "Geen activum gevonden met """ & zoektekst & """")
+    End Sub
 End Class

@@ -1,5 +1,43 @@
 Partial Public Class F_activa
-    Inherits System.Windows.Forms.Form
+
+    Sub afschrijvingen()
+        afs_datum = Convert.ToDateTime(T_afsdatum.Text)
+        ' This is 31 December of the previous year: a period end of 30-6-2010 gives 31-12-2009.
+        afs_datum_vj = "31-12-" + afs_datum.Year.ToString
+        afs_datum_vj = afs_datum_vj.AddYears(-1)
+
+        ' From 2007 on, the 31-12-2006 book value and the new percentages are calculated before
+        ' the depreciation, in that order, and the check dialog follows.
+        Select Case afs_datum.Year
+            Case Is <= 2006
+                filterinit(T_afsdatum.Text) : bereken_afschrijvingen()
+            Case Is >= 2007
+                filterinit(T_afsdatum.Text) : bereken_bw31122006() : bereken_afsperc_nw() : bereken_afschrijvingen()
+                F_toets_bdmwaarde.ShowDialog()
+        End Select
+
+    End Sub
+
+    Private Sub bereken_afschrijvingen()
+
+        Dim x As Object = 0
+
+        For i As Object = 0 To adgv.Rows.Count - 1
+            x = Bereken_dagen_jaar(x, i, afs_datum)
+            ' Column 18 is filled only when column 25 is "f", otherwise 0. Column 19 is always
+            ' calculated.
+            If adgv.Rows(i).Cells(25).Value.ToString = "f" Then
+                adgv.Rows(i).Cells(18).Value = afs_per_jaar(x, i)
+            Else
+                adgv.Rows(i).Cells(18).Value = 0
+            End If
+
+            x = Bereken_dagen_jaar_c(x, i, afs_datum)
+            adgv.Rows(i).Cells(19).Value = afs_per_jaar_c(x, i)
+
+        Next
+
+    End Sub
 
     ''' <summary>
     ''' Only rates above 20 (case "0") or 10 (case "3") are recalculated; 20% equals a five-year
@@ -143,7 +181,6 @@ Partial Public Class F_activa
 
     End Sub
 
-
     Private Sub bt_ber_afs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt_ber_afs.Click
         ' ctrldatum rtn True or False
         If general.ctrldatum(T_afsdatum.Text) = False Then
@@ -201,27 +238,6 @@ Partial Public Class F_activa
         End If
     End Sub
 
-    Private Sub com_kolom()
-        ' layout voor de commerciele kolommen
-        Me.TB_fisc_com.Font = New Font(Me.TB_fisc_com.Font, FontStyle.Regular)
-        Me.TB_fiscaal.Font = New Font(Me.TB_fiscaal.Font, FontStyle.Regular)
-        Me.TB_com.Font = New Font(Me.TB_com.Font, FontStyle.Bold)
-        afschper.Visible = False
-        afs_p_c.Visible = True
-        herinvres.Visible = False
-        restwrd.Visible = False
-        rw_c.Visible = True
-        cum_afs.Visible = False
-        cum_afs_c.Visible = True
-        afs.Visible = False
-        afs_bak.Visible = False
-        afs_c.Visible = F_kolom.com_afs_lj.Checked
-        afs_bak_c.Visible = F_kolom.com_afs_vj.Checked
-        ingebruik.Visible = False
-        ingebruik_c.Visible = True
-        My.Settings.fiscom = "c"
-    End Sub
-
     Function controlekoppeling() As Object
         ' controleert gebouw/grond relaties
         Dim aant_mutaties As Double
@@ -237,7 +253,6 @@ Partial Public Class F_activa
         End If
         Return True
     End Function
-
 
     Function controlewoz() As Object
         ' controleert of voor grond een woz-waarde van het boekjaar aanwezig is
@@ -256,169 +271,6 @@ Partial Public Class F_activa
         Return False
 
     End Function
-
-
-    Private Sub F_activa_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-
-        Cursor.Current = Cursors.AppStarting
-        ' Validate commits the cell being edited before EndEdit and Update.
-        Me.Validate()
-        ' Each table is saved in its own Try, so a failure on NAW still lets activa be saved.
-        Try
-            NAWBindingSource.EndEdit()
-            NAWTableAdapter.Update(LasDataSet.NAW)
-        Catch ex As Exception
-            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Fout")
-        End Try
-
-        Try
-            ActivaBindingSource.EndEdit()
-            ActivaTableAdapter.Update(LasDataSet.activa)
-        Catch ex As Exception
-            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Fout")
-        End Try
-
-
-        LasDataSet.AcceptChanges()
-
-        adgv = Nothing
-
-        wozdgv = Nothing
-
-        nawdgv = Nothing
-
-        LasDataSet.Clear()
-
-        F_k_groep.Dispose()
-        Me.Dispose()
-
-    End Sub
-
-    Private Sub F_activa_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Me.Show()
-        If ontwikkeling = False Then
-            MEkostenplaatsen.Visible = False
-        End If
-        If ontwikkeling = False Then
-            MElokaties.Visible = False
-        End If
-        If ontwikkeling = False Then
-            ME_hisafs.Visible = False
-        End If
-
-        'controle extra velden
-        DoesFieldExist("activa", "aantekening", activapath)
-        DoesFieldExist("activa", "factuur", activapath)
-        DateFieldExist("activa", "ingebruik_c", activapath)
-        ME_log.Visible = existTable("log")
-        ' Runs after DateFieldExist so that ingebruik_c exists. Rows without a commercial in-use
-        ' date take the fiscal one.
-        ExecuteSQL("UPDATE activa set ingebruik_c = ingebruik where (ingebruik_c IS NULL)")
-
-        Dim dcol_tekening As New DataGridViewTextBoxColumn
-        dcol_tekening.HeaderText = "Aan tekening"
-        dcol_tekening.Width = 70
-        dcol_tekening.DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
-        ' DataPropertyName binds the added column to the field checked above.
-        dcol_tekening.DataPropertyName = "aantekening"
-        dcol_tekening.Name = "aantekening"
-        adgv.Columns.Add(dcol_tekening)
-
-        Dim dcol_e_document As New DataGridViewTextBoxColumn
-        dcol_e_document.HeaderText = "E-document"
-        dcol_e_document.Width = 80
-        dcol_e_document.DataPropertyName = "factuur"
-        dcol_e_document.Name = "factuur"
-        adgv.Columns.Add(dcol_e_document)
-
-        Me.KeyPreview = True
-        ' Drops the last four characters of the path, e.g. a dot and a three-letter extension.
-        titel = Mid(activapath, 1, Len(activapath) - 4)
-        Me.Text = My.Application.Info.ProductName & "                                             Activastaat " & titel
-
-        ' Cells change only from code, not by typing in the grid.
-        Me.adgv.EditMode = DataGridViewEditMode.EditProgrammatically
-
-        If grondslag = "aw-rw" Then
-            Me.TextBox14.Text = "Grondslag :  aw - rw - hir"
-        Else
-            Me.TextBox14.Text = "Grondslag :  aw - hir"
-        End If
-
-        wozdgv.Visible = False
-        'kolom selectievakjes uitzetten
-        F_kolom.woz_cor.Checked = False
-        F_kolom.afsperc_nw.Checked = False
-        F_kolom.bw31122006.Checked = False
-        F_kolom.Berekening_gebouw.Checked = False
-        F_kolom.com_afs_lj.Checked = False
-        F_kolom.com_afs_vj.Checked = False
-        F_kolom.fc_kolom.Checked = False
-        F_kolom.fisc_afs_lj.Checked = False
-        F_kolom.Fisc_afs_vj.Checked = False
-        'kolommen fc, woz_cor, afsperc_nw, bw31122006
-        woz_cor.Visible = False
-        afsperc_nw.Visible = False
-        bw31122006.Visible = False
-        fc.Visible = False
-        'verstopte kolommen
-        afs.Visible = False
-        afs_c.Visible = False
-        afs_bak.Visible = False
-        afs_bak_c.Visible = False
-
-
-        Dim wc As String = My.Settings.fiscom.ToString
-        ' An empty setting falls back to the fiscal layout. Any other unknown value leaves the
-        ' columns as set above.
-        Select Case wc
-            Case ""
-                fisc_kolom()
-            Case "f"
-                fisc_kolom()
-            Case "c"
-                com_kolom()
-            Case "fc"
-                fisc_com_kolom()
-        End Select
-
-        gb_gw.ToolTipText = "Activa soort"
-        investering.HeaderText = "Datum investering"
-        ingebruik.HeaderText = "Ingebruik fiscaal"
-        ingebruik_c.HeaderText = "Ingebruik commerc"
-        Aanschaf.HeaderText = "Bedrag investering"
-        afschper.HeaderText = "Afs.% fiscaal"
-        afschper.ToolTipText = "Fiscaal afschrijvings percentage"
-        afs_p_c.HeaderText = "Afs.% commerc"
-        afs_p_c.ToolTipText = "Commerciëel afschrijvings percentage"
-        herinvres.HeaderText = "Herinvest. reserve"
-        herinvres.ToolTipText = "Herinvestering reserve"
-        restwrd.HeaderText = "Rw fiscaal"
-        restwrd.ToolTipText = "Residuwaarde fiscaal"
-        rw_c.HeaderText = "Rw commerc"
-        rw_c.ToolTipText = "Residuwaarde commerciëel"
-        bedragdesinv.HeaderText = "Bedrag desinvest."
-        Dd_desinvest.HeaderText = "Datum desinvest."
-        Dd_desinvest.ToolTipText = "Datum desinvestering"
-        cum_afs.HeaderText = "Cum_afs fiscaal"
-        cum_afs.ToolTipText = "cumulatieve afschrijvingen fiscaal, t/m voorgaand boekjaar"
-        cum_afs_c.HeaderText = "Cum_afs commerc"
-        cum_afs_c.ToolTipText = "cumulatieve afschrijvingen commerciëel, t/m voorgaand boekjaar"
-        afs.HeaderText = "Afs fiscaal"
-        afs_c.HeaderText = "Afs commerc"
-
-        gebouw.HeaderText = "Obj ect"
-
-        adgv.ColumnHeadersHeight = 40
-        ingebruik_c.DisplayIndex = 7
-        init_view()
-    End Sub
-
-
-    Private Sub factuurw()
-        If adgv.RowCount = 0 Then Exit Sub
-        Factuur.ShowDialog()
-    End Sub
 
     Private Sub filterinit(ByVal afsdatum As Object)
         afs_datum = afsdatum
@@ -461,5 +313,14 @@ Partial Public Class F_activa
 
     End Sub
 
+    Private Sub T_afsdatum_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles T_afsdatum.DoubleClick
+        T_afsdatum.Text = "31-12-" & Trim(T_jaar.Text)
 
+        bt_ber_afs.PerformClick()
+
+    End Sub
+
+    Private Sub T_afsdatum_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T_afsdatum.TextChanged
+        nawdgv.Rows(0).Cells("afsdatum").Value = T_afsdatum.Text
+    End Sub
 End Class
