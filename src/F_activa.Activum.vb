@@ -1,7 +1,6 @@
 Partial Public Class F_activa
 
     Private Sub N_verw_activa_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles N_verw_activa.Click, VerwijderenActivumTsm.Click
-        Dim antwoord As Object
         If adgv.RowCount = 0 Then
             Exit Sub
         End If
@@ -11,8 +10,7 @@ Partial Public Class F_activa
         F_afs_dialog.TS_annuleren.Visible = True
         F_afs_dialog.TS_ok.Visible = True
         '===================================================
-        antwoord = F_afs_dialog.ShowDialog()
-        If antwoord = "1" Then
+        If F_afs_dialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
             '@ user klikt op OK, dus verwijderen
             If adgv.CurrentRow.Cells(1).Value.ToString = "1" Then
                 '  verwijderen alle woz waarden, alleen als obj
@@ -52,7 +50,6 @@ Partial Public Class F_activa
         By_id = adgv.CurrentRow.Cells(0).Value.ToString()
 
         If splits.ShowDialog <> DialogResult.Cancel Then
-            nieuwId = 0
             ' The split record is taken to be the one with the highest id. The note and the
             ' aantekening year are attached to that record, once it is saved.
             If update_database() Then

@@ -20,20 +20,20 @@ Partial Public Class F_activa
 
     Private Sub bereken_afschrijvingen()
 
-        Dim x As Object = 0
+        Dim dagen As Object = 0
 
         For i As Object = 0 To adgv.Rows.Count - 1
-            x = Bereken_dagen_jaar(x, i, afs_datum)
+            dagen = Bereken_dagen_jaar(dagen, i, afs_datum)
             ' Column 18 is filled only when column 25 is "f", otherwise 0. Column 19 is always
             ' calculated.
             If adgv.Rows(i).Cells(25).Value.ToString = "f" Then
-                adgv.Rows(i).Cells(18).Value = afs_per_jaar(x, i)
+                adgv.Rows(i).Cells(18).Value = afs_per_jaar(dagen, i)
             Else
                 adgv.Rows(i).Cells(18).Value = 0
             End If
 
-            x = Bereken_dagen_jaar_c(x, i, afs_datum)
-            adgv.Rows(i).Cells(19).Value = afs_per_jaar_c(x, i)
+            dagen = Bereken_dagen_jaar_c(dagen, i, afs_datum)
+            adgv.Rows(i).Cells(19).Value = afs_per_jaar_c(dagen, i)
 
         Next
 
@@ -53,19 +53,19 @@ Partial Public Class F_activa
         ' Cell 15 holds the status that filterinit sets, so rows with "3" (not yet in use, or
         ' disinvested in an earlier year) are skipped.
         Dim x
-        Dim d31122007 As Date
+        Dim d31122006 As Date
         Dim aant_dgn As Object = 0
         Dim vervalperiode As Object = 0
-        d31122007 = CDate("31-12-2006")
+        d31122006 = CDate("31-12-2006")
 
         For x = 0 To adgv.Rows.Count - 1
             adgv.Rows(x).Cells(22).Value = 0
-            If adgv.Rows(x).Cells(6).Value <= d31122007 Then
+            If adgv.Rows(x).Cells(6).Value <= d31122006 Then
                 Select Case adgv.Rows(x).Cells(1).Value.ToString
                     Case "0"
                         If adgv.Rows(x).Cells(15).Value <> "3" Then
                             If adgv.Rows(x).Cells(8).Value > 20 Then
-                                aant_dgn = d31122007.Subtract(adgv.Rows(x).Cells(6).Value).totaldays
+                                aant_dgn = d31122006.Subtract(adgv.Rows(x).Cells(6).Value).totaldays
                                 If aant_dgn < 0 Then
                                     aant_dgn = 0
                                 End If
@@ -90,7 +90,7 @@ Partial Public Class F_activa
                     Case "3"
                         If adgv.Rows(x).Cells(15).Value <> "3" Then
                             If adgv.Rows(x).Cells(8).Value > 10 Then
-                                aant_dgn = d31122007.Subtract(adgv.Rows(x).Cells(6).Value).totaldays
+                                aant_dgn = d31122006.Subtract(adgv.Rows(x).Cells(6).Value).totaldays
                                 If aant_dgn < 0 Then
                                     aant_dgn = 0
                                 End If
@@ -114,7 +114,6 @@ Partial Public Class F_activa
 
         'berekent restant boekwaarde per 31-12-2006
 
-        Dim boekw_na_aankoop
         Dim x
         Dim d31122006 As Date
         Dim aant_dgn
@@ -125,8 +124,7 @@ Partial Public Class F_activa
             ' runs again.
             If adgv.Rows(x).Cells(6).Value <= d31122006 And adgv.Rows(x).Cells(23).Value = 0 Then
                 aant_dgn = general.bereken_dagen(aant_dgn, x, d31122006)
-                boekw_na_aankoop = general.boekwaarde(aant_dgn, x)
-                adgv.Rows(x).Cells(23).Value = boekw_na_aankoop
+                adgv.Rows(x).Cells(23).Value = general.boekwaarde(aant_dgn, x)
             End If
         Next
     End Sub
@@ -136,18 +134,17 @@ Partial Public Class F_activa
 
         Dim boekwaarde_11, boekwaarde_11c
         Dim x
-        Dim op6jr As Date
+        Dim peildatum As Date
         Dim aant_dgn
         Dim mln As Integer = 1
         ' CDate parses with the current culture, so this day-first text needs a matching date
         ' format, and TxtKeuze must hold a year.
-        Dim dt As String = "31-12-" & Trim(F_cum_afs.TxtKeuze.Text)
-        op6jr = CDate(dt)
+        peildatum = CDate("31-12-" & Trim(F_cum_afs.TxtKeuze.Text))
 
         aant_dgn = 0
         ' filterinit reloads the rows and sets the status in cell 15, which the loop below reads,
         ' so it must run first.
-        filterinit(op6jr)
+        filterinit(peildatum)
         For x = 0 To adgv.Rows.Count - 1
             If adgv.Rows(x).Cells(7).Value < 0 Then
                 mln = -1
@@ -156,7 +153,7 @@ Partial Public Class F_activa
             End If
             adgv.Rows(x).Cells(22).Value = 0
             adgv.Rows(x).Cells(23).Value = 0
-            aant_dgn = general.bereken_dagen(aant_dgn, x, op6jr)
+            aant_dgn = general.bereken_dagen(aant_dgn, x, peildatum)
             boekwaarde_11 = general.boekwaarde(aant_dgn, x)
             boekwaarde_11c = general.boekwaarde_c(aant_dgn, x)
             If adgv.Rows(x).Cells(15).Value.ToString = "3" Or adgv.Rows(x).Cells(8).Value.ToString = "0" Or adgv.Rows(x).Cells(25).Value.ToString = "c" Then
@@ -191,7 +188,7 @@ Partial Public Class F_activa
             F_afs_dialog.ShowDialog()
             T_afsdatum.Text = "31-12-" & T_jaar.Text
             T_afsdatum.Focus()
-            T_afsdatum.Select(0, T_afsdatum.Text.Length)  'Selection starts at position 0 and is T_afsdatum.Text.Length characters long
+            T_afsdatum.Select(0, T_afsdatum.Text.Length)
         Else
             ' Val gives 0 for a non-numeric year, so the link and valuation checks then do not
             ' run.
@@ -229,7 +226,7 @@ Partial Public Class F_activa
             ' Marks all rows unchanged, so the Update on closing does not resend what
             ' update_database wrote or the temporary name change.
             LasDataSet.AcceptChanges()
-            Call init_view()
+            init_view()
             T_afsdatum.Select(0, 0)
             filter_herstel()
             adgv.ResumeLayout()

@@ -5,15 +5,9 @@ Partial Class F_activa
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        ' The components container is disposed only on an explicit Dispose call. On the finalizer
-        ' path disposing is False, and the managed objects it holds may already have been
-        ' finalized. components can be Nothing when no designer component registered with it,
-        ' which is why it is checked first.
         If disposing AndAlso components IsNot Nothing Then
             components.Dispose()
         End If
-        ' The base call runs whether or not components existed, so the form's window handle and
-        ' child controls are always released.
         MyBase.Dispose(disposing)
     End Sub
 

@@ -22,9 +22,8 @@ Partial Public Class F_activa
     End Sub
 
     Private Sub adgv_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles adgv.CellEnter
-        ' VB's Or does not short-circuit, so both naw queries run on every cell entry even when
-        ' the first test already holds. Delete is allowed when the column 5 year is the current
-        ' year or later, or when jaar equals boekjaar1.
+        ' Delete is allowed when the column 5 year is the current year or later, or when jaar
+        ' equals boekjaar1.
         If adgv.Item(5, e.RowIndex).Value.year >= Val(T_jaar.Text) _
         Or ExecuteSQLReturn("Select jaar from naw") = ExecuteSQLReturn("Select boekjaar1 from naw") Then _
         N_verw_activa.Enabled = True : VerwijderenActivumTsm.Visible = True _
@@ -82,8 +81,7 @@ Partial Public Class F_activa
             DesinvesterenActivumTsm.Visible = False
         End If
 
-        ' And evaluates both sides, so column 5 is read even when column 13 is filled. Splitting
-        ' needs no column 13 value and a column 5 year before the current year.
+        ' Splitting needs no column 13 value and a column 5 year before the current year.
         If String.IsNullOrEmpty(adgv.Item(13, e.RowIndex).Value.ToString) _
         And adgv.Item(5, e.RowIndex).Value.year < Val(T_jaar.Text) _
         Then
@@ -135,8 +133,7 @@ Partial Public Class F_activa
 
         e.CellStyle.SelectionForeColor = Color.White
         e.CellStyle.SelectionBackColor = Color.RoyalBlue
-        ' InStr gives a position, and any nonzero result counts as true. The number turns silver
-        ' when the year text occurs anywhere in column 5 or column 13.
+        ' The number turns silver when the year text occurs anywhere in column 5 or column 13.
         If e.ColumnIndex = adgv.Columns.Item(0).Index AndAlso (InStr(adgv.Rows(e.RowIndex).Cells(5).Value.ToString, T_jaar.Text) Or InStr(adgv.Rows(e.RowIndex).Cells(13).Value.ToString, T_jaar.Text)) Then
             e.CellStyle.BackColor = Color.Silver
         End If
@@ -261,8 +258,8 @@ Partial Public Class F_activa
                 ' The D1 to D9 key codes equal the character codes of "1" to "9", so Chr yields
                 ' the digit. Passing the property to TryParse writes that digit into the dialog as
                 ' its starting value.
-                Dim xx As String : xx = Chr(e.KeyValue)
-                If Int32.TryParse(xx, zoeknr.NumericUpDown1.Value) Then
+                Dim cijfer As String = Chr(e.KeyValue)
+                If Int32.TryParse(cijfer, zoeknr.NumericUpDown1.Value) Then
                     If zoeknr.ShowDialog() = Windows.Forms.DialogResult.OK Then zoeknummer(zoeknr.NumericUpDown1.Value)
                 End If
             Case Keys.NumPad1, _
@@ -276,8 +273,8 @@ Partial Public Class F_activa
                 Keys.NumPad9
                 ' NumPad1 to NumPad9 are 48 above the character codes of "1" to "9". The zero keys
                 ' are not handled.
-                Dim xx As String : xx = Chr(e.KeyValue - 48)
-                If Int32.TryParse(xx, zoeknr.NumericUpDown1.Value) Then
+                Dim cijfer As String = Chr(e.KeyValue - 48)
+                If Int32.TryParse(cijfer, zoeknr.NumericUpDown1.Value) Then
                     If zoeknr.ShowDialog() = Windows.Forms.DialogResult.OK Then zoeknummer(zoeknr.NumericUpDown1.Value)
                 End If
         End Select
@@ -290,9 +287,8 @@ Partial Public Class F_activa
 
     Private Sub invesah_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles invesah.KeyPress
         Select Case e.KeyChar
-            ' Digits, backspace (8) and the period (46) are let through.
-            Case "0"c To "9"c, Convert.ToChar(8), Convert.ToChar(46)
-                e.KeyChar.ToString()
+            ' Digits, backspace and the period are let through.
+            Case "0"c To "9"c, ControlChars.Back, "."c
             Case Else
                 ' Clearing KeyChar drops the key.
                 e.KeyChar = Nothing
@@ -300,17 +296,17 @@ Partial Public Class F_activa
     End Sub
 
     Private Sub filter_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Middelah.TextChanged, groepah.TextChanged, invesah.TextChanged
-        Dim z As String
+        Dim jaarvoorwaarde As String
 
         ' The year filter applies only once four characters are typed. Shorter input filters on
         ' name and group alone.
         If Len(invesah.Text) = 4 Then
-            z = " and investering >= #1/1/" & invesah.Text & "# and investering <= #12/31/" & invesah.Text & "# "
+            jaarvoorwaarde = " and investering >= #1/1/" & invesah.Text & "# and investering <= #12/31/" & invesah.Text & "# "
         Else
-            z = ""
+            jaarvoorwaarde = ""
         End If
         ' Single quotes are doubled so the typed text stays inside the filter's string literals.
-        ActivaBindingSource.Filter = "Middel like '%" & Replace(Middelah.Text, "'", "''") & "%' and groep like '%" & Replace(groepah.Text, "'", "''") & "%'" & z
+        ActivaBindingSource.Filter = "Middel like '%" & Replace(Middelah.Text, "'", "''") & "%' and groep like '%" & Replace(groepah.Text, "'", "''") & "%'" & jaarvoorwaarde
     End Sub
 
     Private Sub filter_leeg()
@@ -330,8 +326,7 @@ Partial Public Class F_activa
     End Sub
 
     Private Sub zoeknummer(ByVal zoekid As String)
-        Dim in_row As Integer = 0
-        For in_row = 0 To adgv.Rows.Count - 1
+        For in_row As Integer = 0 To adgv.Rows.Count - 1
             If adgv.Item(0, in_row).Value = Val(zoekid) Then
                 adgv.CurrentCell = adgv.Item(3, in_row)
             End If
