@@ -8,9 +8,7 @@ Imports System.Threading.Thread
 Public Class Menu
 
     Public Function GetDomainName() As String
-        Dim domeinnaam As String
-        domeinnaam = SystemInformation.UserDomainName.ToString
-        Return domeinnaam
+        Return SystemInformation.UserDomainName
     End Function
     Private Sub Menu_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Me.Dispose()
@@ -26,7 +24,7 @@ Public Class Menu
         My.Settings.versie = "2012.3"
         My.Settings.import = False
         My.Settings.Save()
-        Label2.Text = My.Settings.versie.ToString
+        Label2.Text = My.Settings.versie
         Splash_las.Show()
         Splash_las.Update()
         ' The templas folder is emptied and recreated on every start, so nothing survives from a
@@ -55,7 +53,7 @@ Public Class Menu
 
         ' For this one domain, empty settings get defaults. Values that are already set are left
         ' alone.
-        If SystemInformation.UserDomainName.ToString = "RENBEDOR" Then
+        If SystemInformation.UserDomainName = "RENBEDOR" Then
             If My.Settings.datalokatie.ToString = "" Then
                 My.Settings.datalokatie = "I:\data\afs"
             End If
@@ -85,7 +83,7 @@ Public Class Menu
         End If
         ' A first command-line argument, such as a file opened from Explorer, is opened directly.
         If My.Application.CommandLineArgs.Count <> 0 Then
-            activapath = My.Application.CommandLineArgs.Item(0).ToString
+            activapath = My.Application.CommandLineArgs.Item(0)
             open_av()
         End If
         L_licentie.Text = "Licentie naam " & lic_naam & ",  einddatum " & lic_einddatum & "."
@@ -138,7 +136,7 @@ Public Class Menu
             bestand = Mid(activapath, 1, vingerpos)
             ' A .las file is first copied to .lasbak as a backup. A .lasbak file is copied back to
             ' .las, and work goes on in that copy.
-            If LCase(Microsoft.VisualBasic.Right(activapath.ToString, 3)) = "las" Then
+            If LCase(Microsoft.VisualBasic.Right(activapath, 3)) = "las" Then
                 My.Computer.FileSystem.CopyFile(activapath, activapath & "bak", True)
             Else
                 My.Computer.FileSystem.CopyFile(activapath, bestand & "las", True)
@@ -190,7 +188,7 @@ Public Class Menu
             Me.Hide()
             If F_activa.ShowDialog() = Windows.Forms.DialogResult.Abort Then
                 ' On Abort the backup is copied over the .las file. This undoes everything written
-                ' during the session, including the structure changes below.
+                ' during the session, including the structure changes above.
                 My.Computer.FileSystem.CopyFile(activapath & "bak", bestand & "las", True)
             End If
             Me.Show()
@@ -209,9 +207,8 @@ Public Class Menu
         End Select
     End Sub
     Private Sub RBnieuw_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RBnieuw.Click, LinkLabel2.Click
-        Dim result As Int32 = nw_activa.ShowDialog
         ' open_av works on activapath as it stands after the dialog.
-        If result = "1" Then
+        If nw_activa.ShowDialog() = Windows.Forms.DialogResult.OK Then
             open_av()
         End If
     End Sub
@@ -259,13 +256,9 @@ Public Class Menu
 
     Private Sub RBimporteer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RBimporteer.Click
 
-        My.Settings.import = "True"
-        Dim result As Int32 = importactiva.ShowDialog
-        Dim result1 As Int32
-        ' The result is compared with 1, the value of DialogResult.OK.
-        If result = "1" Then
-            result1 = excelimport.ShowDialog
-            If result1 = "1" Then
+        My.Settings.import = True
+        If importactiva.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            If excelimport.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 open_av()
             Else
                 ' When the Excel import is not confirmed, the file at activapath is deleted. Exit

@@ -237,7 +237,7 @@ Public Class editactiva
         If Len(middel) > 50 Then
             middel = Strings.Left(middel, 50)
         End If
-        uitgesteld.Add("insert into log (activaid, activaoms, boekjaar, gebruiker, datum, veld, oud, nieuw) values (" & general.DBNum(F_activa.adgv.CurrentRow.Cells(0).Value.ToString) & " , " & general.DBText(middel) & " , " & general.DBText(F_activa.nawdgv.Rows(0).Cells(7).Value.ToString) & " , " & general.DBText(My.User.Name.Substring(My.User.Name.ToString.LastIndexOf("\") + 1)) & " , " & general.DBText(CStr(Now)) & " , " & general.DBText(veld) & " , " & general.DBText(oud) & " , " & general.DBText(nieuw) & ")")
+        uitgesteld.Add("insert into log (activaid, activaoms, boekjaar, gebruiker, datum, veld, oud, nieuw) values (" & general.DBNum(F_activa.adgv.CurrentRow.Cells(0).Value.ToString) & " , " & general.DBText(middel) & " , " & general.DBText(F_activa.nawdgv.Rows(0).Cells(7).Value.ToString) & " , " & general.DBText(My.User.Name.Substring(My.User.Name.LastIndexOf("\") + 1)) & " , " & general.DBText(CStr(Now)) & " , " & general.DBText(veld) & " , " & general.DBText(oud) & " , " & general.DBText(nieuw) & ")")
     End Sub
 
     '   Validatie ********

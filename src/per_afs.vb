@@ -117,10 +117,6 @@ Public Class per_afs
         End Set
     End Property
 
-    ''' <summary>
-    ''' Every Double and String argument is positional, so swapping two of them still compiles but
-    ''' files the figure under the wrong property.
-    ''' </summary>
     Public Sub New(ByVal groep As String, ByVal periode1 As Double, ByVal periode2 As Double, ByVal saldo As Double, ByVal periode1c As Double, ByVal periode2c As Double, ByVal saldoc As Double, ByVal vw As String, ByVal vwoms As String, ByVal bal As String, ByVal baloms As String)
         _groep = groep
         _periode1 = periode1
