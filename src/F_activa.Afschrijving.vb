@@ -136,7 +136,7 @@ Partial Public Class F_activa
         Dim x
         Dim peildatum As Date
         Dim aant_dgn
-        Dim mln As Integer = 1
+        Dim teken As Integer = 1
         ' CDate parses with the current culture, so this day-first text needs a matching date
         ' format, and TxtKeuze must hold a year.
         peildatum = CDate("31-12-" & Trim(F_cum_afs.TxtKeuze.Text))
@@ -147,9 +147,9 @@ Partial Public Class F_activa
         filterinit(peildatum)
         For x = 0 To adgv.Rows.Count - 1
             If adgv.Rows(x).Cells(7).Value < 0 Then
-                mln = -1
+                teken = -1
             Else
-                mln = 1
+                teken = 1
             End If
             adgv.Rows(x).Cells(22).Value = 0
             adgv.Rows(x).Cells(23).Value = 0
@@ -162,8 +162,8 @@ Partial Public Class F_activa
             Else
                 ' Fiscal cumulative = cost - cell 10 - fiscal book value, e.g. 10000 - 1000 - 6000
                 ' = 3000.
-                adgv.Rows(x).Cells(16).Value = ((adgv.Rows(x).Cells(7).Value * mln) - (adgv.Rows(x).Cells(10).Value * mln)) - (boekwaarde_11 * mln)
-                adgv.Rows(x).Cells(16).Value = adgv.Rows(x).Cells(16).Value * mln
+                adgv.Rows(x).Cells(16).Value = ((adgv.Rows(x).Cells(7).Value * teken) - (adgv.Rows(x).Cells(10).Value * teken)) - (boekwaarde_11 * teken)
+                adgv.Rows(x).Cells(16).Value = adgv.Rows(x).Cells(16).Value * teken
             End If
             If adgv.Rows(x).Cells(15).Value.ToString = "3" Or adgv.Rows(x).Cells(9).Value.ToString = "0" Then
                 'commerciele cumulatieve waarde op 0 indien categorie = 3 of niet afschrijven
@@ -171,8 +171,8 @@ Partial Public Class F_activa
             Else
                 ' The commercial figure deducts only the commercial book value, e.g. 10000 - 5500
                 ' = 4500.
-                adgv.Rows(x).Cells(17).Value = (adgv.Rows(x).Cells(7).Value * mln) - (boekwaarde_11c * mln)
-                adgv.Rows(x).Cells(17).Value = adgv.Rows(x).Cells(17).Value * mln
+                adgv.Rows(x).Cells(17).Value = (adgv.Rows(x).Cells(7).Value * teken) - (boekwaarde_11c * teken)
+                adgv.Rows(x).Cells(17).Value = adgv.Rows(x).Cells(17).Value * teken
             End If
         Next
 

@@ -56,8 +56,8 @@ Partial Module general
 
     ''' <summary>basis x perc x jaren, niet meer dan de ruimte tot de restwaarde; het teken volgt de aanschaf.</summary>
     Private Function afs(ByVal i As Object, ByVal basis As Double, ByVal perc As Double, ByVal jaren As Double, ByVal ruimte As Double) As Double
-        Dim mln As Integer = If(rij(i)(7).Value < 0, -1, 1)
-        Return Math.Round(mln * Math.Max(0, Math.Min(mln * basis * perc / 100 * jaren, mln * ruimte)), 2)
+        Dim teken As Integer = If(rij(i)(7).Value < 0, -1, 1)
+        Return Math.Round(teken * Math.Max(0, Math.Min(teken * basis * perc / 100 * jaren, teken * ruimte)), 2)
     End Function
 
     Private Function rw(ByVal i As Object, ByVal kolom As Integer) As Double

@@ -9,11 +9,6 @@ Public Class periodeafs
     End Sub
 
     ''' <summary>
-    ''' Per group of the register the fiscal and commercial depreciation of the book year through
-    ''' each date, worked out per row as bereken_afschrijvingen does, and the difference: the
-    ''' journal entry between the two dates, with the group's accounts from grtbk and NAW (dagboek).
-    ''' </summary>
-    ''' <summary>
     ''' The status filterinit gives a row for datum, which the depreciation functions read: 3 not yet in
     ''' use or disposed of in an earlier year, 2 disposed of in the year by datum, 1 in use since this
     ''' year, 0 since an earlier one.
@@ -26,6 +21,11 @@ Public Class periodeafs
         Return If(CDate(rij.Cells(5).Value).Year = datum.Year, "1", "0")
     End Function
 
+    ''' <summary>
+    ''' Per group of the register the fiscal and commercial depreciation of the book year through
+    ''' each date, worked out per row as bereken_afschrijvingen does, and the difference: the
+    ''' journal entry between the two dates, with the group's accounts from grtbk and NAW (dagboek).
+    ''' </summary>
     Private Sub TB_ok_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TB_ok.Click
         Dim datums() As TextBox = {T_datum1, T_datum2}
         For Each datum As TextBox In datums
@@ -38,7 +38,7 @@ Public Class periodeafs
 
         Dim grtbk As DataTable = CreateDataTable("SELECT * FROM grtbk")
         Dim rijen As New SortedDictionary(Of String, per_afs)
-        Dim x As Object = 0
+        Dim dagen As Object = 0
         For Each datum As TextBox In datums
             afs_datum = CDate(datum.Text)
             For i As Integer = 0 To F_activa.adgv.Rows.Count - 1
@@ -51,10 +51,10 @@ Public Class periodeafs
                 End If
                 F_activa.adgv.Rows(i).Cells(15).Value = status(F_activa.adgv.Rows(i), afs_datum)
                 ' Column 18 of bereken_afschrijvingen: only a row with fc "f" has fiscal depreciation.
-                x = Bereken_dagen_jaar(x, i, afs_datum)
-                Dim fiscaal As Double = If(F_activa.adgv.Rows(i).Cells(25).Value.ToString = "f", afs_per_jaar(x, i), 0)
-                x = Bereken_dagen_jaar_c(x, i, afs_datum)
-                Dim commercieel As Double = afs_per_jaar_c(x, i)
+                dagen = Bereken_dagen_jaar(dagen, i, afs_datum)
+                Dim fiscaal As Double = If(F_activa.adgv.Rows(i).Cells(25).Value.ToString = "f", afs_per_jaar(dagen, i), 0)
+                dagen = Bereken_dagen_jaar_c(dagen, i, afs_datum)
+                Dim commercieel As Double = afs_per_jaar_c(dagen, i)
                 With rijen(groep)
                     If datum Is T_datum1 Then
                         .periode1 += fiscaal : .periode1c += commercieel

@@ -93,18 +93,18 @@ Namespace OleDb
                 soorten(i) = Soort(r.GetDataTypeName(i))
             Next
             While rijen.Count < max AndAlso r.Read()
-                Dim w(n - 1) As Object
+                Dim rij(n - 1) As Object
                 For i As Integer = 0 To n - 1
                     If r.IsDBNull(i) Then
-                        w(i) = DBNull.Value
+                        rij(i) = DBNull.Value
                     ElseIf soorten(i) Is GetType(Date) Then
-                        w(i) = r.GetString(i)      ' GetValue fails on "31-12-2008"
+                        rij(i) = r.GetString(i)      ' GetValue fails on "31-12-2008"
                     Else
-                        w(i) = r.GetValue(i)
+                        rij(i) = r.GetValue(i)
                     End If
-                    If soorten(i) Is Nothing AndAlso Not IsDBNull(w(i)) Then soorten(i) = If(TypeOf w(i) Is Long, GetType(Integer), w(i).GetType())
+                    If soorten(i) Is Nothing AndAlso Not IsDBNull(rij(i)) Then soorten(i) = If(TypeOf rij(i) Is Long, GetType(Integer), rij(i).GetType())
                 Next
-                rijen.Add(w)
+                rijen.Add(rij)
             End While
             For i As Integer = 0 To n - 1
                 Dim naam As String = r.GetName(i)
@@ -119,10 +119,10 @@ Namespace OleDb
                     t.Columns(sleutel).AutoIncrementStep = -1
                 End If
             End If
-            For Each w As Object() In rijen
+            For Each rij As Object() In rijen
                 Dim waarden(t.Columns.Count - 1) As Object
                 For i As Integer = 0 To n - 1
-                    waarden(kol(i).Ordinal) = Zet(w(i), kol(i).DataType)
+                    waarden(kol(i).Ordinal) = Zet(rij(i), kol(i).DataType)
                 Next
                 t.LoadDataRow(waarden, True)
             Next

@@ -45,44 +45,44 @@ Namespace OleDb
                 For Each c As DataColumn In t.Columns
                     If c.Expression = "" AndAlso kolommen.Exists(Function(k) k.Equals(c.ColumnName, StringComparison.OrdinalIgnoreCase)) Then velden.Add(c)
                 Next
-                Dim sk As DataColumn = If(sleutel IsNot Nothing AndAlso t.Columns.Contains(sleutel), t.Columns(sleutel), Nothing)
+                Dim sleutelkolom As DataColumn = If(sleutel IsNot Nothing AndAlso t.Columns.Contains(sleutel), t.Columns(sleutel), Nothing)
                 Dim n As Integer = 0
                 Using tr As SqliteTransaction = conn.Inner.BeginTransaction()
                     For Each rij As DataRow In t.Select(Nothing, Nothing, DataViewRowState.Added Or DataViewRowState.ModifiedCurrent Or DataViewRowState.Deleted)
                         Dim cmd As New SqliteCommand("", conn.Inner, tr)
                         Dim nieuwId As Boolean = False
                         If rij.RowState = DataRowState.Added Then
-                            nieuwId = sk IsNot Nothing AndAlso (sk.AutoIncrement OrElse IsDBNull(rij(sk)))
+                            nieuwId = sleutelkolom IsNot Nothing AndAlso (sleutelkolom.AutoIncrement OrElse IsDBNull(rij(sleutelkolom)))
                             Dim namen As New List(Of String), vragen As New List(Of String)
                             For Each c As DataColumn In velden
-                                If nieuwId AndAlso c Is sk Then Continue For
+                                If nieuwId AndAlso c Is sleutelkolom Then Continue For
                                 namen.Add("[" & c.ColumnName & "]")
                                 vragen.Add("?")
                                 cmd.Parameters.Add(New SqliteParameter With {.Value = Jet.Naar(rij(c))})
                             Next
                             cmd.CommandText = "INSERT INTO [" & tabel & "] (" & String.Join(", ", namen) & ") VALUES (" & String.Join(", ", vragen) & ")"
                         Else
-                            If sk Is Nothing Then Throw New InvalidOperationException("Update needs the key of table " & tabel & ".")
+                            If sleutelkolom Is Nothing Then Throw New InvalidOperationException("Update needs the key of table " & tabel & ".")
                             If rij.RowState = DataRowState.Deleted Then
-                                cmd.CommandText = "DELETE FROM [" & tabel & "] WHERE [" & sk.ColumnName & "] = ?"
+                                cmd.CommandText = "DELETE FROM [" & tabel & "] WHERE [" & sleutelkolom.ColumnName & "] = ?"
                             Else
                                 Dim sets As New List(Of String)
                                 For Each c As DataColumn In velden
                                     sets.Add("[" & c.ColumnName & "] = ?")
                                     cmd.Parameters.Add(New SqliteParameter With {.Value = Jet.Naar(rij(c))})
                                 Next
-                                cmd.CommandText = "UPDATE [" & tabel & "] SET " & String.Join(", ", sets) & " WHERE [" & sk.ColumnName & "] = ?"
+                                cmd.CommandText = "UPDATE [" & tabel & "] SET " & String.Join(", ", sets) & " WHERE [" & sleutelkolom.ColumnName & "] = ?"
                             End If
-                            cmd.Parameters.Add(New SqliteParameter With {.Value = Jet.Naar(rij(sk, DataRowVersion.Original))})
+                            cmd.Parameters.Add(New SqliteParameter With {.Value = Jet.Naar(rij(sleutelkolom, DataRowVersion.Original))})
                         End If
                         cmd.ExecuteNonQuery()
                         If nieuwId Then
                             cmd.CommandText = "SELECT last_insert_rowid()"
                             cmd.Parameters.Clear()
-                            Dim alleenLezen As Boolean = sk.ReadOnly
-                            sk.ReadOnly = False
-                            rij(sk) = Jet.Zet(cmd.ExecuteScalar(), sk.DataType)
-                            sk.ReadOnly = alleenLezen
+                            Dim alleenLezen As Boolean = sleutelkolom.ReadOnly
+                            sleutelkolom.ReadOnly = False
+                            rij(sleutelkolom) = Jet.Zet(cmd.ExecuteScalar(), sleutelkolom.DataType)
+                            sleutelkolom.ReadOnly = alleenLezen
                         End If
                         rij.AcceptChanges()
                         n += 1
