@@ -26,13 +26,13 @@ Public Class ImportTests
                                 i.TB_ok.PerformClick()
                             End Sub,
                             Sub(f)
-                                Dim x = CType(f, mitaro.excelimport)
-                                x.T_bestand.Text = Werkmap(werkboek)
+                                Dim excel = CType(f, mitaro.excelimport)
+                                excel.T_bestand.Text = Werkmap(werkboek)
                                 ' A message answered on OK means the import was refused; Mono keeps the
                                 ' last DialogResult of a shown-again form, so that cannot tell.
                                 Dim wachtend = Dialogen.Open
-                                x.TB_ok.PerformClick()
-                                If Dialogen.Open < wachtend Then x.TB_annuleer.PerformClick()
+                                excel.TB_ok.PerformClick()
+                                If Dialogen.Open < wachtend Then excel.TB_annuleer.PerformClick()
                             End Sub)
         Dialogen.Beantwoord(daarna)
         m.RBimporteer.PerformClick()

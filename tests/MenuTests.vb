@@ -1,5 +1,5 @@
 ''' <summary>
-''' The Menu's ribbon jobs, clicked as a user would; every dialog is answered through Dialogen.
+''' The Menu's ribbon commands, clicked as a user would; every dialog is answered through Dialogen.
 ''' </summary>
 Public Class MenuTests
     Private Shared ReadOnly berichten As New List(Of String)
@@ -82,10 +82,10 @@ Public Class MenuTests
                                 CType(f, mitaro.F_inifile).TB_ok.PerformClick()
                             End Sub,
                             Sub(f)
-                                Dim knoppen = f.Controls.OfType(Of ComboBox)()
+                                Dim vakken = f.Controls.OfType(Of ComboBox)()
                                 start = f.Controls.OfType(Of Control).First(Function(c) c.GetType().Name = "DirComboBox").Text
                                 Dialogen.Beantwoord(Ok(berichten), Annuleer())
-                                knoppen(1).Text = IO.Path.Combine(map, "brief.txt")
+                                vakken(1).Text = IO.Path.Combine(map, "brief.txt")
                                 f.Controls.OfType(Of Button).First(Function(b) b.Text = "Open").PerformClick()
                             End Sub)
         Menu().RBopen.PerformClick()
@@ -165,7 +165,8 @@ Public Class MenuTests
         KlaarZonderFouten()
         Assert.Equal(2, berichten.Count)
         Dim kopie = IO.Path.Combine(IO.Path.GetDirectoryName(pad), "prognose.las")
-        Assert.Equal("Machine", general.CreateDataTable("SELECT Middel FROM activa", kopie).Rows(0)(0))
+        general.cnnString = "Provider=Microsoft.Jet.OleDb.4.0;data source=" & kopie
+        Assert.Equal("Machine", general.CreateDataTable("SELECT Middel FROM activa").Rows(0)(0))
     End Sub
 
     <Fact>
@@ -256,7 +257,7 @@ Public Class MenuTests
                             End Sub)
         OpenRecent(pad)
         KlaarZonderFouten()
-        Assert.Equal("Machine", general.CreateDataTable("SELECT Middel FROM activa", pad).Rows(0)(0))
+        Assert.Equal("Machine", general.CreateDataTable("SELECT Middel FROM activa").Rows(0)(0))
     End Sub
 
     <Fact>

@@ -1,5 +1,5 @@
 ''' <summary>
-''' The register's editing jobs 7-13 (issue 5), each through F_activa's own buttons or their
+''' More of the register's editing actions, each through F_activa's own buttons or their
 ''' right-click twins, on an activastaat with assets of the types 0, 1, 2 and 3.
 ''' </summary>
 Public Class Register2Tests
@@ -13,11 +13,6 @@ Public Class Register2Tests
         pand = Activum("Pand", "1-3-2005", 200000, 3, gb_gw:="1", groep:="Gebouwen")
         verbouwing = Activum("Verbouwing", "1-1-2006", 50000, 5, gb_gw:="2", groep:="Gebouwen")
         goodwill = Activum("Goodwill", "1-1-2005", 30000, 10, gb_gw:="3", groep:="Goodwill")
-    End Sub
-
-    ''' <summary>Queues the action for the job's form.</summary>
-    Private Sub Dialoog(ByVal actie As Action(Of Form))
-        Dialogen.Beantwoord(actie)
     End Sub
 
     Private Function Waarde(ByVal sql As String) As String
@@ -44,7 +39,7 @@ Public Class Register2Tests
                      a.me_WijzigGroep.PerformClick()
                      a.Middelah.Text = ""
                      a.findrow(machine)
-                     Dialoog(Sub(f)
+                     Dialogen.Beantwoord(Sub(f)
                                  Dim w = CType(f, mitaro.F_w_groep)
                                  Assert.Equal("Machines", w.CB_groep.Text)
                                  Dialogen.Beantwoord(Ok(berichten))
@@ -73,7 +68,7 @@ Public Class Register2Tests
                      a.TB_koppeling.PerformClick()
                      a.Middelah.Text = ""
                      a.findrow(verbouwing)
-                     Dialoog(Sub(f)
+                     Dialogen.Beantwoord(Sub(f)
                                  Dim k = CType(f, mitaro.F_K_gebouw)
                                  k.CB_object.SelectedValue = pand
                                  k.BT_koppel.PerformClick()
@@ -81,7 +76,7 @@ Public Class Register2Tests
                      a.KoppelActivumTsm.PerformClick()
                      Assert.Equal(pand.ToString, a.adgv.CurrentRow.Cells(4).Value.ToString)
                      a.findrow(pand)
-                     Dialoog(Sub(f)
+                     Dialogen.Beantwoord(Sub(f)
                                  Dim o = CType(f, mitaro.F_overz_gebouw)
                                  For Each r As DataGridViewRow In o.DGV.Rows
                                      gekoppeld &= r.Cells("Middel").Value.ToString
@@ -100,7 +95,7 @@ Public Class Register2Tests
         Dim grid As String = ""
         InRegister(pad, Sub(a)
                      a.findrow(machine)
-                     Dialoog(Sub(f)
+                     Dialogen.Beantwoord(Sub(f)
                                  Dim s = CType(f, mitaro.splits)
                                  Dialogen.Beantwoord(Ok(berichten))
                                  s.T_bedrag.Text = "10000"
@@ -125,7 +120,7 @@ Public Class Register2Tests
         Staat()
         InRegister(pad, Sub(a)
                      a.findrow(pand)
-                     Dialoog(Sub(f)
+                     Dialogen.Beantwoord(Sub(f)
                                  Dim w = CType(f, mitaro.F_Woz)
                                  Dialogen.Beantwoord(Ok(berichten))
                                  w.T_wjaar.Text = "2004"
@@ -149,9 +144,10 @@ Public Class Register2Tests
         Assert.Equal({"Vul een jaar vanaf 2005 en de bedragen in"}, berichten.ToArray)
         Assert.Equal(pand & "|2008|160000|50000|N", Waarde("SELECT group_concat(Middel || '|' || jaar || '|' || CAST(woz AS INTEGER) || '|' || CAST(Waarde_grond AS INTEGER) || '|' || eigengebruik) FROM woz"))
     End Sub
-    ''' <summary>A job's form with a message, answered OK, before its own action.</summary>
+
+    ''' <summary>Opens Factuur through knop (FactuurTSM unless given), runs actie in it and answers its message (OK unless given).</summary>
     Private Sub Factuur(ByVal a As mitaro.F_activa, ByVal actie As Action(Of mitaro.Factuur), Optional ByVal antwoord As Action(Of Form) = Nothing, Optional ByVal knop As ToolStripItem = Nothing)
-        Dialoog(Sub(f)
+        Dialogen.Beantwoord(Sub(f)
                     Dialogen.Beantwoord(If(antwoord, Ok(berichten)))
                     actie(CType(f, mitaro.Factuur))
                     f.Close()
@@ -202,7 +198,7 @@ Public Class Register2Tests
         mitaro.My.Settings.mailadres = "boekhouding@klant.nl"
         Dim zichtbaar As New List(Of Boolean)
         InRegister(pad, Sub(a)
-                     Dialoog(Sub(f)
+                     Dialogen.Beantwoord(Sub(f)
                                  Dim k = CType(f, mitaro.F_kolom)
                                  Assert.Equal("boekhouding@klant.nl", k.Txt_mailadres.Text)
                                  k.Txt_mailserver.Text = "smtp.klant.nl"
@@ -220,7 +216,7 @@ Public Class Register2Tests
                      a.TB_fisc_com.PerformClick()
                      zichtbaar.Add(a.afs_c.Visible)
                      ' A right click on the column header opens the same dialog.
-                     Dialoog(Sub(f)
+                     Dialogen.Beantwoord(Sub(f)
                                  CType(f, mitaro.F_kolom).fisc_afs_lj.Checked = False
                                  f.Close()
                              End Sub)

@@ -1,5 +1,5 @@
 ''' <summary>
-''' The register's editing jobs, each through F_activa's own button with the dialogs it opens
+''' The register's editing actions, each through F_activa's own button with the dialogs it opens
 ''' answered as a user would answer them.
 ''' </summary>
 Public Class RegisterTests
@@ -17,8 +17,8 @@ Public Class RegisterTests
         Return pad
     End Function
 
-    Private Shared Function Waarde(ByVal sql As String, ByVal ParamArray w() As Object) As String
-        Return String.Join("|", general.CreateDataTable(sql, w).Select().Select(Function(r) String.Join(",", r.ItemArray.Select(Function(x) If(TypeOf x Is Date, CDate(x).ToString("d-M-yyyy"), x.ToString)))))
+    Private Shared Function Waarde(ByVal sql As String, ByVal ParamArray waarden() As Object) As String
+        Return String.Join("|", general.CreateDataTable(sql, waarden).Select().Select(Function(r) String.Join(",", r.ItemArray.Select(Function(x) If(TypeOf x Is Date, CDate(x).ToString("d-M-yyyy"), x.ToString)))))
     End Function
 
     Private Shared Function Kies(ByVal tekst As String) As Action(Of Form)

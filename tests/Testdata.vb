@@ -24,8 +24,8 @@ Public Module Testdata
     Public Function Menu() As mitaro.Menu
         Dim m As mitaro.Menu = mitaro.My.MyProject.Forms.Menu
         If Not m.Visible Then
-            Dim velden = GetType(Microsoft.VisualBasic.ApplicationServices.ConsoleApplicationBase).GetField("arguments", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
-            velden.SetValue(mitaro.My.MyProject.Application, New ObjectModel.ReadOnlyCollection(Of String)(New List(Of String)))
+            Dim veld = GetType(Microsoft.VisualBasic.ApplicationServices.ConsoleApplicationBase).GetField("arguments", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+            veld.SetValue(mitaro.My.MyProject.Application, New ObjectModel.ReadOnlyCollection(Of String)(New List(Of String)))
             m.Show()
         End If
         Return m
