@@ -1,7 +1,7 @@
 Public Class Kostenplaats
 
 
-    Friend delregel As String
+    Friend aantal_gebruik As String
 
     ''' <summary>
     ''' KeyPreview is set on the form, so these keys reach it before the grid handles them.
@@ -47,10 +47,10 @@ Public Class Kostenplaats
     End Sub
     Private Sub verwijder()
         'kijk of kosten gebruikt worden.
-        delregel = general.ExecuteSQLReturn("select count(id) from extra where kostenplaatsid = " & CLng(DGV.CurrentRow.Cells(0).Value) & "")
+        aantal_gebruik = general.ExecuteSQLReturn("select count(id) from extra where kostenplaatsid = " & CLng(DGV.CurrentRow.Cells(0).Value) & "")
         ' Any count other than "0" keeps the cost centre, because rows in extra still refer to it;
         ' only a count of "0" offers deletion.
-        If delregel <> "0" Then
+        If aantal_gebruik <> "0" Then
             'regel is in gebruik
             F_afs_dialog.Text = "Kostenplaats in gebruik"
             F_afs_dialog.label1.Text = DGV.CurrentRow.Cells(2).Value.ToString & " wordt NIET verwijderd."

@@ -19,9 +19,9 @@ Public Class editactiva
     Friend cT_groep As String
     Friend cTXTomschrijving As String
     Friend rij As String
-    Friend str As String
+    Friend wijzig_sql As String
     Friend wijzigingen As Boolean
-    ' The values of str's ? parameters, and the log and link statements that run only once the
+    ' The values of wijzig_sql's ? parameters, and the log and link statements that run only once the
     ' update itself has been written.
     Friend waarden As New List(Of Object)
     Friend uitgesteld As New List(Of String)
@@ -48,11 +48,11 @@ Public Class editactiva
         End If
     End Sub
     Private Sub bepaal_wijzigingen()
-        str = ""
+        wijzig_sql = ""
         waarden.Clear()
         uitgesteld.Clear()
         If cTxtavs <> Txtavs.Text Then                              'Activasoort
-            str += ", gb_gw = ?"
+            wijzig_sql += ", gb_gw = ?"
             waarden.Add(Txtavs.Text)
             logfile("AvS", cTxtavs, Txtavs.Text)
 
@@ -64,101 +64,101 @@ Public Class editactiva
             End If
         End If
         If cTxtdatinvest <> Txtdatinvest.Text Then                  'datum investering
-            str += ", investering = '" & Txtdatinvest.Text & "'"
+            wijzig_sql += ", investering = '" & Txtdatinvest.Text & "'"
             logfile("datum investering", cTxtdatinvest, Txtdatinvest.Text)
         End If
         If cTxtdatingebr <> Txtdatingebr.Text Then                  'datum ingebruik
-            str += ", ingebruik = '" & Txtdatingebr.Text & "'"
+            wijzig_sql += ", ingebruik = '" & Txtdatingebr.Text & "'"
             logfile("fiscaal ingebruik", cTxtdatingebr, Txtdatingebr.Text)
         End If
         If cTxtcomingebr <> Txtcomingebr.Text Then                  'datum ingebruik commercie
-            str += ", ingebruik_c = '" & Txtcomingebr.Text & "'"
+            wijzig_sql += ", ingebruik_c = '" & Txtcomingebr.Text & "'"
             logfile("com. ingebruik", cTxtcomingebr, Txtcomingebr.Text)
         End If
         If cTXTomschrijving <> TXTomschrijving.Text Then                'activum
             If Len(TXTomschrijving.Text) > 50 Then
                 TXTomschrijving.Text = Strings.Left(TXTomschrijving.Text, 50)
             End If
-            str += ", middel = " & general.DBText(TXTomschrijving.Text) & ""
+            wijzig_sql += ", middel = " & general.DBText(TXTomschrijving.Text) & ""
             logfile("activum", cTXTomschrijving, TXTomschrijving.Text)
         End If
         If cTxtaanschaf <> Txtaanschaf.Text Then                        'bedrag investering
             cTxtaanschaf = Replace(cTxtaanschaf, ",", ".")
             Txtaanschaf.Text = Replace(Txtaanschaf.Text, ",", ".")
-            str += ", aanschaf = " & Txtaanschaf.Text & ""
+            wijzig_sql += ", aanschaf = " & Txtaanschaf.Text & ""
             logfile("bedrag investering", cTxtaanschaf, Txtaanschaf.Text)
         End If
         If ctxthir <> txthir.Text Then                              'HIR
             txthir.Text = Replace(txthir.Text, ",", ".")
             ctxthir = Replace(ctxthir, ",", ".")
-            str += ", Herinvres = " & txthir.Text & ""
+            wijzig_sql += ", Herinvres = " & txthir.Text & ""
             logfile("HIR", ctxthir, txthir.Text)
         End If
         If cTxtpercfisc <> Txtpercfisc.Text Then                        'afschrijvingspercentage fiscaal
             cTxtpercfisc = Replace(cTxtpercfisc, ",", ".")
             Txtpercfisc.Text = Replace(Txtpercfisc.Text, ",", ".")
-            str += ", afschperc = " & Txtpercfisc.Text & ""
+            wijzig_sql += ", afschperc = " & Txtpercfisc.Text & ""
             logfile("afs fisc", cTxtpercfisc, Txtpercfisc.Text)
         End If
         If cTxtperccom <> Txtperccom.Text Then                      'afschrijvingspercentage commercie
             Txtperccom.Text = Replace(Txtperccom.Text, ",", ".")
             cTxtperccom = Replace(cTxtperccom, ",", ".")
-            str += ", afs_p_c = " & Txtperccom.Text & ""
+            wijzig_sql += ", afs_p_c = " & Txtperccom.Text & ""
             logfile("afs com", cTxtperccom, Txtperccom.Text)
         End If
         If ctxtcumfisc <> txtcumfisc.Text Then                         'bedrag cumulatieve afschrijving fiscaal
             ctxtcumfisc = Replace(ctxtcumfisc, ",", ".")
             txtcumfisc.Text = Replace(txtcumfisc.Text, ",", ".")
-            str += ", cum_afs = " & txtcumfisc.Text & ""
+            wijzig_sql += ", cum_afs = " & txtcumfisc.Text & ""
             logfile("cum afs fisc", ctxtcumfisc, txtcumfisc.Text)
         End If
         If ctxtcumcom <> txtcumcom.Text Then                           'bedrag cumulatieve afschrijving commercie
             ctxtcumcom = Replace(ctxtcumcom, ",", ".")
             txtcumcom.Text = Replace(txtcumcom.Text, ",", ".")
-            str += ", cum_afs_c = " & txtcumcom.Text & ""
+            wijzig_sql += ", cum_afs_c = " & txtcumcom.Text & ""
             logfile("cum afs com", ctxtcumcom, txtcumcom.Text)
         End If
         If ctxtrwfisc <> txtrwfisc.Text Then                        'restwaarde fiscaal
             ctxtrwfisc = Replace(ctxtrwfisc, ",", ".")
             txtrwfisc.Text = Replace(txtrwfisc.Text, ",", ".")
-            str += ", Restwrd = " & txtrwfisc.Text & ""
+            wijzig_sql += ", Restwrd = " & txtrwfisc.Text & ""
             logfile("restwaarde fisc", ctxtrwfisc, txtrwfisc.Text)
         End If
         If ctxtrwcom <> txtrwcom.Text Then                          'restwaarde commercie
             ctxtrwcom = Replace(ctxtrwcom, ",", ".")
             txtrwcom.Text = Replace(txtrwcom.Text, ",", ".")
-            str += ", rw_c = " & txtrwcom.Text & ""
+            wijzig_sql += ", rw_c = " & txtrwcom.Text & ""
             logfile("restwaarde com", ctxtrwcom, txtrwcom.Text)
         End If
         If cT_groep <> T_groep.Text Then                            'groep
-            str += ", groep = " & general.DBText(T_groep.Text) & ""
+            wijzig_sql += ", groep = " & general.DBText(T_groep.Text) & ""
             logfile("groep", cT_groep, T_groep.Text)
         End If
         If cCBwa <> F_activa.adgv.CurrentRow.Cells(27).Value.ToString Then               'willekeurig
-            str += ", ondergrond = '" & cCBwa & "'"
+            wijzig_sql += ", ondergrond = '" & cCBwa & "'"
             logfile("willekeurige afs", F_activa.adgv.CurrentRow.Cells(27).Value.ToString, cCBwa)
         End If
         If cCBherw <> F_activa.adgv.CurrentRow.Cells(25).Value.ToString Then             'herwaardering
-            str += ", fc = '" & cCBherw & "'"
+            wijzig_sql += ", fc = '" & cCBherw & "'"
             logfile("herwaardering", F_activa.adgv.CurrentRow.Cells(25).Value.ToString, cCBherw)
         End If
         If cTxtkoppeling <> Txtkoppeling.Text Then                  'gekoppeld aan
             If Txtavs.Text = "2" And Not String.IsNullOrEmpty(Txtkoppeling.Text) Then
-                str += ", gebouw = " & Txtkoppeling.Text & ""
+                wijzig_sql += ", gebouw = " & Txtkoppeling.Text & ""
                 logfile("gekoppeld aan", cTxtkoppeling, Txtkoppeling.Text)
             Else
-                str += ", gebouw = " & F_activa.adgv.CurrentRow.Cells(0).Value.ToString
+                wijzig_sql += ", gebouw = " & F_activa.adgv.CurrentRow.Cells(0).Value.ToString
                 logfile("gekoppeld aan", cTxtkoppeling, F_activa.adgv.CurrentRow.Cells(0).Value.ToString)
             End If
         End If
         If cTxtdatdes <> Txtdatdes.Text Then                        'datum desinvestering
-            str += ", Dd_desinvest = '" & Txtdatdes.Text & "'"
+            wijzig_sql += ", Dd_desinvest = '" & Txtdatdes.Text & "'"
             logfile("datum desinvestering", cTxtdatdes, Txtdatdes.Text)
         End If
         If cTxtbedragdes <> Txtbedragdes.Text Then                    'Bedrag desinvestering
             cTxtbedragdes = Replace(cTxtbedragdes, ",", ".")
             Txtbedragdes.Text = Replace(Txtbedragdes.Text, ",", ".")
-            str += ", Bedragdesinv = " & Txtbedragdes.Text & ""
+            wijzig_sql += ", Bedragdesinv = " & Txtbedragdes.Text & ""
             logfile("bedrag desinvestering", cTxtbedragdes, Txtbedragdes.Text)
         End If
     End Sub
@@ -168,8 +168,8 @@ Public Class editactiva
     End Sub
     Private Sub TB_toevoegen_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TB_toevoegen.Click
         bepaal_wijzigingen()
-        str = Trim(str)
-        If String.IsNullOrEmpty(str) Then
+        wijzig_sql = Trim(wijzig_sql)
+        If String.IsNullOrEmpty(wijzig_sql) Then
             Me.Close()
             Me.Dispose()
         ElseIf Me.ValidateChildren = True Then
@@ -181,8 +181,8 @@ Public Class editactiva
                 F_afs_dialog.ShowDialog()
                 Exit Sub
             End If
-            str = "update activa set " & Strings.Right(str, Len(str) - 1)
-            general.ExecuteSQL(str & " where id = " & F_activa.adgv.CurrentRow.Cells(0).Value.ToString & "", waarden.ToArray())
+            wijzig_sql = "update activa set " & Strings.Right(wijzig_sql, Len(wijzig_sql) - 1)
+            general.ExecuteSQL(wijzig_sql & " where id = " & F_activa.adgv.CurrentRow.Cells(0).Value.ToString & "", waarden.ToArray())
             For Each sql As String In uitgesteld
                 general.ExecuteSQL(sql)
             Next

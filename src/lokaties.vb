@@ -2,7 +2,7 @@ Imports System.Windows.Forms
 
 Public Class lokaties
 
-    Friend delregel As String
+    Friend aantal_gebruik As String
 
     Private Sub lokaties_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         ' KeyPreview is on, so these keys reach the form even while the grid has focus.
@@ -41,8 +41,8 @@ Public Class lokaties
     Private Sub verwijder()
         ' Only a location that no row in extra refers to may be deleted. The count comes back as a
         ' string, so anything other than "0" blocks the delete.
-        delregel = ExecuteSQLReturn("select count(id) from extra where lokatieid = " & CLng(DGV.CurrentRow.Cells(0).Value) & "")
-        If delregel <> "0" Then
+        aantal_gebruik = ExecuteSQLReturn("select count(id) from extra where lokatieid = " & CLng(DGV.CurrentRow.Cells(0).Value) & "")
+        If aantal_gebruik <> "0" Then
             F_afs_dialog.Text = "Lokatie in gebruik"
             F_afs_dialog.label1.Text = DGV.CurrentRow.Cells(2).Value.ToString & " wordt NIET verwijderd."
             F_afs_dialog.TS_annuleren.Visible = True
