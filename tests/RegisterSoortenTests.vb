@@ -2,7 +2,7 @@
 ''' More of the register's editing actions, each through F_activa's own buttons or their
 ''' right-click twins, on an activastaat with assets of the types 0, 1, 2 and 3.
 ''' </summary>
-Public Class Register2Tests
+Public Class RegisterSoortenTests
     Private machine, pand, verbouwing, goodwill As Integer
     Private ReadOnly berichten As New List(Of String)
     Private pad As String
